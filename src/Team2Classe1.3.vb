@@ -1,0 +1,351 @@
+Partial Public Class Team2Classe1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This handler only takes items out of the second list and never puts any back. Earlier
+    ''' exclusions stay when the first attachment changes, until picking a gun refills the lists. A
+    ''' match needs the selected text to equal the string exactly as the gun lists add it.
+    ''' </summary>
+    Private Sub PriPerk1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
+        If PriPerk1.SelectedItem = "Red Dot Sight" Then
+            ImgAuf.Image = My.Resources.reddot
+            ' Choosing any of the six optics first removes all six optics from the second list, so
+            ' only one sight can be fitted. The other optic blocks below repeat the same six
+            ' removals and must be kept in step.
+            PriPerk2.Items.Remove("Red Dot Sight")
+            PriPerk2.Items.Remove("HAMR Scope")
+            PriPerk2.Items.Remove("ACOG Scope")
+            PriPerk2.Items.Remove("Holographic Sight")
+            PriPerk2.Items.Remove("Hybrid Sight")
+            PriPerk2.Items.Remove("Thermal")
+        End If
+        If PriPerk1.SelectedItem = "HAMR Scope" Then
+            ImgAuf.Image = My.Resources.hamr
+            PriPerk2.Items.Remove("Red Dot Sight")
+            PriPerk2.Items.Remove("HAMR Scope")
+            PriPerk2.Items.Remove("ACOG Scope")
+            PriPerk2.Items.Remove("Holographic Sight")
+            PriPerk2.Items.Remove("Hybrid Sight")
+            PriPerk2.Items.Remove("Thermal")
+        End If
+        If PriPerk1.SelectedItem = "Silencer" Then
+            ImgAuf.Image = My.Resources.Silencer
+            ' A non-optic attachment removes only itself, so the same attachment cannot be picked
+            ' twice. Items.Remove does nothing when the text is already gone, so picking it again
+            ' makes no further change.
+            PriPerk2.Items.Remove("Silencer")
+        End If
+        If PriPerk1.SelectedItem = "Grip" Then
+            ImgAuf.Image = My.Resources.griff
+            PriPerk2.Items.Remove("Grip")
+        End If
+        If PriPerk1.SelectedItem = "Grenade Launcher" Then
+            ImgAuf.Image = My.Resources.granad
+            PriPerk2.Items.Remove("Grenade Launcher")
+        End If
+        If PriPerk1.SelectedItem = "ACOG Scope" Then
+            ImgAuf.Image = My.Resources.acog
+            PriPerk2.Items.Remove("Red Dot Sight")
+            PriPerk2.Items.Remove("HAMR Scope")
+            PriPerk2.Items.Remove("ACOG Scope")
+            PriPerk2.Items.Remove("Holographic Sight")
+            PriPerk2.Items.Remove("Hybrid Sight")
+            PriPerk2.Items.Remove("Thermal")
+        End If
+        If PriPerk1.SelectedItem = "Heartbeat Sensor" Then
+            ImgAuf.Image = My.Resources.Heartbeat
+            PriPerk2.Items.Remove("Heartbeat Sensor")
+        End If
+        If PriPerk1.SelectedItem = "Holographic Sight" Then
+            ImgAuf.Image = My.Resources.Holographic
+            PriPerk2.Items.Remove("Red Dot Sight")
+            PriPerk2.Items.Remove("HAMR Scope")
+            PriPerk2.Items.Remove("ACOG Scope")
+            PriPerk2.Items.Remove("Holographic Sight")
+            PriPerk2.Items.Remove("Hybrid Sight")
+            PriPerk2.Items.Remove("Thermal")
+        End If
+        If PriPerk1.SelectedItem = "Grip" Then
+            ImgAuf.Image = My.Resources.griff
+            PriPerk2.Items.Remove("Grip")
+        End If
+        If PriPerk1.SelectedItem = "Shoutgun" Then
+            ImgAuf.Image = My.Resources.MW3_Shotgun_attachment
+            PriPerk2.Items.Remove("Shoutgun")
+        End If
+        If PriPerk1.SelectedItem = "Hybrid Sight" Then
+            ImgAuf.Image = My.Resources.Hybrid
+            PriPerk2.Items.Remove("Red Dot Sight")
+            PriPerk2.Items.Remove("HAMR Scope")
+            PriPerk2.Items.Remove("ACOG Scope")
+            PriPerk2.Items.Remove("Holographic Sight")
+            PriPerk2.Items.Remove("Hybrid Sight")
+            PriPerk2.Items.Remove("Thermal")
+        End If
+        If PriPerk1.SelectedItem = "Extended Mags" Then
+            ImgAuf.Image = My.Resources.Mags
+            PriPerk2.Items.Remove("Extended Mags")
+        End If
+        If PriPerk1.SelectedItem = "Thermal" Then
+            ImgAuf.Image = My.Resources.Thermal
+            PriPerk2.Items.Remove("Red Dot Sight")
+            PriPerk2.Items.Remove("HAMR Scope")
+            PriPerk2.Items.Remove("ACOG Scope")
+            PriPerk2.Items.Remove("Holographic Sight")
+            PriPerk2.Items.Remove("Hybrid Sight")
+            PriPerk2.Items.Remove("Thermal")
+        End If
+        If PriPerk1.SelectedItem = "Rapid Fire" Then
+            ImgAuf.Image = My.Resources.Rapid
+            PriPerk2.Items.Remove("Rapid Fire")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Only "Attachment" shows the second attachment list, and the other named proficiencies hide
+    ''' it. Hiding the list does not change its items. A selection that matches none of these texts
+    ''' leaves both the visibility and ImgFert unchanged.
+    ''' </summary>
+    Private Sub PriFertig_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PriFertig.SelectedIndexChanged
+        If PriFertig.SelectedItem = "Attachment" Then
+            PriPerk2.Visible = True
+            ImgFert.Image = My.Resources.attachmensts
+        End If
+        If PriFertig.SelectedItem = "Breath" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.breat
+        End If
+        If PriFertig.SelectedItem = "Damage" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.damage
+        End If
+        If PriFertig.SelectedItem = "Focus" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.focus
+        End If
+        If PriFertig.SelectedItem = "Impact" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.impact
+        End If
+        If PriFertig.SelectedItem = "Kick" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.Kick
+        End If
+        If PriFertig.SelectedItem = "Melee" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.melee
+        End If
+        If PriFertig.SelectedItem = "Range" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.Range
+        End If
+        If PriFertig.SelectedItem = "Speed" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.speed
+        End If
+        If PriFertig.SelectedItem = "Stability" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.Stability
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' All six guns get the same proficiency and attachment lists. To change one gun, edit only its
+    ''' block. PriPerk2 must keep every text that the first-list handler removes by name.
+    ''' </summary>
+    Private Sub SuBMA_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
+        If SuBMA.SelectedItem = "MP5" Then
+            ' ImgFert and ImgAuf are not reset here, so they keep showing the earlier pictures
+            ' until a new proficiency or attachment is picked.
+            ImgPri.Image = My.Resources.mp5
+            ' Clearing before adding stops entries from an earlier gun from piling up as
+            ' duplicates.
+            PriFertig.Items.Clear()
+            PriFertig.Items.Add("Finish")
+            PriFertig.Items.Add("Kick")
+            PriFertig.Items.Add("Range")
+            PriFertig.Items.Add("Attachment")
+            PriFertig.Items.Add("Focus")
+            PriFertig.Items.Add("Melee")
+            PriFertig.SelectedItem = "Stability"
+            PriPerk1.Items.Clear()
+            PriPerk1.Items.Add("Red Dot Sight")
+            PriPerk1.Items.Add("Silencer")
+            PriPerk1.Items.Add("Rapid Fire")
+            PriPerk1.Items.Add("ACOG Scope")
+            PriPerk1.Items.Add("Holographic Sight")
+            PriPerk1.Items.Add("HAMR Scope")
+            PriPerk1.Items.Add("Hybrid Sight")
+            PriPerk1.Items.Add("Extended Mags")
+            PriPerk1.Items.Add("Thermal")
+            ' The second list gets the full set again on every gun pick. This is the only place
+            ' where attachments removed by the first-list handler come back.
+            PriPerk2.Items.Clear()
+            PriPerk2.Items.Add("Red Dot Sight")
+            PriPerk2.Items.Add("Silencer")
+            PriPerk2.Items.Add("Rapid Fire")
+            PriPerk2.Items.Add("ACOG Scope")
+            PriPerk2.Items.Add("Holographic Sight")
+            PriPerk2.Items.Add("HAMR Scope")
+            PriPerk2.Items.Add("Hybrid Sight")
+            PriPerk2.Items.Add("Extended Mags")
+            PriPerk2.Items.Add("Thermal")
+        End If
+        If SuBMA.SelectedItem = "UMP45" Then
+            ImgPri.Image = My.Resources.ump45
+            PriFertig.Items.Clear()
+            PriFertig.Items.Add("Finish")
+            PriFertig.Items.Add("Kick")
+            PriFertig.Items.Add("Range")
+            PriFertig.Items.Add("Attachment")
+            PriFertig.Items.Add("Focus")
+            PriFertig.Items.Add("Melee")
+            PriFertig.SelectedItem = "Stability"
+            PriPerk1.Items.Clear()
+            PriPerk1.Items.Add("Red Dot Sight")
+            PriPerk1.Items.Add("Silencer")
+            PriPerk1.Items.Add("Rapid Fire")
+            PriPerk1.Items.Add("ACOG Scope")
+            PriPerk1.Items.Add("Holographic Sight")
+            PriPerk1.Items.Add("HAMR Scope")
+            PriPerk1.Items.Add("Hybrid Sight")
+            PriPerk1.Items.Add("Extended Mags")
+            PriPerk1.Items.Add("Thermal")
+            PriPerk2.Items.Clear()
+            PriPerk2.Items.Add("Red Dot Sight")
+            PriPerk2.Items.Add("Silencer")
+            PriPerk2.Items.Add("Rapid Fire")
+            PriPerk2.Items.Add("ACOG Scope")
+            PriPerk2.Items.Add("Holographic Sight")
+            PriPerk2.Items.Add("HAMR Scope")
+            PriPerk2.Items.Add("Hybrid Sight")
+            PriPerk2.Items.Add("Extended Mags")
+            PriPerk2.Items.Add("Thermal")
+        End If
+        If SuBMA.SelectedItem = "PP90M1" Then
+            ImgPri.Image = My.Resources.pp90m1
+            PriFertig.Items.Clear()
+            PriFertig.Items.Add("Finish")
+            PriFertig.Items.Add("Kick")
+            PriFertig.Items.Add("Range")
+            PriFertig.Items.Add("Attachment")
+            PriFertig.Items.Add("Focus")
+            PriFertig.Items.Add("Melee")
+            PriFertig.SelectedItem = "Stability"
+            PriPerk1.Items.Clear()
+            PriPerk1.Items.Add("Red Dot Sight")
+            PriPerk1.Items.Add("Silencer")
+            PriPerk1.Items.Add("Rapid Fire")
+            PriPerk1.Items.Add("ACOG Scope")
+            PriPerk1.Items.Add("Holographic Sight")
+            PriPerk1.Items.Add("HAMR Scope")
+            PriPerk1.Items.Add("Hybrid Sight")
+            PriPerk1.Items.Add("Extended Mags")
+            PriPerk1.Items.Add("Thermal")
+            PriPerk2.Items.Clear()
+            PriPerk2.Items.Add("Red Dot Sight")
+            PriPerk2.Items.Add("Silencer")
+            PriPerk2.Items.Add("Rapid Fire")
+            PriPerk2.Items.Add("ACOG Scope")
+            PriPerk2.Items.Add("Holographic Sight")
+            PriPerk2.Items.Add("HAMR Scope")
+            PriPerk2.Items.Add("Hybrid Sight")
+            PriPerk2.Items.Add("Extended Mags")
+            PriPerk2.Items.Add("Thermal")
+        End If
+        If SuBMA.SelectedItem = "P90" Then
+            ImgPri.Image = My.Resources.p90
+            PriFertig.Items.Clear()
+            PriFertig.Items.Add("Finish")
+            PriFertig.Items.Add("Kick")
+            PriFertig.Items.Add("Range")
+            PriFertig.Items.Add("Attachment")
+            PriFertig.Items.Add("Focus")
+            PriFertig.Items.Add("Melee")
+            PriFertig.SelectedItem = "Stability"
+            PriPerk1.Items.Clear()
+            PriPerk1.Items.Add("Red Dot Sight")
+            PriPerk1.Items.Add("Silencer")
+            PriPerk1.Items.Add("Rapid Fire")
+            PriPerk1.Items.Add("ACOG Scope")
+            PriPerk1.Items.Add("Holographic Sight")
+            PriPerk1.Items.Add("HAMR Scope")
+            PriPerk1.Items.Add("Hybrid Sight")
+            PriPerk1.Items.Add("Extended Mags")
+            PriPerk1.Items.Add("Thermal")
+            PriPerk2.Items.Clear()
+            PriPerk2.Items.Add("Red Dot Sight")
+            PriPerk2.Items.Add("Silencer")
+            PriPerk2.Items.Add("Rapid Fire")
+            PriPerk2.Items.Add("ACOG Scope")
+            PriPerk2.Items.Add("Holographic Sight")
+            PriPerk2.Items.Add("HAMR Scope")
+            PriPerk2.Items.Add("Hybrid Sight")
+            PriPerk2.Items.Add("Extended Mags")
+            PriPerk2.Items.Add("Thermal")
+        End If
+        If SuBMA.SelectedItem = "PM-9" Then
+            ImgPri.Image = My.Resources.pm9
+            PriFertig.Items.Clear()
+            PriFertig.Items.Add("Finish")
+            PriFertig.Items.Add("Kick")
+            PriFertig.Items.Add("Range")
+            PriFertig.Items.Add("Attachment")
+            PriFertig.Items.Add("Focus")
+            PriFertig.Items.Add("Melee")
+            PriFertig.SelectedItem = "Stability"
+            PriPerk1.Items.Clear()
+            PriPerk1.Items.Add("Red Dot Sight")
+            PriPerk1.Items.Add("Silencer")
+            PriPerk1.Items.Add("Rapid Fire")
+            PriPerk1.Items.Add("ACOG Scope")
+            PriPerk1.Items.Add("Holographic Sight")
+            PriPerk1.Items.Add("HAMR Scope")
+            PriPerk1.Items.Add("Hybrid Sight")
+            PriPerk1.Items.Add("Extended Mags")
+            PriPerk1.Items.Add("Thermal")
+            PriPerk2.Items.Clear()
+            PriPerk2.Items.Add("Red Dot Sight")
+            PriPerk2.Items.Add("Silencer")
+            PriPerk2.Items.Add("Rapid Fire")
+            PriPerk2.Items.Add("ACOG Scope")
+            PriPerk2.Items.Add("Holographic Sight")
+            PriPerk2.Items.Add("HAMR Scope")
+            PriPerk2.Items.Add("Hybrid Sight")
+            PriPerk2.Items.Add("Extended Mags")
+            PriPerk2.Items.Add("Thermal")
+        End If
+        If SuBMA.SelectedItem = "MP7" Then
+            ImgPri.Image = My.Resources.mp7
+            PriFertig.Items.Clear()
+            PriFertig.Items.Add("Finish")
+            PriFertig.Items.Add("Kick")
+            PriFertig.Items.Add("Range")
+            PriFertig.Items.Add("Attachment")
+            PriFertig.Items.Add("Focus")
+            PriFertig.Items.Add("Melee")
+            PriFertig.SelectedItem = "Stability"
+            PriPerk1.Items.Clear()
+            PriPerk1.Items.Add("Red Dot Sight")
+            PriPerk1.Items.Add("Silencer")
+            PriPerk1.Items.Add("Rapid Fire")
+            PriPerk1.Items.Add("ACOG Scope")
+            PriPerk1.Items.Add("Holographic Sight")
+            PriPerk1.Items.Add("HAMR Scope")
+            PriPerk1.Items.Add("Hybrid Sight")
+            PriPerk1.Items.Add("Extended Mags")
+            PriPerk1.Items.Add("Thermal")
+            PriPerk2.Items.Clear()
+            PriPerk2.Items.Add("Red Dot Sight")
+            PriPerk2.Items.Add("Silencer")
+            PriPerk2.Items.Add("Rapid Fire")
+            PriPerk2.Items.Add("ACOG Scope")
+            PriPerk2.Items.Add("Holographic Sight")
+            PriPerk2.Items.Add("HAMR Scope")
+            PriPerk2.Items.Add("Hybrid Sight")
+            PriPerk2.Items.Add("Extended Mags")
+            PriPerk2.Items.Add("Thermal")
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,410 @@
+Partial Public Class Team2Classe2
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Filters PriPerk2 by the first attachment. Removals are never undone here. PriPerk2 gets its
+    ''' full list back only when SuBMA_SelectedIndexChanged_1 refills it, so each new first pick
+    ''' narrows PriPerk2 further.
+    ''' </summary>
+    Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
+
+
+        ' SelectedItem is an Object, so this comparison is late bound and needs Option Strict Off.
+        ' With nothing selected, no branch matches and the icon stays as it was. Each text must
+        ' match the text added in the gun handler exactly, or neither the icon nor the filter
+        ' applies.
+        If PriPerk1.SelectedItem = "Red Dot Sight" Then
+            ImgAuf.Image = My.Resources.reddot
+            ' Every sight branch removes the same six sights, so once a sight is picked first, the
+            ' second list offers no sight at all. Items.Remove does nothing for a text that is not
+            ' in the list, so removing an item that is already gone is harmless.
+            PriPerk2.Items.Remove("Red Dot Sight")
+            PriPerk2.Items.Remove("HAMR Scope")
+            PriPerk2.Items.Remove("ACOG Scope")
+            PriPerk2.Items.Remove("Holographic Sight")
+            PriPerk2.Items.Remove("Hybrid Sight")
+            PriPerk2.Items.Remove("Thermal")
+        End If
+
+        If PriPerk1.SelectedItem = "HAMR Scope" Then
+            ImgAuf.Image = My.Resources.hamr
+            PriPerk2.Items.Remove("Red Dot Sight")
+            PriPerk2.Items.Remove("HAMR Scope")
+            PriPerk2.Items.Remove("ACOG Scope")
+            PriPerk2.Items.Remove("Holographic Sight")
+            PriPerk2.Items.Remove("Hybrid Sight")
+            PriPerk2.Items.Remove("Thermal")
+        End If
+
+        If PriPerk1.SelectedItem = "Silencer" Then
+            ImgAuf.Image = My.Resources.Silencer
+            ' Non-sight attachments remove only themselves. The second list cannot repeat the
+            ' first pick but still offers everything else that is left.
+            PriPerk2.Items.Remove("Silencer")
+        End If
+
+        If PriPerk1.SelectedItem = "Grip" Then
+            ImgAuf.Image = My.Resources.griff
+            PriPerk2.Items.Remove("Grip")
+        End If
+
+        If PriPerk1.SelectedItem = "Grenade Launcher" Then
+            ImgAuf.Image = My.Resources.granad
+            PriPerk2.Items.Remove("Grenade Launcher")
+        End If
+
+        If PriPerk1.SelectedItem = "ACOG Scope" Then
+            ImgAuf.Image = My.Resources.acog
+            PriPerk2.Items.Remove("Red Dot Sight")
+            PriPerk2.Items.Remove("HAMR Scope")
+            PriPerk2.Items.Remove("ACOG Scope")
+            PriPerk2.Items.Remove("Holographic Sight")
+            PriPerk2.Items.Remove("Hybrid Sight")
+            PriPerk2.Items.Remove("Thermal")
+        End If
+
+        If PriPerk1.SelectedItem = "Heartbeat Sensor" Then
+            ImgAuf.Image = My.Resources.Heartbeat
+            PriPerk2.Items.Remove("Heartbeat Sensor")
+        End If
+
+        If PriPerk1.SelectedItem = "Holographic Sight" Then
+            ImgAuf.Image = My.Resources.Holographic
+            PriPerk2.Items.Remove("Red Dot Sight")
+            PriPerk2.Items.Remove("HAMR Scope")
+            PriPerk2.Items.Remove("ACOG Scope")
+            PriPerk2.Items.Remove("Holographic Sight")
+            PriPerk2.Items.Remove("Hybrid Sight")
+            PriPerk2.Items.Remove("Thermal")
+        End If
+
+        If PriPerk1.SelectedItem = "Grip" Then
+            ImgAuf.Image = My.Resources.griff
+            PriPerk2.Items.Remove("Grip")
+        End If
+
+        If PriPerk1.SelectedItem = "Shoutgun" Then
+            ImgAuf.Image = My.Resources.MW3_Shotgun_attachment
+            PriPerk2.Items.Remove("Shoutgun")
+        End If
+
+        If PriPerk1.SelectedItem = "Hybrid Sight" Then
+            ImgAuf.Image = My.Resources.Hybrid
+            PriPerk2.Items.Remove("Red Dot Sight")
+            PriPerk2.Items.Remove("HAMR Scope")
+            PriPerk2.Items.Remove("ACOG Scope")
+            PriPerk2.Items.Remove("Holographic Sight")
+            PriPerk2.Items.Remove("Hybrid Sight")
+            PriPerk2.Items.Remove("Thermal")
+        End If
+
+        If PriPerk1.SelectedItem = "Extended Mags" Then
+            ImgAuf.Image = My.Resources.Mags
+            PriPerk2.Items.Remove("Extended Mags")
+        End If
+
+        If PriPerk1.SelectedItem = "Thermal" Then
+            ImgAuf.Image = My.Resources.Thermal
+            PriPerk2.Items.Remove("Red Dot Sight")
+            PriPerk2.Items.Remove("HAMR Scope")
+            PriPerk2.Items.Remove("ACOG Scope")
+            PriPerk2.Items.Remove("Holographic Sight")
+            PriPerk2.Items.Remove("Hybrid Sight")
+            PriPerk2.Items.Remove("Thermal")
+        End If
+
+        If PriPerk1.SelectedItem = "Rapid Fire" Then
+            ImgAuf.Image = My.Resources.Rapid
+            PriPerk2.Items.Remove("Rapid Fire")
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Only "Attachment" shows the second attachment list, and every other handled proficiency
+    ''' hides it. A text without a branch here, such as "Finish", leaves both PriPerk2's visibility
+    ''' and ImgFert unchanged.
+    ''' </summary>
+    Private Sub PriFertig_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriFertig.SelectedIndexChanged
+
+        If PriFertig.SelectedItem = "Attachment" Then
+            PriPerk2.Visible = True
+            ImgFert.Image = My.Resources.attachmensts
+        End If
+
+        If PriFertig.SelectedItem = "Breath" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.breat
+        End If
+
+        If PriFertig.SelectedItem = "Damage" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.damage
+        End If
+
+        If PriFertig.SelectedItem = "Focus" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.focus
+        End If
+
+        If PriFertig.SelectedItem = "Impact" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.impact
+        End If
+
+        If PriFertig.SelectedItem = "Kick" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.Kick
+        End If
+
+        If PriFertig.SelectedItem = "Melee" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.melee
+        End If
+
+        If PriFertig.SelectedItem = "Range" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.Range
+        End If
+
+        If PriFertig.SelectedItem = "Speed" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.speed
+        End If
+
+        If PriFertig.SelectedItem = "Stability" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = My.Resources.Stability
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Sets the gun picture and rebuilds the proficiency list and both attachment lists. The six
+    ''' branches fill identical lists and differ only in the name and picture, so a new gun needs a
+    ''' copy of a branch with its own name and image.
+    ''' </summary>
+    Private Sub SuBMA_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
+
+
+        If SuBMA.SelectedItem = "MP5" Then
+            ImgPri.Image = My.Resources.mp5
+
+            ' Clearing first keeps the list from gaining duplicates each time another gun is
+            ' picked.
+            PriFertig.Items.Clear()
+            PriFertig.Items.Add("Finish")
+            PriFertig.Items.Add("Kick")
+            PriFertig.Items.Add("Range")
+            PriFertig.Items.Add("Attachment")
+            PriFertig.Items.Add("Focus")
+            PriFertig.Items.Add("Melee")
+            PriFertig.SelectedItem = "Stability"
+
+            ' PriPerk1 is rebuilt together with PriPerk2, so the first pick always starts from the
+            ' full set for the chosen gun.
+            PriPerk1.Items.Clear()
+            PriPerk1.Items.Add("Red Dot Sight")
+            PriPerk1.Items.Add("Silencer")
+            PriPerk1.Items.Add("Rapid Fire")
+            PriPerk1.Items.Add("ACOG Scope")
+            PriPerk1.Items.Add("Holographic Sight")
+            PriPerk1.Items.Add("HAMR Scope")
+            PriPerk1.Items.Add("Hybrid Sight")
+            PriPerk1.Items.Add("Extended Mags")
+            PriPerk1.Items.Add("Thermal")
+
+            ' This refill is the only place that brings back items removed by
+            ' PriPerk1_SelectedIndexChanged.
+            PriPerk2.Items.Clear()
+            ' PriPerk2 gets the same texts as PriPerk1, because the removals there go by exact
+            ' text and need these entries to find their targets.
+            PriPerk2.Items.Add("Red Dot Sight")
+            PriPerk2.Items.Add("Silencer")
+            PriPerk2.Items.Add("Rapid Fire")
+            PriPerk2.Items.Add("ACOG Scope")
+            PriPerk2.Items.Add("Holographic Sight")
+            PriPerk2.Items.Add("HAMR Scope")
+            PriPerk2.Items.Add("Hybrid Sight")
+            PriPerk2.Items.Add("Extended Mags")
+            PriPerk2.Items.Add("Thermal")
+        End If
+
+        If SuBMA.SelectedItem = "UMP45" Then
+            ImgPri.Image = My.Resources.ump45
+
+            PriFertig.Items.Clear()
+            PriFertig.Items.Add("Finish")
+            PriFertig.Items.Add("Kick")
+            PriFertig.Items.Add("Range")
+            PriFertig.Items.Add("Attachment")
+            PriFertig.Items.Add("Focus")
+            PriFertig.Items.Add("Melee")
+            PriFertig.SelectedItem = "Stability"
+
+            PriPerk1.Items.Clear()
+            PriPerk1.Items.Add("Red Dot Sight")
+            PriPerk1.Items.Add("Silencer")
+            PriPerk1.Items.Add("Rapid Fire")
+            PriPerk1.Items.Add("ACOG Scope")
+            PriPerk1.Items.Add("Holographic Sight")
+            PriPerk1.Items.Add("HAMR Scope")
+            PriPerk1.Items.Add("Hybrid Sight")
+            PriPerk1.Items.Add("Extended Mags")
+            PriPerk1.Items.Add("Thermal")
+
+            PriPerk2.Items.Clear()
+            PriPerk2.Items.Add("Red Dot Sight")
+            PriPerk2.Items.Add("Silencer")
+            PriPerk2.Items.Add("Rapid Fire")
+            PriPerk2.Items.Add("ACOG Scope")
+            PriPerk2.Items.Add("Holographic Sight")
+            PriPerk2.Items.Add("HAMR Scope")
+            PriPerk2.Items.Add("Hybrid Sight")
+            PriPerk2.Items.Add("Extended Mags")
+            PriPerk2.Items.Add("Thermal")
+        End If
+
+        If SuBMA.SelectedItem = "PP90M1" Then
+            ImgPri.Image = My.Resources.pp90m1
+
+            PriFertig.Items.Clear()
+            PriFertig.Items.Add("Finish")
+            PriFertig.Items.Add("Kick")
+            PriFertig.Items.Add("Range")
+            PriFertig.Items.Add("Attachment")
+            PriFertig.Items.Add("Focus")
+            PriFertig.Items.Add("Melee")
+            PriFertig.SelectedItem = "Stability"
+
+            PriPerk1.Items.Clear()
+            PriPerk1.Items.Add("Red Dot Sight")
+            PriPerk1.Items.Add("Silencer")
+            PriPerk1.Items.Add("Rapid Fire")
+            PriPerk1.Items.Add("ACOG Scope")
+            PriPerk1.Items.Add("Holographic Sight")
+            PriPerk1.Items.Add("HAMR Scope")
+            PriPerk1.Items.Add("Hybrid Sight")
+            PriPerk1.Items.Add("Extended Mags")
+            PriPerk1.Items.Add("Thermal")
+
+            PriPerk2.Items.Clear()
+            PriPerk2.Items.Add("Red Dot Sight")
+            PriPerk2.Items.Add("Silencer")
+            PriPerk2.Items.Add("Rapid Fire")
+            PriPerk2.Items.Add("ACOG Scope")
+            PriPerk2.Items.Add("Holographic Sight")
+            PriPerk2.Items.Add("HAMR Scope")
+            PriPerk2.Items.Add("Hybrid Sight")
+            PriPerk2.Items.Add("Extended Mags")
+            PriPerk2.Items.Add("Thermal")
+        End If
+
+        If SuBMA.SelectedItem = "P90" Then
+            ImgPri.Image = My.Resources.p90
+
+            PriFertig.Items.Clear()
+            PriFertig.Items.Add("Finish")
+            PriFertig.Items.Add("Kick")
+            PriFertig.Items.Add("Range")
+            PriFertig.Items.Add("Attachment")
+            PriFertig.Items.Add("Focus")
+            PriFertig.Items.Add("Melee")
+            PriFertig.SelectedItem = "Stability"
+
+            PriPerk1.Items.Clear()
+            PriPerk1.Items.Add("Red Dot Sight")
+            PriPerk1.Items.Add("Silencer")
+            PriPerk1.Items.Add("Rapid Fire")
+            PriPerk1.Items.Add("ACOG Scope")
+            PriPerk1.Items.Add("Holographic Sight")
+            PriPerk1.Items.Add("HAMR Scope")
+            PriPerk1.Items.Add("Hybrid Sight")
+            PriPerk1.Items.Add("Extended Mags")
+            PriPerk1.Items.Add("Thermal")
+
+            PriPerk2.Items.Clear()
+            PriPerk2.Items.Add("Red Dot Sight")
+            PriPerk2.Items.Add("Silencer")
+            PriPerk2.Items.Add("Rapid Fire")
+            PriPerk2.Items.Add("ACOG Scope")
+            PriPerk2.Items.Add("Holographic Sight")
+            PriPerk2.Items.Add("HAMR Scope")
+            PriPerk2.Items.Add("Hybrid Sight")
+            PriPerk2.Items.Add("Extended Mags")
+            PriPerk2.Items.Add("Thermal")
+        End If
+
+        If SuBMA.SelectedItem = "PM-9" Then
+            ImgPri.Image = My.Resources.pm9
+
+            PriFertig.Items.Clear()
+            PriFertig.Items.Add("Finish")
+            PriFertig.Items.Add("Kick")
+            PriFertig.Items.Add("Range")
+            PriFertig.Items.Add("Attachment")
+            PriFertig.Items.Add("Focus")
+            PriFertig.Items.Add("Melee")
+            PriFertig.SelectedItem = "Stability"
+
+            PriPerk1.Items.Clear()
+            PriPerk1.Items.Add("Red Dot Sight")
+            PriPerk1.Items.Add("Silencer")
+            PriPerk1.Items.Add("Rapid Fire")
+            PriPerk1.Items.Add("ACOG Scope")
+            PriPerk1.Items.Add("Holographic Sight")
+            PriPerk1.Items.Add("HAMR Scope")
+            PriPerk1.Items.Add("Hybrid Sight")
+            PriPerk1.Items.Add("Extended Mags")
+            PriPerk1.Items.Add("Thermal")
+
+            PriPerk2.Items.Clear()
+            PriPerk2.Items.Add("Red Dot Sight")
+            PriPerk2.Items.Add("Silencer")
+            PriPerk2.Items.Add("Rapid Fire")
+            PriPerk2.Items.Add("ACOG Scope")
+            PriPerk2.Items.Add("Holographic Sight")
+            PriPerk2.Items.Add("HAMR Scope")
+            PriPerk2.Items.Add("Hybrid Sight")
+            PriPerk2.Items.Add("Extended Mags")
+            PriPerk2.Items.Add("Thermal")
+        End If
+
+        If SuBMA.SelectedItem = "MP7" Then
+            ImgPri.Image = My.Resources.mp7
+
+            PriFertig.Items.Clear()
+            PriFertig.Items.Add("Finish")
+            PriFertig.Items.Add("Kick")
+            PriFertig.Items.Add("Range")
+            PriFertig.Items.Add("Attachment")
+            PriFertig.Items.Add("Focus")
+            PriFertig.Items.Add("Melee")
+            PriFertig.SelectedItem = "Stability"
+
+
+            PriPerk1.Items.Clear()
+            PriPerk1.Items.Add("Red Dot Sight")
+            PriPerk1.Items.Add("Silencer")
+            PriPerk1.Items.Add("Rapid Fire")
+            PriPerk1.Items.Add("ACOG Scope")
+            PriPerk1.Items.Add("Holographic Sight")
+            PriPerk1.Items.Add("HAMR Scope")
+            PriPerk1.Items.Add("Hybrid Sight")
+            PriPerk1.Items.Add("Extended Mags")
+            PriPerk1.Items.Add("Thermal")
+
+            PriPerk2.Items.Clear()
+            PriPerk2.Items.Add("Red Dot Sight")
+            PriPerk2.Items.Add("Silencer")
+            PriPerk2.Items.Add("Rapid Fire")
+            PriPerk2.Items.Add("ACOG Scope")
+            PriPerk2.Items.Add("Holographic Sight")
+            PriPerk2.Items.Add("HAMR Scope")
+            PriPerk2.Items.Add("Hybrid Sight")
+            PriPerk2.Items.Add("Extended Mags")
+            PriPerk2.Items.Add("Thermal")
+        End If
+
+    End Sub
+End Class
