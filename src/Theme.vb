@@ -1,6 +1,8 @@
 ''' <summary>
 ''' Paints a borderless window: a dark face with a title bar that shows Text. Dragging the title
-''' bar with the left mouse button moves the form.
+''' bar with the left mouse button moves the form. The theme paints and drags through its form
+''' and keeps no window of its own, so it always lies behind the other controls (under Mono a
+''' window of its own may be stacked above them).
 ''' </summary>
 Public Class MTheme
     Inherits Control
@@ -9,11 +11,12 @@ Public Class MTheme
     Private _TitleAlign As HorizontalAlignment = HorizontalAlignment.Left
     Private Dragging As Boolean
     Private DragStart As Point
+    Private Window As Control
 
     Public Sub New()
-        SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
         BackColor = Color.FromArgb(41, 41, 41)
         ForeColor = Color.White
+        Visible = False
     End Sub
 
     Public Property TitleHeight() As Integer
@@ -22,7 +25,7 @@ Public Class MTheme
         End Get
         Set(ByVal value As Integer)
             _TitleHeight = value
-            Invalidate()
+            Redraw()
         End Set
     End Property
 
@@ -32,19 +35,41 @@ Public Class MTheme
         End Get
         Set(ByVal value As HorizontalAlignment)
             _TitleAlign = value
-            Invalidate()
+            Redraw()
         End Set
     End Property
 
-    Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-        MyBase.OnTextChanged(e)
-        Invalidate()
+    Private Sub Redraw()
+        If Window IsNot Nothing Then Window.Invalidate()
     End Sub
 
-    Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+    Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
+        MyBase.OnTextChanged(e)
+        Redraw()
+    End Sub
+
+    Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+        MyBase.OnParentChanged(e)
+        If Window IsNot Nothing Then
+            RemoveHandler Window.Paint, AddressOf PaintWindow
+            RemoveHandler Window.MouseDown, AddressOf WindowMouseDown
+            RemoveHandler Window.MouseMove, AddressOf WindowMouseMove
+            RemoveHandler Window.MouseUp, AddressOf WindowMouseUp
+        End If
+        Window = Parent
+        If Window IsNot Nothing Then
+            AddHandler Window.Paint, AddressOf PaintWindow
+            AddHandler Window.MouseDown, AddressOf WindowMouseDown
+            AddHandler Window.MouseMove, AddressOf WindowMouseMove
+            AddHandler Window.MouseUp, AddressOf WindowMouseUp
+        End If
+    End Sub
+
+    Private Sub PaintWindow(ByVal sender As Object, ByVal e As PaintEventArgs)
         Dim G As Graphics = e.Graphics
+        Dim Face As Rectangle = Window.ClientRectangle
         G.Clear(BackColor)
-        Dim Title As New Rectangle(0, 0, Width, _TitleHeight)
+        Dim Title As New Rectangle(0, 0, Face.Width, _TitleHeight)
         Using Bar As New SolidBrush(Color.FromArgb(25, 25, 25))
             G.FillRectangle(Bar, Title)
         End Using
@@ -56,28 +81,25 @@ Public Class MTheme
         Title.Inflate(-6, 0)
         TextRenderer.DrawText(G, Text, Font, Title, ForeColor, Flags)
         Using Border As New Pen(Color.FromArgb(70, 70, 70))
-            G.DrawRectangle(Border, 0, 0, Width - 1, Height - 1)
+            G.DrawRectangle(Border, 0, 0, Face.Width - 1, Face.Height - 1)
         End Using
     End Sub
 
-    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
-        MyBase.OnMouseDown(e)
+    Private Sub WindowMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button = MouseButtons.Left AndAlso e.Y < _TitleHeight Then
             Dragging = True
             DragStart = e.Location
         End If
     End Sub
 
-    Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
-        MyBase.OnMouseMove(e)
+    Private Sub WindowMouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
         If Dragging Then
-            Dim Window As Form = FindForm()
-            Window.Location = New Point(Window.Left + e.X - DragStart.X, Window.Top + e.Y - DragStart.Y)
+            Dim Form As Form = Window.FindForm()
+            Form.Location = New Point(Form.Left + e.X - DragStart.X, Form.Top + e.Y - DragStart.Y)
         End If
     End Sub
 
-    Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
-        MyBase.OnMouseUp(e)
+    Private Sub WindowMouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dragging = False
     End Sub
 End Class
