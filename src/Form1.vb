@@ -95,7 +95,7 @@ Public Class Form1
 
     Private Sub MButton8_Click(sender As Object, e As EventArgs) Handles MButton8.Click
         If saveunder.Text.Contains(".dsr") Then
-            Team2Classe3.Show()
+            Team2Classe5.Show()
         Else : MsgBox("Choose First ure .dsr File!!!")
         End If
     End Sub
@@ -109,7 +109,7 @@ Public Class Form1
 
     Private Sub MButton10_Click(sender As Object, e As EventArgs) Handles MButton10.Click
         If saveunder.Text.Contains(".dsr") Then
-            Team2Classe5.Show()
+            Team2Classe3.Show()
         Else : MsgBox("Choose First ure .dsr File!!!")
         End If
     End Sub

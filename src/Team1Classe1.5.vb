@@ -19,7 +19,7 @@ Partial Public Class Team1Classe1
             SecPerk.Items.Add("Akimbo")
             SecPerk.Items.Add("Tactical Knife")
             SecPerk.Items.Add("Red Dot Sight")
-            SecPerk.Items.Add("Holograpic Sight")
+            SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             ' Setting the selection raises the SecPerk handler below. No branch there matches
             ' "Finish", so the attachment picture keeps whatever it showed before.
@@ -36,7 +36,7 @@ Partial Public Class Team1Classe1
             SecPerk.Items.Add("Akimbo")
             SecPerk.Items.Add("Tactical Knife")
             SecPerk.Items.Add("Red Dot Sight")
-            SecPerk.Items.Add("Holograpic Sight")
+            SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             SecPerk.SelectedItem = "Finish"
         End If
@@ -50,7 +50,7 @@ Partial Public Class Team1Classe1
             SecPerk.Items.Add("Akimbo")
             SecPerk.Items.Add("Tactical Knife")
             SecPerk.Items.Add("Red Dot Sight")
-            SecPerk.Items.Add("Holograpic Sight")
+            SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             SecPerk.SelectedItem = "Finish"
         End If
@@ -64,7 +64,7 @@ Partial Public Class Team1Classe1
             SecPerk.Items.Add("Akimbo")
             SecPerk.Items.Add("Tactical Knife")
             SecPerk.Items.Add("Red Dot Sight")
-            SecPerk.Items.Add("Holograpic Sight")
+            SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             SecPerk.SelectedItem = "Finish"
         End If
@@ -75,7 +75,7 @@ Partial Public Class Team1Classe1
     ''' <summary>
     ''' Handguns, machine pistols and launchers all write to ImgSec, so whichever list changed last
     ''' decides the picture. Handguns also rebuild SecPerk, but never offer Red Dot Sight or
-    ''' Holograpic Sight.
+    ''' Holographic Sight.
     ''' </summary>
     Private Sub HandGun_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
 
@@ -304,7 +304,7 @@ Partial Public Class Team1Classe1
     'AUSBAU
     Private Sub SecPerk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecPerk.SelectedIndexChanged
 
-        ' "Holograpic Sight" must be spelled exactly as in the weapon handlers above. If only one
+        ' "Holographic Sight" must be spelled exactly as in the weapon handlers above. If only one
         ' side changes, the sight picture is never shown. "Finish" and "Tactical Knife" have no
         ' branch here and leave ImgSecAuf unchanged.
         If SecPerk.SelectedItem = "Red Dot Sight" Then
@@ -315,7 +315,7 @@ Partial Public Class Team1Classe1
             ImgSecAuf.Image = My.Resources.Silencer
         End If
 
-        If SecPerk.SelectedItem = "Holograpic Sight" Then
+        If SecPerk.SelectedItem = "Holographic Sight" Then
             ImgSecAuf.Image = My.Resources.Holographic
         End If
 

@@ -27,7 +27,7 @@ Partial Public Class Team1Classe2
         sr.Close()
 
         'now change your line, assuming the line is actually in the file (if the file isn't as long as the line you're searching for)
-        If contents.Count > line__1 Then
+        If contents.Count >= line__1 Then
             ' Line numbers are 1-based, so line__1 = 3 replaces contents(2), the third line of the
             ' file.
             contents(CInt(line__1) - 1) = newvalue

@@ -10,22 +10,22 @@ Partial Public Class Team1Classe3
     ''' </summary>
     Private Sub MButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MButton2.Click
         If ListDeath.SelectedItem = "Juiced" Then
-            ChangeLine(Form1.saveunder.Text, 255, "gameOpt defaultClasses.allies.[0].class.deathstreak specialty_juiced")
+            ChangeLine(Form1.saveunder.Text, 250, "gameOpt defaultClasses.allies.[0].class.deathstreak specialty_juiced")
         End If
         If ListDeath.SelectedItem = "Revenge" Then
-            ChangeLine(Form1.saveunder.Text, 255, "gameOpt defaultClasses.allies.[0].class.deathstreak specialty_revenge")
+            ChangeLine(Form1.saveunder.Text, 250, "gameOpt defaultClasses.allies.[0].class.deathstreak specialty_revenge")
         End If
         If ListDeath.SelectedItem = "Final Stand" Then
-            ChangeLine(Form1.saveunder.Text, 255, "gameOpt defaultClasses.allies.[0].class.deathstreak specialty_finalstand")
+            ChangeLine(Form1.saveunder.Text, 250, "gameOpt defaultClasses.allies.[0].class.deathstreak specialty_finalstand")
         End If
         If ListDeath.SelectedItem = "Martyrium" Then
-            ChangeLine(Form1.saveunder.Text, 255, "gameOpt defaultClasses.allies.[0].class.deathstreak specialty_grenadepulldeath")
+            ChangeLine(Form1.saveunder.Text, 250, "gameOpt defaultClasses.allies.[0].class.deathstreak specialty_grenadepulldeath")
         End If
         If ListDeath.SelectedItem = "Deadman's hand" Then
-            ChangeLine(Form1.saveunder.Text, 255, "gameOpt defaultClasses.allies.[0].class.deathstreak specialty_c4death")
+            ChangeLine(Form1.saveunder.Text, 250, "gameOpt defaultClasses.allies.[0].class.deathstreak specialty_c4death")
         End If
         If ListDeath.SelectedItem = "Hollow Points" Then
-            ChangeLine(Form1.saveunder.Text, 255, "gameOpt defaultClasses.allies.[0].class.deathstreak specialty_stopping_power")
+            ChangeLine(Form1.saveunder.Text, 250, "gameOpt defaultClasses.allies.[0].class.deathstreak specialty_stopping_power")
         End If
 
 
@@ -183,7 +183,7 @@ Partial Public Class Team1Classe3
             ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_striker")
         End If
         If Shoutgun.SelectedItem = "MODELL1887" Then
-            ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1257")
+            ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1187")
         End If
 
         If ListLet.SelectedItem = "Frag" Then

@@ -18,7 +18,7 @@ Partial Public Class Team2Classe3
             SecPerk.Items.Add("Akimbo")
             SecPerk.Items.Add("Tactical Knife")
             SecPerk.Items.Add("Red Dot Sight")
-            SecPerk.Items.Add("Holograpic Sight")
+            SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             ' Setting this after the list is rebuilt raises SecPerk_SelectedIndexChanged; "Finish"
             ' matches no branch there, so the attachment picture is not cleared when the weapon
@@ -33,7 +33,7 @@ Partial Public Class Team2Classe3
             SecPerk.Items.Add("Akimbo")
             SecPerk.Items.Add("Tactical Knife")
             SecPerk.Items.Add("Red Dot Sight")
-            SecPerk.Items.Add("Holograpic Sight")
+            SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             SecPerk.SelectedItem = "Finish"
         End If
@@ -45,7 +45,7 @@ Partial Public Class Team2Classe3
             SecPerk.Items.Add("Akimbo")
             SecPerk.Items.Add("Tactical Knife")
             SecPerk.Items.Add("Red Dot Sight")
-            SecPerk.Items.Add("Holograpic Sight")
+            SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             SecPerk.SelectedItem = "Finish"
         End If
@@ -57,7 +57,7 @@ Partial Public Class Team2Classe3
             SecPerk.Items.Add("Akimbo")
             SecPerk.Items.Add("Tactical Knife")
             SecPerk.Items.Add("Red Dot Sight")
-            SecPerk.Items.Add("Holograpic Sight")
+            SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             SecPerk.SelectedItem = "Finish"
         End If
@@ -247,10 +247,8 @@ Partial Public Class Team2Classe3
         If SecPerk.SelectedItem = "Silencer" Then
             ImgSecAuf.Image = My.Resources.Silencer
         End If
-        ' The lists filled in the weapon handlers add this item as "Holograpic Sight", so both
-        ' spellings are matched here; changing the spelling in one place needs the other kept in
-        ' step.
-        If SecPerk.SelectedItem = "Holographic Sight" OrElse SecPerk.SelectedItem = "Holograpic Sight" Then
+        ' The spelling must match the item added in the weapon handlers above.
+        If SecPerk.SelectedItem = "Holographic Sight" Then
             ImgSecAuf.Image = My.Resources.Holographic
         End If
         If SecPerk.SelectedItem = "Extended Mags" Then

@@ -176,7 +176,7 @@ Partial Public Class Team2Classe3
             ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_striker")
         End If
         If Shoutgun.SelectedItem = "MODELL1887" Then
-            ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1257")
+            ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1187")
         End If
         If ListLet.SelectedItem = "Frag" Then
             ChangeLine(Form1.saveunder.Text, 466, "gameOpt defaultClasses.allies.[0].class.perks.[0] frag_grenade_mp")

@@ -11,9 +11,9 @@ Partial Public Class Team2Classe4
             text.Add(sr.ReadLine())
         End While
         sr.Close()
-        ' A line is replaced only when the file has more lines than line__1; otherwise the file is
+        ' A line is replaced only when the file has at least line__1 lines; otherwise the file is
         ' written back unchanged.
-        If text.Count > line__1 Then
+        If text.Count >= line__1 Then
             text(CInt(line__1) - 1) = newvalue
         End If
         Dim sw As New System.IO.StreamWriter([file])

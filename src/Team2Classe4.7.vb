@@ -19,7 +19,7 @@ Partial Public Class Team2Classe4
             SecPerk.Items.Add("Akimbo")
             SecPerk.Items.Add("Tactical Knife")
             SecPerk.Items.Add("Red Dot Sight")
-            SecPerk.Items.Add("Holograpic Sight")
+            SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             ' "Finish" is selected only after the Add calls so that it can be found in Items.
             ' SecPerk's handler has no branch for "Finish", so ImgSecAuf keeps whatever attachment
@@ -34,7 +34,7 @@ Partial Public Class Team2Classe4
             SecPerk.Items.Add("Akimbo")
             SecPerk.Items.Add("Tactical Knife")
             SecPerk.Items.Add("Red Dot Sight")
-            SecPerk.Items.Add("Holograpic Sight")
+            SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             SecPerk.SelectedItem = "Finish"
         End If
@@ -46,7 +46,7 @@ Partial Public Class Team2Classe4
             SecPerk.Items.Add("Akimbo")
             SecPerk.Items.Add("Tactical Knife")
             SecPerk.Items.Add("Red Dot Sight")
-            SecPerk.Items.Add("Holograpic Sight")
+            SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             SecPerk.SelectedItem = "Finish"
         End If
@@ -58,7 +58,7 @@ Partial Public Class Team2Classe4
             SecPerk.Items.Add("Akimbo")
             SecPerk.Items.Add("Tactical Knife")
             SecPerk.Items.Add("Red Dot Sight")
-            SecPerk.Items.Add("Holograpic Sight")
+            SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             SecPerk.SelectedItem = "Finish"
         End If
@@ -264,9 +264,8 @@ Partial Public Class Team2Classe4
         If SecPerk.SelectedItem = "Silencer" Then
             ImgSecAuf.Image = My.Resources.Silencer
         End If
-        ' Both weapon handlers add this entry as "Holograpic Sight", so that spelling has to stay
-        ' in the test or the sight gets no picture; the second spelling shows the same image.
-        If SecPerk.SelectedItem = "Holographic Sight" OrElse SecPerk.SelectedItem = "Holograpic Sight" Then
+        ' The spelling must match the item added in the weapon handlers above.
+        If SecPerk.SelectedItem = "Holographic Sight" Then
             ImgSecAuf.Image = My.Resources.Holographic
         End If
         If SecPerk.SelectedItem = "Extended Mags" Then
