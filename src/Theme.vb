@@ -50,12 +50,6 @@ Public Class MTheme
 
     Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
         MyBase.OnParentChanged(e)
-        If Window IsNot Nothing Then
-            RemoveHandler Window.Paint, AddressOf PaintWindow
-            RemoveHandler Window.MouseDown, AddressOf WindowMouseDown
-            RemoveHandler Window.MouseMove, AddressOf WindowMouseMove
-            RemoveHandler Window.MouseUp, AddressOf WindowMouseUp
-        End If
         Window = Parent
         If Window IsNot Nothing Then
             AddHandler Window.Paint, AddressOf PaintWindow
