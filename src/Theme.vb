@@ -7,8 +7,6 @@
 Public Class MTheme
     Inherits Control
 
-    Private _TitleHeight As Integer = 25
-    Private _TitleAlign As HorizontalAlignment = HorizontalAlignment.Left
     Private Dragging As Boolean
     Private DragStart As Point
     Private Window As Control
@@ -19,34 +17,9 @@ Public Class MTheme
         Visible = False
     End Sub
 
-    Public Property TitleHeight() As Integer
-        Get
-            Return _TitleHeight
-        End Get
-        Set(ByVal value As Integer)
-            _TitleHeight = value
-            Redraw()
-        End Set
-    End Property
+    Public Property TitleHeight As Integer = 25
 
-    Public Property TitleAlign() As HorizontalAlignment
-        Get
-            Return _TitleAlign
-        End Get
-        Set(ByVal value As HorizontalAlignment)
-            _TitleAlign = value
-            Redraw()
-        End Set
-    End Property
-
-    Private Sub Redraw()
-        If Window IsNot Nothing Then Window.Invalidate()
-    End Sub
-
-    Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-        MyBase.OnTextChanged(e)
-        Redraw()
-    End Sub
+    Public Property TitleAlign As HorizontalAlignment = HorizontalAlignment.Left
 
     Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
         MyBase.OnParentChanged(e)
@@ -63,12 +36,12 @@ Public Class MTheme
         Dim G As Graphics = e.Graphics
         Dim Face As Rectangle = Window.ClientRectangle
         G.Clear(BackColor)
-        Dim Title As New Rectangle(0, 0, Face.Width, _TitleHeight)
+        Dim Title As New Rectangle(0, 0, Face.Width, TitleHeight)
         Using Bar As New SolidBrush(Color.FromArgb(25, 25, 25))
             G.FillRectangle(Bar, Title)
         End Using
         Dim Flags As TextFormatFlags = TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine
-        Select Case _TitleAlign
+        Select Case TitleAlign
             Case HorizontalAlignment.Center : Flags = Flags Or TextFormatFlags.HorizontalCenter
             Case HorizontalAlignment.Right : Flags = Flags Or TextFormatFlags.Right
         End Select
@@ -80,7 +53,7 @@ Public Class MTheme
     End Sub
 
     Private Sub WindowMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
-        If e.Button = MouseButtons.Left AndAlso e.Y < _TitleHeight Then
+        If e.Button = MouseButtons.Left AndAlso e.Y < TitleHeight Then
             Dragging = True
             DragStart = e.Location
         End If
@@ -125,11 +98,6 @@ Public Class MButton
             e.Graphics.DrawRectangle(Border, 0, 0, Width - 1, Height - 1)
         End Using
         TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
-    End Sub
-
-    Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-        MyBase.OnTextChanged(e)
-        Invalidate()
     End Sub
 
     Protected Overrides Sub OnMouseEnter(ByVal e As EventArgs)
