@@ -177,7 +177,7 @@ Partial Public Class Team1Classe1
     End Sub
 
     ''' <summary>
-    ''' Same layout as the shotgun handler. Every sniper gets the same seven proficiencies and the
+    ''' Same layout as the shotgun handler. Every sniper gets the same eight proficiencies and the
     ''' same five attachment choices in both slots; only the picture differs per weapon.
     ''' </summary>
     Private Sub Sniper_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sniper.SelectedIndexChanged
@@ -187,7 +187,7 @@ Partial Public Class Team1Classe1
             ' The resource name differs from the item text here too. The pairing between the two
             ' exists only in this branch.
             ImgPri.Image = My.Resources.m82
-            ' Clearing first keeps the list at exactly seven entries, and it drops any proficiency
+            ' Clearing first keeps the list at exactly eight entries, and it drops any proficiency
             ' chosen for the previous weapon.
             PriFertig.Items.Clear()
             PriFertig.Items.Add("Finish")
@@ -197,6 +197,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             ' Both slots are rebuilt from empty, so neither keeps an attachment chosen for the
             ' previous weapon.
@@ -224,6 +225,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -249,6 +251,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -274,6 +277,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -299,6 +303,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -324,6 +329,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -351,7 +357,7 @@ Partial Public Class Team1Classe1
             ' The resource name differs from the item text, so the pairing lives only in this
             ' branch.
             ImgPri.Image = My.Resources.lg6lsw
-            ' Clearing first keeps the list at exactly seven entries, and it drops any proficiency
+            ' Clearing first keeps the list at exactly eight entries, and it drops any proficiency
             ' chosen for the previous weapon.
             PriFertig.Items.Clear()
             PriFertig.Items.Add("Finish")
@@ -361,6 +367,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             ' Slot 1 for light machine guns has 12 entries. Slot 2 below has 11, because it has no
             ' "Rapid Fire". The two lists are filled separately, so an edit to one does not carry
@@ -406,6 +413,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -444,6 +452,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -482,6 +491,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -520,6 +530,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
