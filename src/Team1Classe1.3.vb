@@ -187,6 +187,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
 
             PriFertig.SelectedItem = "Stability"
 
@@ -229,6 +230,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
 
             PriFertig.SelectedItem = "Stability"
 
@@ -264,6 +266,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -297,6 +300,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -330,6 +334,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
 
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
@@ -364,6 +369,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
