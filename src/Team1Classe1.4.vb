@@ -24,6 +24,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add(("Attachment"))
             PriFertig.Items.Add(("Focus"))
             PriFertig.Items.Add(("Breath"))
+            PriFertig.Items.Add(("Stability"))
             PriFertig.SelectedItem = ("Stability")
 
             ' This rifle gets ten attachments. The names must match the strings tested in
@@ -70,6 +71,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add(("Attachment"))
             PriFertig.Items.Add(("Focus"))
             PriFertig.Items.Add(("Breath"))
+            PriFertig.Items.Add(("Stability"))
             PriFertig.SelectedItem = ("Stability")
 
             PriPerk1.Items.Clear()
@@ -116,6 +118,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add(("Attachment"))
             PriFertig.Items.Add(("Focus"))
             PriFertig.Items.Add(("Breath"))
+            PriFertig.Items.Add(("Stability"))
             PriFertig.SelectedItem = ("Stability")
 
             PriPerk1.Items.Clear()
@@ -154,6 +157,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add(("Attachment"))
             PriFertig.Items.Add(("Focus"))
             PriFertig.Items.Add(("Breath"))
+            PriFertig.Items.Add(("Stability"))
             PriFertig.SelectedItem = ("Stability")
 
             PriPerk1.Items.Clear()
@@ -193,6 +197,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add(("Attachment"))
             PriFertig.Items.Add(("Focus"))
             PriFertig.Items.Add(("Breath"))
+            PriFertig.Items.Add(("Stability"))
             PriFertig.SelectedItem = ("Stability")
 
             PriPerk1.Items.Clear()
@@ -234,6 +239,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add(("Attachment"))
             PriFertig.Items.Add(("Focus"))
             PriFertig.Items.Add(("Breath"))
+            PriFertig.Items.Add(("Stability"))
             PriFertig.SelectedItem = ("Stability")
 
             PriPerk1.Items.Clear()
@@ -271,6 +277,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add(("Attachment"))
             PriFertig.Items.Add(("Focus"))
             PriFertig.Items.Add(("Breath"))
+            PriFertig.Items.Add(("Stability"))
             PriFertig.SelectedItem = ("Stability")
 
             PriPerk1.Items.Clear()
@@ -309,6 +316,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add(("Attachment"))
             PriFertig.Items.Add(("Focus"))
             PriFertig.Items.Add(("Breath"))
+            PriFertig.Items.Add(("Stability"))
             PriFertig.SelectedItem = ("Stability")
 
             PriPerk1.Items.Clear()
@@ -349,6 +357,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add(("Attachment"))
             PriFertig.Items.Add(("Focus"))
             PriFertig.Items.Add(("Breath"))
+            PriFertig.Items.Add(("Stability"))
             PriFertig.SelectedItem = ("Stability")
 
             PriPerk1.Items.Clear()
@@ -386,6 +395,7 @@ Partial Public Class Team1Classe1
             PriFertig.Items.Add(("Attachment"))
             PriFertig.Items.Add(("Focus"))
             PriFertig.Items.Add(("Breath"))
+            PriFertig.Items.Add(("Stability"))
             PriFertig.SelectedItem = ("Stability")
 
             PriPerk1.Items.Clear()
