@@ -177,7 +177,7 @@ Partial Public Class Team1Classe2
         ' runs.
         If Sniper.SelectedItem = "BARETTKAL.50" Then
             ImgPri.Image = My.Resources.m82
-            ' The sniper proficiency list has seven entries and differs from the shotgun one in
+            ' The sniper proficiency list has eight entries and differs from the shotgun one in
             ' the third, fifth and sixth entries. The old entries are cleared first, so none of
             ' the shotgun proficiencies remain after switching.
             PriFertig.Items.Clear()
@@ -188,6 +188,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             ' Both attachment slots get the same five entries here. Clearing removes shotgun-only
             ' options such as Grip, so they are not offered once a sniper rifle is chosen.
@@ -214,6 +215,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             Me.PriPerk1.Items.Clear()
             Me.PriPerk1.Items.Add("ACOG Scope")
@@ -238,6 +240,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             Me.PriPerk1.Items.Clear()
             Me.PriPerk1.Items.Add("ACOG Scope")
@@ -262,6 +265,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             Me.PriPerk1.Items.Clear()
             Me.PriPerk1.Items.Add("ACOG Scope")
@@ -286,6 +290,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             Me.PriPerk1.Items.Clear()
             Me.PriPerk1.Items.Add("ACOG Scope")
@@ -310,6 +315,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             Me.PriPerk1.Items.Clear()
             Me.PriPerk1.Items.Add("ACOG Scope")
@@ -342,6 +348,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             ' The first attachment slot gets twelve entries, which is the longest list in this
             ' form.
@@ -385,6 +392,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             Me.PriPerk1.Items.Clear()
             Me.PriPerk1.Items.Add("Red Dot Sight")
@@ -422,6 +430,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             Me.PriPerk1.Items.Clear()
             Me.PriPerk1.Items.Add("Red Dot Sight")
@@ -459,6 +468,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             Me.PriPerk1.Items.Clear()
             Me.PriPerk1.Items.Add("Red Dot Sight")
@@ -496,6 +506,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             Me.PriPerk1.Items.Clear()
