@@ -166,6 +166,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             ' The first attachment list gets the same nine entries as the second, so each first
@@ -204,6 +205,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -238,6 +240,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -272,6 +275,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -306,6 +310,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -340,6 +345,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
