@@ -23,6 +23,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
 
             'zeigt das Textfeld mit default value an!
             PriFertig.SelectedItem = "Stability"
@@ -77,6 +78,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
 
             'zeigt das Textfeld mit default value an!
             PriFertig.SelectedItem = "Stability"
@@ -129,6 +131,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
 
             'zeigt das Textfeld mit default value an!
             PriFertig.SelectedItem = "Stability"
@@ -176,6 +179,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
 
             'zeigt das Textfeld mit default value an!
             PriFertig.SelectedItem = "Stability"
@@ -223,6 +227,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
 
             'zeigt das Textfeld mit default value an!
             PriFertig.SelectedItem = "Stability"
@@ -272,6 +277,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
 
             'zeigt das Textfeld mit default value an!
             PriFertig.SelectedItem = "Stability"
@@ -319,6 +325,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
 
             'zeigt das Textfeld mit default value an!
             PriFertig.SelectedItem = "Stability"
@@ -367,6 +374,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
 
             'zeigt das Textfeld mit default value an!
             PriFertig.SelectedItem = "Stability"
@@ -417,6 +425,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
 
             'zeigt das Textfeld mit default value an!
             PriFertig.SelectedItem = "Stability"
@@ -465,6 +474,7 @@ Partial Public Class Team1Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
 
             'zeigt das Textfeld mit default value an!
             PriFertig.SelectedItem = "Stability"
@@ -671,9 +681,8 @@ Partial Public Class Team1Classe2
             Launchers.Visible = True
             MachinePistols.Visible = False
             HandGun.Visible = False
-            ' Only this branch touches SecPerk, and it hides it. Neither of the other two branches
-            ' sets SecPerk.Visible, so after Launchers has been picked it stays hidden when
-            ' switching to Hand Guns or Machine Pistols.
+            ' Only this branch touches SecPerk here, and it hides it. The ListSecin handler in
+            ' Team1Classe2.vb shows it again for Hand Guns and Machine Pistols.
             SecPerk.Visible = False
         End If
 
