@@ -143,7 +143,7 @@ Partial Public Class Team1Classe2
 
 
         If lightMa.SelectedItem = "L86LSW" Then
-            ChangeLine(Form1.saveunder.Text, 239, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mp7")
+            ChangeLine(Form1.saveunder.Text, 239, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_sa80")
         End If
         If lightMa.SelectedItem = "MG36" Then
             ChangeLine(Form1.saveunder.Text, 239, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mg36")
@@ -163,7 +163,7 @@ Partial Public Class Team1Classe2
             ChangeLine(Form1.saveunder.Text, 239, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_barrett")
         End If
         If Sniper.SelectedItem = "L118A" Then
-            ChangeLine(Form1.saveunder.Text, 239, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_196a1")
+            ChangeLine(Form1.saveunder.Text, 239, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_l96a1")
         End If
         If Sniper.SelectedItem = "DRAGUNOW" Then
             ChangeLine(Form1.saveunder.Text, 239, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_dragunov")
@@ -195,7 +195,7 @@ Partial Public Class Team1Classe2
             ChangeLine(Form1.saveunder.Text, 239, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_striker")
         End If
         If Shoutgun.SelectedItem = "MODELL1887" Then
-            ChangeLine(Form1.saveunder.Text, 239, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1187")
+            ChangeLine(Form1.saveunder.Text, 239, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1887")
         End If
         If ListLet.SelectedItem = "Frag" Then
             ChangeLine(Form1.saveunder.Text, 221, "gameOpt defaultClasses.allies.[0].class.perks.[0] frag_grenade_mp")
@@ -324,7 +324,7 @@ Partial Public Class Team1Classe2
             ChangeLine(Form1.saveunder.Text, 234, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] thermal")
         End If
         If PriPerk1.SelectedItem = "Rapid Fire" Then
-            ChangeLine(Form1.saveunder.Text, 234, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] specialty_portable_radar")
+            ChangeLine(Form1.saveunder.Text, 234, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] rof")
         End If
         If PriPerk2.SelectedItem = "Red Dot Sight" Then
             ChangeLine(Form1.saveunder.Text, 235, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] reflex")
@@ -363,7 +363,7 @@ Partial Public Class Team1Classe2
             ChangeLine(Form1.saveunder.Text, 235, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] thermal")
         End If
         If PriPerk2.SelectedItem = "Rapid Fire" Then
-            ChangeLine(Form1.saveunder.Text, 235, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] specialty_portable_radar")
+            ChangeLine(Form1.saveunder.Text, 235, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] rof")
         End If
         If SecPerk.SelectedItem = "Red Dot Sight" Then
             ChangeLine(Form1.saveunder.Text, 234, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] reflex")
