@@ -174,6 +174,7 @@ Partial Public Class Team1Classe3
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()    ' PRIPERK 1 Items y bg einfügen + selectiven Verwendung
             PriPerk1.Items.Add("Red Dot Sight")
@@ -210,6 +211,7 @@ Partial Public Class Team1Classe3
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()    ' PRIPERK 1 Items y bg einfügen + selectiven Verwendung
             PriPerk1.Items.Add("Red Dot Sight")
@@ -241,6 +243,7 @@ Partial Public Class Team1Classe3
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()    ' PRIPERK 1 Items y bg einfügen + selectiven Verwendung
             PriPerk1.Items.Add("Red Dot Sight")
@@ -272,6 +275,7 @@ Partial Public Class Team1Classe3
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()    ' PRIPERK 1 Items y bg einfügen + selectiven Verwendung
             PriPerk1.Items.Add("Red Dot Sight")
@@ -303,6 +307,7 @@ Partial Public Class Team1Classe3
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()    ' PRIPERK 1 Items y bg einfügen + selectiven Verwendung
             PriPerk1.Items.Add("Red Dot Sight")
@@ -334,6 +339,7 @@ Partial Public Class Team1Classe3
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()    ' PRIPERK 1 Items y bg einfügen + selectiven Verwendung
             PriPerk1.Items.Add("Red Dot Sight")
