@@ -10,7 +10,7 @@ Partial Public Class Team1Classe5
             ImgPri.Image = My.Resources.m4a1
 
             ' The list is cleared before it is filled. Without the Clear, every weapon change
-            ' would append another six entries, so picking two weapons in a row would give twelve.
+            ' would append another seven entries, so picking two weapons in a row would give fourteen.
             PriFertig.Items.Clear()
             PriFertig.Items.Add("Finish")
             PriFertig.Items.Add("Kick")
@@ -18,6 +18,7 @@ Partial Public Class Team1Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             ' Clearing drops whatever attachment was picked for the last weapon, so the user has
@@ -64,6 +65,7 @@ Partial Public Class Team1Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -106,6 +108,7 @@ Partial Public Class Team1Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -144,6 +147,7 @@ Partial Public Class Team1Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -182,6 +186,7 @@ Partial Public Class Team1Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -222,6 +227,7 @@ Partial Public Class Team1Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -260,6 +266,7 @@ Partial Public Class Team1Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -297,6 +304,7 @@ Partial Public Class Team1Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -336,6 +344,7 @@ Partial Public Class Team1Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -373,6 +382,7 @@ Partial Public Class Team1Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
