@@ -19,7 +19,8 @@ Partial Public Class Team2Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
-            ' This runs after the six entries are added, so it sees the new list and not the one
+            PriFertig.Items.Add("Stability")
+            ' This runs after the seven entries are added, so it sees the new list and not the one
             ' left by the previous weapon.
             PriFertig.SelectedItem = "Stability"
             ' This list and PriPerk2 always get the same entries in the same order, so either slot
@@ -63,6 +64,7 @@ Partial Public Class Team2Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -101,6 +103,7 @@ Partial Public Class Team2Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -135,6 +138,7 @@ Partial Public Class Team2Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -169,6 +173,7 @@ Partial Public Class Team2Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -205,6 +210,7 @@ Partial Public Class Team2Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -239,6 +245,7 @@ Partial Public Class Team2Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -273,6 +280,7 @@ Partial Public Class Team2Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -309,6 +317,7 @@ Partial Public Class Team2Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -343,6 +352,7 @@ Partial Public Class Team2Classe1
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")

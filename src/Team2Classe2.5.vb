@@ -21,6 +21,7 @@ Partial Public Class Team2Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             ' PriPerk1 and PriPerk2 get the same entries in the same order, so both attachment
             ' slots offer the same choices. Nothing in this handler stops the same attachment from
@@ -61,6 +62,7 @@ Partial Public Class Team2Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -100,6 +102,7 @@ Partial Public Class Team2Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -134,6 +137,7 @@ Partial Public Class Team2Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -170,6 +174,7 @@ Partial Public Class Team2Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -206,6 +211,7 @@ Partial Public Class Team2Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -242,6 +248,7 @@ Partial Public Class Team2Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -278,6 +285,7 @@ Partial Public Class Team2Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -314,6 +322,7 @@ Partial Public Class Team2Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -351,6 +360,7 @@ Partial Public Class Team2Classe2
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")

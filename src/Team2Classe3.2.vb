@@ -173,7 +173,7 @@ Partial Public Class Team2Classe3
     End Sub
 
     ''' <summary>
-    ''' Same pattern as the shotgun handler, with a sniper finish list of seven entries and five
+    ''' Same pattern as the shotgun handler, with a sniper finish list of eight entries and five
     ''' attachments per list. The entry names differ from the shotgun lists, so a finish or
     ''' attachment chosen for a shotgun does not carry over.
     ''' </summary>
@@ -191,6 +191,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             ' A selection is set only when an entry with exactly this text was added just above.
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
@@ -216,6 +217,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -240,6 +242,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -264,6 +267,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -288,6 +292,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -312,6 +317,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -347,6 +353,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -391,6 +398,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -428,6 +436,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -465,6 +474,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -502,6 +512,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")

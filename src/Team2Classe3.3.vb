@@ -195,6 +195,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             ' Clearing PriPerk1 drops the first attachment pick, but ImgAuf keeps showing the last
             ' attachment picture.
@@ -233,6 +234,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -264,6 +266,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -295,6 +298,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -326,6 +330,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -357,6 +362,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")

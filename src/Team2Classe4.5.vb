@@ -180,6 +180,7 @@ Partial Public Class Team2Classe4
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -220,6 +221,7 @@ Partial Public Class Team2Classe4
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -256,6 +258,7 @@ Partial Public Class Team2Classe4
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -292,6 +295,7 @@ Partial Public Class Team2Classe4
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -327,6 +331,7 @@ Partial Public Class Team2Classe4
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -362,6 +367,7 @@ Partial Public Class Team2Classe4
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Melee")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()

@@ -191,6 +191,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             ' Sniper attachments swap the grip and the close-range sights for ACOG Scope,
             ' Heartbeat Sensor and Thermal. Silencer and Extended Mags carry over from the shotgun
@@ -219,6 +220,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -244,6 +246,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -269,6 +272,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -294,6 +298,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -319,6 +324,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("ACOG Scope")
@@ -353,6 +359,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             ' This is the largest attachment list in the form. It covers the shotgun sights, the
             ' sniper scope and sensors, and launcher-style entries.
@@ -398,6 +405,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -437,6 +445,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -476,6 +485,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
@@ -515,6 +525,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Speed")
             PriFertig.Items.Add("Damage")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")

@@ -24,6 +24,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             ' PriPerk1 and PriPerk2 always receive the same entries in the same order, so either
@@ -67,6 +68,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -112,6 +114,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -153,6 +156,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -194,6 +198,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -237,6 +242,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -276,6 +282,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -315,6 +322,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -356,6 +364,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
@@ -395,6 +404,7 @@ Partial Public Class Team2Classe5
             PriFertig.Items.Add("Attachment")
             PriFertig.Items.Add("Focus")
             PriFertig.Items.Add("Breath")
+            PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
 
             PriPerk1.Items.Clear()
