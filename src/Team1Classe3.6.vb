@@ -131,7 +131,7 @@ Partial Public Class Team1Classe3
         End If
 
         If lightMa.SelectedItem = "L86LSW" Then
-            ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mp7")
+            ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_sa80")
         End If
         If lightMa.SelectedItem = "MG36" Then
             ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mg36")
@@ -150,7 +150,7 @@ Partial Public Class Team1Classe3
             ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_barrett")
         End If
         If Sniper.SelectedItem = "L118A" Then
-            ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_196a1")
+            ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_l96a1")
         End If
         If Sniper.SelectedItem = "DRAGUNOW" Then
             ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_dragunov")
@@ -183,7 +183,7 @@ Partial Public Class Team1Classe3
             ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_striker")
         End If
         If Shoutgun.SelectedItem = "MODELL1887" Then
-            ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1187")
+            ChangeLine(Form1.saveunder.Text, 274, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1887")
         End If
 
         If ListLet.SelectedItem = "Frag" Then
@@ -324,7 +324,7 @@ Partial Public Class Team1Classe3
         End If
 
         If PriPerk1.SelectedItem = "Rapid Fire" Then
-            ChangeLine(Form1.saveunder.Text, 269, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] specialty_portable_radar")
+            ChangeLine(Form1.saveunder.Text, 269, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] rof")
         End If
 
         If PriPerk2.SelectedItem = "Red Dot Sight" Then
@@ -365,7 +365,7 @@ Partial Public Class Team1Classe3
         End If
 
         If PriPerk2.SelectedItem = "Rapid Fire" Then
-            ChangeLine(Form1.saveunder.Text, 270, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] specialty_portable_radar")
+            ChangeLine(Form1.saveunder.Text, 270, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] rof")
         End If
 
         If SecPerk.SelectedItem = "Red Dot Sight" Then

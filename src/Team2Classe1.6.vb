@@ -169,7 +169,7 @@ Partial Public Class Team2Classe1
         End If
 
         If lightMa.SelectedItem = "L86LSW" Then
-            ChangeLine(Form1.saveunder.Text, 414, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mp7")
+            ChangeLine(Form1.saveunder.Text, 414, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_sa80")
         End If
 
         If lightMa.SelectedItem = "MG36" Then
@@ -193,7 +193,7 @@ Partial Public Class Team2Classe1
         End If
 
         If Sniper.SelectedItem = "L118A" Then
-            ChangeLine(Form1.saveunder.Text, 414, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_196a1")
+            ChangeLine(Form1.saveunder.Text, 414, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_l96a1")
         End If
 
         If Sniper.SelectedItem = "DRAGUNOW" Then
@@ -235,7 +235,7 @@ Partial Public Class Team2Classe1
         End If
 
         If Shoutgun.SelectedItem = "MODELL1887" Then
-            ChangeLine(Form1.saveunder.Text, 414, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1187")
+            ChangeLine(Form1.saveunder.Text, 414, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1887")
         End If
 
         If ListLet.SelectedItem = "Frag" Then
@@ -401,7 +401,7 @@ Partial Public Class Team2Classe1
             ChangeLine(Form1.saveunder.Text, 409, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] thermal")
         End If
         If PriPerk1.SelectedItem = "Rapid Fire" Then
-            ChangeLine(Form1.saveunder.Text, 409, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] specialty_portable_radar")
+            ChangeLine(Form1.saveunder.Text, 409, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] rof")
         End If
 
         ' These blocks run after the removal above on the same click. PriPerk2 is read only after
@@ -446,7 +446,7 @@ Partial Public Class Team2Classe1
             ChangeLine(Form1.saveunder.Text, 410, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] thermal")
         End If
         If PriPerk2.SelectedItem = "Rapid Fire" Then
-            ChangeLine(Form1.saveunder.Text, 410, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] specialty_portable_radar")
+            ChangeLine(Form1.saveunder.Text, 410, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] rof")
         End If
 
         If SecPerk.SelectedItem = "Red Dot Sight" Then

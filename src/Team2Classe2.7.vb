@@ -300,7 +300,7 @@ Partial Public Class Team2Classe2
         If lightMa.SelectedItem = "L86LSW" Then
             Dim SS As String = Form1.saveunder.Text
             Dim LineToChange As UInt32 = 449
-            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mp7"
+            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_sa80"
             Call ChangeLine(SS, LineToChange, ChangeTo)
         End If
 
@@ -342,7 +342,7 @@ Partial Public Class Team2Classe2
         If Sniper.SelectedItem = "L118A" Then
             Dim SS As String = Form1.saveunder.Text
             Dim LineToChange As UInt32 = 449
-            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_196a1"
+            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_l96a1"
             Call ChangeLine(SS, LineToChange, ChangeTo)
         End If
 
@@ -412,7 +412,7 @@ Partial Public Class Team2Classe2
         If Shoutgun.SelectedItem = "MODELL1887" Then
             Dim SS As String = Form1.saveunder.Text
             Dim LineToChange As UInt32 = 449
-            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1187"
+            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1887"
             Call ChangeLine(SS, LineToChange, ChangeTo)
         End If
 
@@ -709,7 +709,7 @@ Partial Public Class Team2Classe2
         If PriPerk1.SelectedItem = "Rapid Fire" Then
             Dim SS As String = Form1.saveunder.Text
             Dim LineToChange As UInt32 = 444
-            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] specialty_portable_radar"
+            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] rof"
             Call ChangeLine(SS, LineToChange, ChangeTo)
         End If
 
@@ -800,7 +800,7 @@ Partial Public Class Team2Classe2
         If PriPerk2.SelectedItem = "Rapid Fire" Then
             Dim SS As String = Form1.saveunder.Text
             Dim LineToChange As UInt32 = 445
-            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] specialty_portable_radar"
+            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] rof"
             Call ChangeLine(SS, LineToChange, ChangeTo)
         End If
 

@@ -127,7 +127,7 @@ Partial Public Class Team2Classe3
             ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mp7")
         End If
         If lightMa.SelectedItem = "L86LSW" Then
-            ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mp7")
+            ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_sa80")
         End If
         If lightMa.SelectedItem = "MG36" Then
             ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mg36")
@@ -145,7 +145,7 @@ Partial Public Class Team2Classe3
             ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_barrett")
         End If
         If Sniper.SelectedItem = "L118A" Then
-            ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_196a1")
+            ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_l96a1")
         End If
         If Sniper.SelectedItem = "DRAGUNOW" Then
             ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_dragunov")
@@ -176,7 +176,7 @@ Partial Public Class Team2Classe3
             ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_striker")
         End If
         If Shoutgun.SelectedItem = "MODELL1887" Then
-            ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1187")
+            ChangeLine(Form1.saveunder.Text, 484, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1887")
         End If
         If ListLet.SelectedItem = "Frag" Then
             ChangeLine(Form1.saveunder.Text, 466, "gameOpt defaultClasses.allies.[0].class.perks.[0] frag_grenade_mp")
@@ -310,7 +310,7 @@ Partial Public Class Team2Classe3
             ChangeLine(Form1.saveunder.Text, 479, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] thermal")
         End If
         If PriPerk1.SelectedItem = "Rapid Fire" Then
-            ChangeLine(Form1.saveunder.Text, 479, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] specialty_portable_radar")
+            ChangeLine(Form1.saveunder.Text, 479, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] rof")
         End If
 
         If PriPerk2.SelectedItem = "Red Dot Sight" Then
@@ -350,7 +350,7 @@ Partial Public Class Team2Classe3
             ChangeLine(Form1.saveunder.Text, 480, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] thermal")
         End If
         If PriPerk2.SelectedItem = "Rapid Fire" Then
-            ChangeLine(Form1.saveunder.Text, 480, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] specialty_portable_radar")
+            ChangeLine(Form1.saveunder.Text, 480, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] rof")
         End If
 
         If SecPerk.SelectedItem = "Red Dot Sight" Then

@@ -132,7 +132,7 @@ Partial Public Class Team2Classe4
         End If
         ' LMG
         If lightMa.SelectedItem = "L86LSW" Then
-            ChangeLine(Form1.saveunder.Text, 519, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mp7")
+            ChangeLine(Form1.saveunder.Text, 519, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_sa80")
         End If
         If lightMa.SelectedItem = "MG36" Then
             ChangeLine(Form1.saveunder.Text, 519, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mg36")
@@ -151,7 +151,7 @@ Partial Public Class Team2Classe4
             ChangeLine(Form1.saveunder.Text, 519, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_barrett")
         End If
         If Sniper.SelectedItem = "L118A" Then
-            ChangeLine(Form1.saveunder.Text, 519, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_196a1")
+            ChangeLine(Form1.saveunder.Text, 519, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_l96a1")
         End If
         If Sniper.SelectedItem = "DRAGUNOW" Then
             ChangeLine(Form1.saveunder.Text, 519, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_dragunov")
@@ -182,7 +182,7 @@ Partial Public Class Team2Classe4
             ChangeLine(Form1.saveunder.Text, 519, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_striker")
         End If
         If Shoutgun.SelectedItem = "MODELL1887" Then
-            ChangeLine(Form1.saveunder.Text, 519, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1187")
+            ChangeLine(Form1.saveunder.Text, 519, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1887")
         End If
 
         ' Let out shit 
@@ -319,7 +319,7 @@ Partial Public Class Team2Classe4
             ChangeLine(Form1.saveunder.Text, 514, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] thermal")
         End If
         If PriPerk1.SelectedItem = "Rapid Fire" Then
-            ChangeLine(Form1.saveunder.Text, 514, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] specialty_portable_radar")
+            ChangeLine(Form1.saveunder.Text, 514, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] rof")
         End If
         ' Pri 2
         If PriPerk2.SelectedItem = "Red Dot Sight" Then
@@ -359,7 +359,7 @@ Partial Public Class Team2Classe4
             ChangeLine(Form1.saveunder.Text, 515, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] thermal")
         End If
         If PriPerk2.SelectedItem = "Rapid Fire" Then
-            ChangeLine(Form1.saveunder.Text, 515, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] specialty_portable_radar")
+            ChangeLine(Form1.saveunder.Text, 515, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] rof")
         End If
         ' SecPerk
         If SecPerk.SelectedItem = "Red Dot Sight" Then

@@ -151,7 +151,7 @@ Partial Public Class Team2Classe5
         End If
 
         If lightMa.SelectedItem = "L86LSW" Then
-            ChangeLine(Form1.saveunder.Text, 554, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mp7")
+            ChangeLine(Form1.saveunder.Text, 554, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_sa80")
         End If
         If lightMa.SelectedItem = "MG36" Then
             ChangeLine(Form1.saveunder.Text, 554, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_mg36")
@@ -170,7 +170,7 @@ Partial Public Class Team2Classe5
             ChangeLine(Form1.saveunder.Text, 554, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_barrett")
         End If
         If Sniper.SelectedItem = "L118A" Then
-            ChangeLine(Form1.saveunder.Text, 554, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_196a1")
+            ChangeLine(Form1.saveunder.Text, 554, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_l96a1")
         End If
         If Sniper.SelectedItem = "DRAGUNOW" Then
             ChangeLine(Form1.saveunder.Text, 554, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_dragunov")
@@ -202,7 +202,7 @@ Partial Public Class Team2Classe5
             ChangeLine(Form1.saveunder.Text, 554, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_striker")
         End If
         If Shoutgun.SelectedItem = "MODELL1887" Then
-            ChangeLine(Form1.saveunder.Text, 554, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1187")
+            ChangeLine(Form1.saveunder.Text, 554, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].weapon iw5_1887")
         End If
 
 
@@ -350,7 +350,7 @@ Partial Public Class Team2Classe5
             ChangeLine(Form1.saveunder.Text, 549, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] thermal")
         End If
         If PriPerk1.SelectedItem = "Rapid Fire" Then
-            ChangeLine(Form1.saveunder.Text, 549, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] specialty_portable_radar")
+            ChangeLine(Form1.saveunder.Text, 549, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] rof")
         End If
 
 
@@ -395,7 +395,7 @@ Partial Public Class Team2Classe5
             ChangeLine(Form1.saveunder.Text, 550, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] thermal")
         End If
         If PriPerk2.SelectedItem = "Rapid Fire" Then
-            ChangeLine(Form1.saveunder.Text, 550, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] specialty_portable_radar")
+            ChangeLine(Form1.saveunder.Text, 550, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[1] rof")
         End If
 
         'Secondary

@@ -109,7 +109,7 @@ Module EditorTests
         Check(Not List(Window, "SecPerk").Visible AndAlso List(Window, "Launchers").Visible AndAlso Not List(Window, "HandGun").Visible, "launchers hide it")
     End Sub
 
-    ' Issue 6: the deathstreak of Team1Classe3 on its block's first line, MODELL1887 as iw5_1187,
+    ' Issue 6: the deathstreak of Team1Classe3 on its block's first line, MODELL1887 as iw5_1887,
     ' and "Holographic Sight" offered and saved for machine pistols.
     Public Sub MendedEditorsWriteTheRightLines()
         Dim Recipe As String = SampleCopy()
@@ -126,7 +126,7 @@ Module EditorTests
             Pick(Window, "ListPrim", "Shoutguns")
             Pick(Window, "Shoutgun", "MODELL1887")
             Save(Window)
-            Holds(Recipe, Before, New Dictionary(Of Integer, String) From {{Editor.Block + 24, "weaponSetups.[0].weapon iw5_1187"}}, Editor.Kind.Name)
+            Holds(Recipe, Before, New Dictionary(Of Integer, String) From {{Editor.Block + 24, "weaponSetups.[0].weapon iw5_1887"}}, Editor.Kind.Name)
             Window.Close()
         Next
 
