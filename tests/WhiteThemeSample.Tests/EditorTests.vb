@@ -144,6 +144,31 @@ Module EditorTests
         Next
     End Sub
 
+    ' Issue 10: L86LSW, L118A and Rapid Fire are saved under the game's ids, and a light machine
+    ' gun or sniper rifle preselects the Stability proficiency.
+    Public Sub EachEditorSavesTheGameIdsOfItsWeapons()
+        For Each Editor In Editors
+            Dim Recipe As String = SampleCopy()
+            Dim Before As String() = File.ReadAllLines(Recipe)
+            Dim Window As Form = OpenEditor(Editor.Button, Editor.Kind, Recipe)
+            Dim B As Integer = Editor.Block
+            Pick(Window, "ListPrim", "Light Machine Guns")
+            Pick(Window, "lightMa", "L86LSW")
+            Check(List(Window, "PriFertig").SelectedItem = "Stability", Editor.Kind.Name & " preselects Stability for a light machine gun")
+            Pick(Window, "PriPerk1", "Rapid Fire")
+            Save(Window)
+            Holds(Recipe, Before, New Dictionary(Of Integer, String) From {
+                {B + 19, "weaponSetups.[0].attachment.[0] rof"}, {B + 24, "weaponSetups.[0].weapon iw5_sa80"}}, Editor.Kind.Name)
+            Pick(Window, "ListPrim", "Sniper Rifles")
+            Pick(Window, "Sniper", "L118A")
+            Check(List(Window, "PriFertig").SelectedItem = "Stability", Editor.Kind.Name & " preselects Stability for a sniper rifle")
+            Save(Window)
+            Holds(Recipe, Before, New Dictionary(Of Integer, String) From {
+                {B + 19, "weaponSetups.[0].attachment.[0] rof"}, {B + 24, "weaponSetups.[0].weapon iw5_l96a1"}}, Editor.Kind.Name)
+            Window.Close()
+        Next
+    End Sub
+
     ' Issue 6: ChangeLine replaces the last line of a file too.
     Public Sub TheLastLineOfTheFileIsReplaced()
         For Each Editor In Editors
