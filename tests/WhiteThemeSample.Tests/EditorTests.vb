@@ -109,7 +109,7 @@ Module EditorTests
         Check(Not List(Window, "SecPerk").Visible AndAlso List(Window, "Launchers").Visible AndAlso Not List(Window, "HandGun").Visible, "launchers hide it")
     End Sub
 
-    ' Issue 6: the deathstreak of Team1Classe3 on its block's first line, MODELL1887 as iw5_1887,
+    ' Issues 6 and 10: the deathstreak of Team1Classe3 on its block's first line, MODELL1887 as iw5_1887,
     ' and "Holographic Sight" offered and saved for machine pistols.
     Public Sub MendedEditorsWriteTheRightLines()
         Dim Recipe As String = SampleCopy()
