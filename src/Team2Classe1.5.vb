@@ -242,10 +242,11 @@ Partial Public Class Team2Classe1
 
     ''' <summary>
     ''' "Finish" and "Tactical Knife" have no branch here, so selecting either one leaves ImgSecAuf
-    ''' showing the picture it already had. The sidearm handlers set "Finish" after every refill,
+    ''' empty. The sidearm handlers set "Finish" after every refill,
     ''' and that selection lands here too.
     ''' </summary>
     Private Sub SecPerk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecPerk.SelectedIndexChanged
+        ImgSecAuf.Image = Nothing
 
         If SecPerk.SelectedItem = "Red Dot Sight" Then
             ImgSecAuf.Image = My.Resources.reddot
