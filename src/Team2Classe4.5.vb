@@ -161,6 +161,11 @@ Partial Public Class Team2Classe4
             ImgFert.Image = My.Resources.Stability
         End If
 
+        If (PriFertig.SelectedItem = "Finish") Then
+            PriPerk2.Visible = False
+            ImgFert.Image = Nothing
+        End If
+
     End Sub
 
     ''' <summary>
