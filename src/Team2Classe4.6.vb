@@ -41,9 +41,8 @@ Partial Public Class Team2Classe4
             PriPerk1.Items.Add("Hybrid Sight")
             PriPerk1.Items.Add("Extended Mags")
             PriPerk1.Items.Add("Thermal")
-            ' Clearing PriPerk2 drops its selection. PriPerk2_SelectedIndexChanged has no branch
-            ' for an empty selection, so ImgAuf2 keeps showing the attachment picked for the
-            ' previous rifle.
+            ' Clearing the lists drops their selections. The end of this handler then clears ImgAuf
+            ' and ImgAuf2, so the previous rifle's attachments are not shown.
             PriPerk2.Items.Clear()
             PriPerk2.Items.Add("Red Dot Sight")
             PriPerk2.Items.Add("Silencer")
@@ -384,6 +383,12 @@ Partial Public Class Team2Classe4
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
         End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
+        End If
     End Sub
 
     ''' <summary>
@@ -519,8 +524,8 @@ Partial Public Class Team2Classe4
             Launchers.Visible = True
             MachinePistols.Visible = False
             HandGun.Visible = False
-            ' SecPerk.Visible is only ever set to False, and only in this branch. Choosing Hand
-            ' Guns or Machine Pistols afterwards leaves SecPerk as it is.
+            ' Only this branch touches SecPerk here, and it hides it. The ListSecin handler in
+            ' Team2Classe4.3.vb shows it again for Hand Guns and Machine Pistols.
             SecPerk.Visible = False
         End If
         ' The category names compared here must match the ListSecin item text exactly. An
