@@ -121,7 +121,7 @@ Partial Public Class Team1Classe1
     End Sub
 
     ''' <summary>
-    ''' An item with no branch here, such as "Finish", leaves both the visibility of PriPerk2 and
+    ''' An item with no branch here leaves both the visibility of PriPerk2 and
     ''' ImgFert as they were. The branches are separate Ifs, so each text needs its own block.
     ''' </summary>
     Private Sub PriFertig_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PriFertig.SelectedIndexChanged
@@ -167,6 +167,11 @@ Partial Public Class Team1Classe1
         If PriFertig.SelectedItem = "Stability" Then
             PriPerk2.Visible = False ' Made Invisible
             ImgFert.Image = My.Resources.Stability
+        End If
+
+        If PriFertig.SelectedItem = "Finish" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = Nothing
         End If
 
 

@@ -104,7 +104,7 @@ Partial Public Class Team1Classe2
 
     ''' <summary>
     ''' Only "Attachment" shows the second attachment list; every other proficiency handled here
-    ''' hides it. An entry with no branch, such as "Finish", leaves both the visibility and the
+    ''' hides it. An entry with no branch leaves both the visibility and the
     ''' picture as they were.
     ''' </summary>
     Private Sub PriFertig_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PriFertig.SelectedIndexChanged
@@ -147,6 +147,11 @@ Partial Public Class Team1Classe2
         If PriFertig.SelectedItem = "Stability" Then
             PriPerk2.Visible = False
             ImgFert.Image = My.Resources.Stability
+        End If
+
+        If PriFertig.SelectedItem = "Finish" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = Nothing
         End If
     End Sub
 

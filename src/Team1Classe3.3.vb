@@ -156,6 +156,11 @@ Partial Public Class Team1Classe3
             ImgFert.Image = My.Resources.Stability
         End If
 
+        If PriFertig.SelectedItem = "Finish" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = Nothing
+        End If
+
     End Sub
     ''' <summary>
     ''' Each gun branch rebuilds all three dependent lists from scratch. Picking any handled gun

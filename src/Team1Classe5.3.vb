@@ -178,8 +178,8 @@ Partial Public Class Team1Classe5
 
     ''' <summary>
     ''' Only "Attachment" makes PriPerk2 visible, and each other listed proficiency hides it. Hiding
-    ''' leaves PriPerk2's items and selection as they were. A selection that matches no branch, such
-    ''' as "Finish", leaves both PriPerk2's visibility and ImgFert unchanged.
+    ''' leaves PriPerk2's items and selection as they were. A selection that matches no branch
+    ''' leaves both PriPerk2's visibility and ImgFert unchanged.
     ''' </summary>
     Private Sub PriFertig_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriFertig.SelectedIndexChanged
         'Attachment
@@ -233,6 +233,11 @@ Partial Public Class Team1Classe5
         If (PriFertig.SelectedItem = "Stability") Then
             PriPerk2.Visible = False
             ImgFert.Image = My.Resources.Stability
+        End If
+
+        If (PriFertig.SelectedItem = "Finish") Then
+            PriPerk2.Visible = False
+            ImgFert.Image = Nothing
         End If
     End Sub
 

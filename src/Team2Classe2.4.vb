@@ -122,7 +122,7 @@ Partial Public Class Team2Classe2
 
     ''' <summary>
     ''' Only "Attachment" shows the second attachment list, and every other handled proficiency
-    ''' hides it. A text without a branch here, such as "Finish", leaves both PriPerk2's visibility
+    ''' hides it. A text without a branch here leaves both PriPerk2's visibility
     ''' and ImgFert unchanged.
     ''' </summary>
     Private Sub PriFertig_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriFertig.SelectedIndexChanged
@@ -175,6 +175,11 @@ Partial Public Class Team2Classe2
         If PriFertig.SelectedItem = "Stability" Then
             PriPerk2.Visible = False
             ImgFert.Image = My.Resources.Stability
+        End If
+
+        If PriFertig.SelectedItem = "Finish" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = Nothing
         End If
 
     End Sub

@@ -121,8 +121,8 @@ Partial Public Class Team2Classe3
 
     ''' <summary>
     ''' Shows the proficiency picture and keeps the second attachment list visible only for
-    ''' Attachment. Every other named proficiency hides PriPerk2. Finish has no branch here, so
-    ''' picking it keeps the previous picture and the previous visibility.
+    ''' Attachment. Every other named proficiency hides PriPerk2. Finish has no picture, so
+    ''' picking it also clears ImgFert.
     ''' </summary>
     Private Sub PriFertig_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriFertig.SelectedIndexChanged
         ' Any attachment already chosen in PriPerk2 is not cleared when the list is hidden. Only
@@ -175,6 +175,11 @@ Partial Public Class Team2Classe3
         If PriFertig.SelectedItem = "Stability" Then
             PriPerk2.Visible = False
             ImgFert.Image = My.Resources.Stability
+        End If
+
+        If PriFertig.SelectedItem = "Finish" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = Nothing
         End If
     End Sub
 

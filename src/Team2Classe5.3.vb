@@ -108,7 +108,7 @@ Partial Public Class Team2Classe5
 
     ''' <summary>
     ''' Only "Attachment" shows the second attachment list; every other handled proficiency hides
-    ''' it. Entries without a branch here, such as "Finish", leave both the visibility and the
+    ''' it. Entries without a branch here leave both the visibility and the
     ''' picture as they were.
     ''' </summary>
     Private Sub PriFertig_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriFertig.SelectedIndexChanged
@@ -154,6 +154,11 @@ Partial Public Class Team2Classe5
         If PriFertig.SelectedItem = "Stability" Then
             PriPerk2.Visible = False
             ImgFert.Image = My.Resources.Stability
+        End If
+
+        If PriFertig.SelectedItem = "Finish" Then
+            PriPerk2.Visible = False
+            ImgFert.Image = Nothing
         End If
     End Sub
 
