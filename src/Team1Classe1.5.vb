@@ -22,7 +22,7 @@ Partial Public Class Team1Classe1
             SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             ' Setting the selection raises the SecPerk handler below. No branch there matches
-            ' "Finish", so the attachment picture keeps whatever it showed before.
+            ' "Finish", so the attachment picture is cleared.
             SecPerk.SelectedItem = "Finish"
 
         End If
@@ -303,10 +303,11 @@ Partial Public Class Team1Classe1
 
     'AUSBAU
     Private Sub SecPerk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecPerk.SelectedIndexChanged
+        ImgSecAuf.Image = Nothing
 
         ' "Holographic Sight" must be spelled exactly as in the weapon handlers above. If only one
         ' side changes, the sight picture is never shown. "Finish" and "Tactical Knife" have no
-        ' branch here and leave ImgSecAuf unchanged.
+        ' branch here and leave ImgSecAuf empty.
         If SecPerk.SelectedItem = "Red Dot Sight" Then
             ImgSecAuf.Image = My.Resources.reddot
         End If

@@ -25,7 +25,7 @@ Partial Public Class Team1Classe2
             SecPerk.Items.Add("Extended Mags")
             ' "Finish" is always added first, so this selects index 0 and raises
             ' SecPerk.SelectedIndexChanged again. No branch there matches "Finish", so ImgSecAuf
-            ' keeps its current picture.
+            ' is left empty.
             SecPerk.SelectedItem = "Finish"
         End If
         If MachinePistols.SelectedItem = "MP9" Then
@@ -242,9 +242,10 @@ Partial Public Class Team1Classe2
     ''' <summary>
     ''' Runs both when the user picks an attachment and when a sidearm handler clears and refills
     ''' the list. Only five attachments have a picture. "Finish", "Tactical Knife" and an empty
-    ''' selection leave ImgSecAuf unchanged.
+    ''' selection leave ImgSecAuf empty.
     ''' </summary>
     Private Sub SecPerk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecPerk.SelectedIndexChanged
+        ImgSecAuf.Image = Nothing
         If SecPerk.SelectedItem = "Red Dot Sight" Then
             ImgSecAuf.Image = My.Resources.reddot
         End If

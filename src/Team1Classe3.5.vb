@@ -28,7 +28,7 @@ Partial Public Class Team1Classe3
             SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             ' Setting SelectedItem raises SecPerk_SelectedIndexChanged. "Finish" matches no branch
-            ' there, so ImgSecAuf keeps whatever attachment image it last showed.
+            ' there, so ImgSecAuf is left empty.
             SecPerk.SelectedItem = "Finish"
         End If
 
@@ -250,9 +250,10 @@ Partial Public Class Team1Classe3
 
     ''' <summary>
     ''' "Finish" and "Tactical Knife" are offered in SecPerk but have no branch here. Picking either
-    ''' leaves ImgSecAuf unchanged.
+    ''' leaves ImgSecAuf empty.
     ''' </summary>
     Private Sub SecPerk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecPerk.SelectedIndexChanged
+        ImgSecAuf.Image = Nothing
         If (SecPerk.SelectedItem = "Red Dot Sight") Then
             ImgSecAuf.Image = My.Resources.reddot
         End If

@@ -23,8 +23,7 @@ Partial Public Class Team1Classe4
             SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             ' Selecting "Finish" raises SecPerk.SelectedIndexChanged again. That handler has no
-            ' picture for "Finish", so ImgSecAuf keeps the image of the previously chosen
-            ' attachment.
+            ' picture for "Finish", so ImgSecAuf is left empty.
             SecPerk.SelectedItem = "Finish"
         End If
         If MachinePistols.SelectedItem = "MP9" Then
@@ -246,10 +245,11 @@ Partial Public Class Team1Classe4
     End Sub
 
     ''' <summary>
-    ''' Only five attachments have pictures. "Finish" and "Tactical Knife" leave ImgSecAuf showing
-    ''' the previous image.
+    ''' Only five attachments have pictures. "Finish" and "Tactical Knife" leave ImgSecAuf
+    ''' empty.
     ''' </summary>
     Private Sub SecPerk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecPerk.SelectedIndexChanged
+        ImgSecAuf.Image = Nothing
         If SecPerk.SelectedItem = "Red Dot Sight" Then
             ImgSecAuf.Image = My.Resources.reddot
         End If

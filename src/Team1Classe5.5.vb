@@ -21,7 +21,7 @@ Partial Public Class Team1Classe5
       SecPerk.Items.Add("Holographic Sight")
       SecPerk.Items.Add("Extended Mags")
       ' Setting the selection raises SecPerk.SelectedIndexChanged. That handler has no "Finish"
-      ' branch, so ImgSecAuf keeps the picture it already had.
+      ' branch, so ImgSecAuf is left empty.
       SecPerk.SelectedItem = "Finish"
     End If
 
@@ -276,9 +276,10 @@ Partial Public Class Team1Classe5
 
   ''' <summary>
   ''' Only five attachments have a picture. "Finish" and "Tactical Knife" match no branch and leave
-  ''' ImgSecAuf unchanged.
+  ''' ImgSecAuf empty.
   ''' </summary>
   Private Sub SecPerk_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles SecPerk.SelectedIndexChanged
+    ImgSecAuf.Image = Nothing
 
     If SecPerk.SelectedItem = "Red Dot Sight" Then
       ImgSecAuf.Image = My.Resources.Resources.reddot

@@ -264,10 +264,11 @@ Partial Public Class Team2Classe2
 
     ''' <summary>
     ''' Only five attachments have a picture. "Finish" and "Tactical Knife" match no branch, so
-    ''' choosing either leaves ImgSecAuf showing the last attachment picture. This handler also runs
+    ''' choosing either leaves ImgSecAuf empty. This handler also runs
     ''' when a weapon handler selects "Finish".
     ''' </summary>
     Private Sub SecPerk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecPerk.SelectedIndexChanged
+        ImgSecAuf.Image = Nothing
         If SecPerk.SelectedItem = "Red Dot Sight" Then
             ImgSecAuf.Image = My.Resources.Resources.reddot
         End If

@@ -21,7 +21,7 @@ Partial Public Class Team2Classe3
             SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             ' Setting this after the list is rebuilt raises SecPerk_SelectedIndexChanged; "Finish"
-            ' matches no branch there, so the attachment picture is not cleared when the weapon
+            ' matches no branch there, so the attachment picture is cleared when the weapon
             ' changes.
             SecPerk.SelectedItem = "Finish"
         End If
@@ -238,9 +238,10 @@ Partial Public Class Team2Classe3
     ''' <summary>
     ''' Runs after every change of attachment, including the one set by the secondary-weapon
     ''' handlers. Only the five names below set a picture; "Finish", "Tactical Knife" or no
-    ''' selection leave ImgSecAuf showing whatever it showed before.
+    ''' selection leave ImgSecAuf empty.
     ''' </summary>
     Private Sub SecPerk_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecPerk.SelectedIndexChanged
+        ImgSecAuf.Image = Nothing
         If SecPerk.SelectedItem = "Red Dot Sight" Then
             ImgSecAuf.Image = My.Resources.reddot
         End If

@@ -22,8 +22,7 @@ Partial Public Class Team2Classe4
             SecPerk.Items.Add("Holographic Sight")
             SecPerk.Items.Add("Extended Mags")
             ' "Finish" is selected only after the Add calls so that it can be found in Items.
-            ' SecPerk's handler has no branch for "Finish", so ImgSecAuf keeps whatever attachment
-            ' picture it showed before.
+            ' SecPerk's handler has no branch for "Finish", so ImgSecAuf is left empty.
             SecPerk.SelectedItem = "Finish"
         End If
         If MachinePistols.SelectedItem = "MP9" Then
@@ -255,9 +254,10 @@ Partial Public Class Team2Classe4
 
     ''' <summary>
     ''' Only Red Dot Sight, Silencer, the holographic sight, Extended Mags and Akimbo have pictures
-    ''' here; Finish and Tactical Knife match no branch and leave ImgSecAuf unchanged.
+    ''' here; Finish and Tactical Knife match no branch and leave ImgSecAuf empty.
     ''' </summary>
     Private Sub SecPerk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecPerk.SelectedIndexChanged
+        ImgSecAuf.Image = Nothing
         If SecPerk.SelectedItem = "Red Dot Sight" Then
             ImgSecAuf.Image = My.Resources.reddot
         End If

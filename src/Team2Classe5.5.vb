@@ -21,7 +21,7 @@ Partial Public Class Team2Classe5
             SecPerk.Items.Add("Extended Mags")
             ' This must follow the Adds, because a value can only be selected once it is in the
             ' list. It also runs SecPerk's handler, which has no "Finish" branch, so ImgSecAuf
-            ' keeps its previous image.
+            ' is left empty.
             SecPerk.SelectedItem = "Finish"
         End If
         If MachinePistols.SelectedItem = "MP9" Then
@@ -245,10 +245,11 @@ Partial Public Class Team2Classe5
     End Sub
 
     ''' <summary>
-    ''' Only five names set an image. "Finish" and "Tactical Knife" leave ImgSecAuf showing whatever
-    ''' attachment was picked before, including one from another weapon.
+    ''' Only five names set an image. "Finish" and "Tactical Knife" leave ImgSecAuf
+    ''' empty.
     ''' </summary>
     Private Sub SecPerk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecPerk.SelectedIndexChanged 'Attachement
+        ImgSecAuf.Image = Nothing
         If SecPerk.SelectedItem = "Red Dot Sight" Then
             ImgSecAuf.Image = My.Resources.reddot
         End If
