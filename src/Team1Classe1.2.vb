@@ -174,6 +174,12 @@ Partial Public Class Team1Classe1
             PriPerk2.Items.Add("Holographic Sight")
             PriPerk2.Items.Add("Extended Mags")
         End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
+        End If
     End Sub
 
     ''' <summary>
@@ -343,6 +349,12 @@ Partial Public Class Team1Classe1
             PriPerk2.Items.Add("Heartbeat Sensor")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
     End Sub
 
@@ -557,6 +569,12 @@ Partial Public Class Team1Classe1
             PriPerk2.Items.Add("Hybrid Sight")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
     End Sub
 

@@ -166,6 +166,12 @@ Partial Public Class Team1Classe2
             Me.PriPerk2.Items.Add("Holographic Sight")
             Me.PriPerk2.Items.Add("Extended Mags")
         End If
+        If Me.PriPerk1.SelectedItem Is Nothing Then
+            Me.ImgAuf.Image = Nothing
+        End If
+        If Me.PriPerk2.SelectedItem Is Nothing Then
+            Me.ImgAuf2.Image = Nothing
+        End If
     End Sub
     ''' <summary>
     ''' Refills the shared picture and lists for the chosen sniper rifle, following the same pattern
@@ -329,6 +335,12 @@ Partial Public Class Team1Classe2
             Me.PriPerk2.Items.Add("Heartbeat Sensor")
             Me.PriPerk2.Items.Add("Extended Mags")
             Me.PriPerk2.Items.Add("Thermal")
+        End If
+        If Me.PriPerk1.SelectedItem Is Nothing Then
+            Me.ImgAuf.Image = Nothing
+        End If
+        If Me.PriPerk2.SelectedItem Is Nothing Then
+            Me.ImgAuf2.Image = Nothing
         End If
     End Sub
     ''' <summary>
@@ -534,6 +546,12 @@ Partial Public Class Team1Classe2
             Me.PriPerk2.Items.Add("Hybrid Sight")
             Me.PriPerk2.Items.Add("Extended Mags")
             Me.PriPerk2.Items.Add("Thermal")
+        End If
+        If Me.PriPerk1.SelectedItem Is Nothing Then
+            Me.ImgAuf.Image = Nothing
+        End If
+        If Me.PriPerk2.SelectedItem Is Nothing Then
+            Me.ImgAuf2.Image = Nothing
         End If
     End Sub
 End Class

@@ -45,9 +45,8 @@ Partial Public Class Team1Classe2
             PriPerk1.Items.Add("Extended Mags")
             PriPerk1.Items.Add("Thermal")
 
-            ' PriPerk2 gets the same names, in the same order, as PriPerk1 just above. ImgAuf2 is
-            ' not reset here, so it keeps showing the last attachment picture after a weapon
-            ' change until a new pick is made in PriPerk2.
+            ' PriPerk2 gets the same names, in the same order, as PriPerk1 just above. The end of
+            ' this handler clears ImgAuf2, so the last weapon's attachment picture is not shown.
             PriPerk2.Items.Clear()
 
             PriPerk2.Items.Add("Red Dot Sight")
@@ -507,6 +506,12 @@ Partial Public Class Team1Classe2
             PriPerk2.Items.Add("Thermal")
 
 
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
 
     End Sub

@@ -367,6 +367,12 @@ Partial Public Class Team1Classe3
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
         End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
+        End If
 
     End Sub
 End Class

@@ -368,12 +368,17 @@ Partial Public Class Team1Classe3
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
         End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
+        End If
     End Sub
 
     ''' <summary>
-    ''' Shows the picture for the attachment chosen in the second slot. Any text not matched below,
-    ''' or an empty selection after the weapon handler clears the list, leaves ImgAuf2 showing its
-    ''' previous picture.
+    ''' Shows the picture for the attachment chosen in the second slot. Any text not matched below
+    ''' leaves ImgAuf2 showing its previous picture. The weapon handler clears it with the list.
     ''' </summary>
     Private Sub PriPerk2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk2.SelectedIndexChanged
         If PriPerk2.SelectedItem = "HAMR Scope" Then

@@ -169,6 +169,12 @@ Partial Public Class Team1Classe4
             PriPerk2.Items.Add("Holographic Sight")
             PriPerk2.Items.Add("Extended Mags")
         End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
+        End If
     End Sub
 
     ''' <summary>
@@ -330,6 +336,12 @@ Partial Public Class Team1Classe4
             PriPerk2.Items.Add("Heartbeat Sensor")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
 
     End Sub
@@ -536,6 +548,12 @@ Partial Public Class Team1Classe4
             PriPerk2.Items.Add("Hybrid Sight")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
 
 

@@ -178,8 +178,7 @@ Partial Public Class Team1Classe4
             PriFertig.Items.Add("Melee")
             PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
-            ' Clearing PriPerk1 drops its selection, but ImgAuf keeps the last attachment icon. No
-            ' branch in PriPerk1_SelectedIndexChanged matches an empty selection.
+            ' Clearing PriPerk1 drops its selection. The end of this handler then clears ImgAuf.
             PriPerk1.Items.Clear()
 
             'Wenn Perk1 dann PRI
@@ -402,6 +401,12 @@ Partial Public Class Team1Classe4
             PriPerk2.Items.Add("Hybrid Sight")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
 
 

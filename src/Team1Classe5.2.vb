@@ -172,6 +172,12 @@ Partial Public Class Team1Classe5
             PriPerk2.Items.Add("Holographic Sight")
             PriPerk2.Items.Add("Extended Mags")
         End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
+        End If
 
     End Sub
 
@@ -342,6 +348,12 @@ Partial Public Class Team1Classe5
             PriPerk2.Items.Add("Heartbeat Sensor")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
 
     End Sub
@@ -550,6 +562,12 @@ Partial Public Class Team1Classe5
             PriPerk2.Items.Add("Hybrid Sight")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
 
     End Sub

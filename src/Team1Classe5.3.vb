@@ -249,8 +249,8 @@ Partial Public Class Team1Classe5
     Private Sub SuBMA_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
         'MP5
         If (SuBMA.SelectedItem = "MP5") Then
-            ' ImgAuf and ImgFert are not reset here, so after a weapon change they keep showing
-            ' the icons picked for the previous weapon.
+            ' ImgFert follows the preselected proficiency, and the end of this handler clears ImgAuf,
+            ' so no icon picked for the previous weapon stays.
             ImgPri.Image = My.Resources.mp5
             'Finish
             PriFertig.Items.Clear()
@@ -463,6 +463,12 @@ Partial Public Class Team1Classe5
             PriPerk2.Items.Add("Hybrid Sight")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
     End Sub
 End Class

@@ -171,6 +171,12 @@ Partial Public Class Team2Classe1
             PriPerk2.Items.Add("Holographic Sight")
             PriPerk2.Items.Add("Extended Mags")
         End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
+        End If
 
     End Sub
 
@@ -338,6 +344,12 @@ Partial Public Class Team2Classe1
             PriPerk2.Items.Add("Heartbeat Sensor")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
     End Sub
 
@@ -553,6 +565,12 @@ Partial Public Class Team2Classe1
             PriPerk2.Items.Add("Hybrid Sight")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
 
     End Sub

@@ -160,8 +160,8 @@ Partial Public Class Team2Classe1
     ''' </summary>
     Private Sub SuBMA_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
         If SuBMA.SelectedItem = "MP5" Then
-            ' ImgFert and ImgAuf are not reset here, so they keep showing the earlier pictures
-            ' until a new proficiency or attachment is picked.
+            ' ImgFert follows the preselected proficiency, and the end of this handler clears ImgAuf,
+            ' so no picture picked for the previous gun stays.
             ImgPri.Image = My.Resources.mp5
             ' Clearing before adding stops entries from an earlier gun from piling up as
             ' duplicates.
@@ -356,6 +356,12 @@ Partial Public Class Team2Classe1
             PriPerk2.Items.Add("Hybrid Sight")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
     End Sub
 

@@ -37,8 +37,8 @@ Partial Public Class Team2Classe1
             PriPerk1.Items.Add("Hybrid Sight")
             PriPerk1.Items.Add("Extended Mags")
             PriPerk1.Items.Add("Thermal")
-            ' Clearing this list drops its current selection. With no selected item, the PriPerk2
-            ' handler matches no name, so ImgAuf2 keeps its last picture.
+            ' Clearing this list drops its current selection. The end of this handler then clears
+            ' ImgAuf2.
             PriPerk2.Items.Clear()
 
             PriPerk2.Items.Add("Red Dot Sight")
@@ -377,6 +377,12 @@ Partial Public Class Team2Classe1
             PriPerk2.Items.Add("Hybrid Sight")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
 
     End Sub

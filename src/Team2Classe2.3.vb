@@ -171,6 +171,12 @@ Partial Public Class Team2Classe2
             PriPerk2.Items.Add("Holographic Sight")
             PriPerk2.Items.Add("Extended Mags")
         End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
+        End If
     End Sub
 
     ''' <summary>
@@ -337,6 +343,12 @@ Partial Public Class Team2Classe2
             PriPerk2.Items.Add("Heartbeat Sensor")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
     End Sub
 
@@ -543,6 +555,12 @@ Partial Public Class Team2Classe2
             PriPerk2.Items.Add("Hybrid Sight")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
     End Sub
 End Class

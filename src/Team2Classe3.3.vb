@@ -202,8 +202,8 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Melee")
             PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
-            ' Clearing PriPerk1 drops the first attachment pick, but ImgAuf keeps showing the last
-            ' attachment picture.
+            ' Clearing PriPerk1 drops the first attachment pick. The end of this handler then clears
+            ' ImgAuf.
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
             PriPerk1.Items.Add("Silencer")
@@ -389,6 +389,12 @@ Partial Public Class Team2Classe3
             PriPerk2.Items.Add("Hybrid Sight")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
     End Sub
 End Class

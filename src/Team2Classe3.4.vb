@@ -24,8 +24,7 @@ Partial Public Class Team2Classe3
             PriFertig.Items.Add("Stability")
             PriFertig.SelectedItem = "Stability"
             ' Clearing the list also drops the attachment that was chosen for the previous weapon.
-            ' ImgAuf2 is not reset in this handler, so the old attachment picture stays until a
-            ' new one is chosen in PriPerk2.
+            ' The end of this handler clears ImgAuf and ImgAuf2, so the old attachment pictures go too.
             PriPerk1.Items.Clear()
             PriPerk1.Items.Add("Red Dot Sight")
             PriPerk1.Items.Add("Silencer")
@@ -374,6 +373,12 @@ Partial Public Class Team2Classe3
             PriPerk2.Items.Add("Hybrid Sight")
             PriPerk2.Items.Add("Extended Mags")
             PriPerk2.Items.Add("Thermal")
+        End If
+        If PriPerk1.SelectedItem Is Nothing Then
+            ImgAuf.Image = Nothing
+        End If
+        If PriPerk2.SelectedItem Is Nothing Then
+            ImgAuf2.Image = Nothing
         End If
     End Sub
 
