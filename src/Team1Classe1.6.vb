@@ -362,20 +362,20 @@ Partial Public Class Team1Classe1
 
 
         If SecPerk.SelectedItem = "Red Dot Sight" Then
-            ChangeLine(Form1.saveunder.Text, 199, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] reflex")
+            ChangeLine(Form1.saveunder.Text, 205, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] reflex")
         End If
         If SecPerk.SelectedItem = "Silencer" Then
-            ChangeLine(Form1.saveunder.Text, 199, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] silencer")
+            ChangeLine(Form1.saveunder.Text, 205, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] silencer")
         End If
         If SecPerk.SelectedItem = "Holographic Sight" Then
-            ChangeLine(Form1.saveunder.Text, 199, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] eotech")
+            ChangeLine(Form1.saveunder.Text, 205, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] eotech")
 
         End If
         If SecPerk.SelectedItem = "Extended Mags" Then
-            ChangeLine(Form1.saveunder.Text, 199, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] xmags")
+            ChangeLine(Form1.saveunder.Text, 205, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] xmags")
         End If
         If SecPerk.SelectedItem = "Akimbo" Then
-            ChangeLine(Form1.saveunder.Text, 199, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] akimbo")
+            ChangeLine(Form1.saveunder.Text, 205, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] akimbo")
         End If
         ' This confirmation is shown after every pass through the checks, including when no list
         ' had a selection and nothing was written.

@@ -369,20 +369,20 @@ Partial Public Class Team1Classe3
         End If
 
         If SecPerk.SelectedItem = "Red Dot Sight" Then
-            ChangeLine(Form1.saveunder.Text, 269, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] reflex")
+            ChangeLine(Form1.saveunder.Text, 275, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] reflex")
         End If
         If SecPerk.SelectedItem = "Silencer" Then
-            ChangeLine(Form1.saveunder.Text, 269, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] silencer")
+            ChangeLine(Form1.saveunder.Text, 275, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] silencer")
         End If
 
         If SecPerk.SelectedItem = "Holographic Sight" Then
-            ChangeLine(Form1.saveunder.Text, 269, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] eotech")
+            ChangeLine(Form1.saveunder.Text, 275, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] eotech")
         End If
         If SecPerk.SelectedItem = "Extended Mags" Then
-            ChangeLine(Form1.saveunder.Text, 269, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] xmags")
+            ChangeLine(Form1.saveunder.Text, 275, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] xmags")
         End If
         If SecPerk.SelectedItem = "Akimbo" Then
-            ChangeLine(Form1.saveunder.Text, 269, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] akimbo")
+            ChangeLine(Form1.saveunder.Text, 275, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] akimbo")
         End If
 
 

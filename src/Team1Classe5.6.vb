@@ -4,9 +4,10 @@ Partial Public Class Team1Classe5
     ''' <summary>
     ''' Save handler. Each choice becomes one gameOpt line at a fixed line number of the file named
     ''' in Form1.saveunder.Text: 320 deathstreak, 326 lethal, 327 to 329 the three perk tiers, 331
-    ''' tactical, 339 and 340 the primary attachments, 344 the primary weapon and 350 the secondary
-    ''' weapon. These numbers only hold while the settings file keeps that exact layout. If the file
-    ''' gains or loses a line above them, every number here must move together.
+    ''' tactical, 339 and 340 the primary attachments, 344 the primary weapon, 345 the secondary
+    ''' attachment and 350 the secondary weapon. These numbers only hold while the settings file
+    ''' keeps that exact layout. If the file gains or loses a line above them, every number here
+    ''' must move together.
     ''' </summary>
     Private Sub MButton2_Click(sender As Object, e As EventArgs) Handles MButton2.Click
         If ListDeath.SelectedItem = "Juiced" Then
@@ -401,19 +402,19 @@ Partial Public Class Team1Classe5
 
         'Gestion des Secondary
         If SecPerk.SelectedItem = "Red Dot Sight" Then
-            ChangeLine(Form1.saveunder.Text, 339, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] reflex")
+            ChangeLine(Form1.saveunder.Text, 345, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] reflex")
         End If
         If SecPerk.SelectedItem = "Silencer" Then
-            ChangeLine(Form1.saveunder.Text, 339, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] silencer")
+            ChangeLine(Form1.saveunder.Text, 345, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] silencer")
         End If
         If SecPerk.SelectedItem = "Holographic Sight" Then
-            ChangeLine(Form1.saveunder.Text, 339, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] eotech")
+            ChangeLine(Form1.saveunder.Text, 345, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] eotech")
         End If
         If SecPerk.SelectedItem = "Extended Mags" Then
-            ChangeLine(Form1.saveunder.Text, 339, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] xmags")
+            ChangeLine(Form1.saveunder.Text, 345, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] xmags")
         End If
         If SecPerk.SelectedItem = "Akimbo" Then
-            ChangeLine(Form1.saveunder.Text, 339, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] akimbo")
+            ChangeLine(Form1.saveunder.Text, 345, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] akimbo")
         End If
 
         ' Shown after every pass that gets this far, however many lists had a selection, even when

@@ -450,21 +450,21 @@ Partial Public Class Team2Classe1
         End If
 
         If SecPerk.SelectedItem = "Red Dot Sight" Then
-            ChangeLine(Form1.saveunder.Text, 409, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] reflex")
+            ChangeLine(Form1.saveunder.Text, 415, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] reflex")
         End If
 
         If SecPerk.SelectedItem = "Silencer" Then
-            ChangeLine(Form1.saveunder.Text, 409, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] silencer")
+            ChangeLine(Form1.saveunder.Text, 415, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] silencer")
         End If
         If SecPerk.SelectedItem = "Holographic Sight" Then
-            ChangeLine(Form1.saveunder.Text, 409, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] eotech")
+            ChangeLine(Form1.saveunder.Text, 415, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] eotech")
         End If
         If SecPerk.SelectedItem = "Extended Mags" Then
-            ChangeLine(Form1.saveunder.Text, 409, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] xmags")
+            ChangeLine(Form1.saveunder.Text, 415, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] xmags")
         End If
 
         If SecPerk.SelectedItem = "Akimbo" Then
-            ChangeLine(Form1.saveunder.Text, 409, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] akimbo")
+            ChangeLine(Form1.saveunder.Text, 415, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] akimbo")
         End If
 
         ' The message shows after every check has run, whether or not any list had a selection. It

@@ -21,8 +21,9 @@ Partial Public Class Team2Classe2
             ' The setting is placed by line number, so the file must keep the layout these numbers
             ' assume. That layout is: 425 deathstreak, 431 to 434 perks.[0] to perks.[3], 436
             ' perks.[6], 444 and 445 the two weaponSetups.[0] attachments, 449 the
-            ' weaponSetups.[0] weapon and 455 the weaponSetups.[1] weapon. If lines are added or
-            ' removed above them, each setting lands on a different entry.
+            ' weaponSetups.[0] weapon, 450 the weaponSetups.[1] attachment and 455 the
+            ' weaponSetups.[1] weapon. If lines are added or removed above them, each setting lands on
+            ' a different entry.
             Dim LineToChange As UInt32 = 425
             ' ChangeTo carries the key as well as the value, so the line ends up as this full text
             ' whatever it held before. Only the word after the last space differs between the
@@ -806,36 +807,36 @@ Partial Public Class Team2Classe2
 
         If SecPerk.SelectedItem = "Red Dot Sight" Then
             Dim SS As String = Form1.saveunder.Text
-            Dim LineToChange As UInt32 = 444
-            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] reflex"
+            Dim LineToChange As UInt32 = 450
+            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] reflex"
             Call ChangeLine(SS, LineToChange, ChangeTo)
         End If
 
         If SecPerk.SelectedItem = "Silencer" Then
             Dim SS As String = Form1.saveunder.Text
-            Dim LineToChange As UInt32 = 444
-            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] silencer"
+            Dim LineToChange As UInt32 = 450
+            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] silencer"
             Call ChangeLine(SS, LineToChange, ChangeTo)
         End If
 
         If SecPerk.SelectedItem = "Holographic Sight" Then
             Dim SS As String = Form1.saveunder.Text
-            Dim LineToChange As UInt32 = 444
-            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] eotech"
+            Dim LineToChange As UInt32 = 450
+            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] eotech"
             Call ChangeLine(SS, LineToChange, ChangeTo)
         End If
 
         If SecPerk.SelectedItem = "Extended Mags" Then
             Dim SS As String = Form1.saveunder.Text
-            Dim LineToChange As UInt32 = 444
-            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] xmags"
+            Dim LineToChange As UInt32 = 450
+            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] xmags"
             Call ChangeLine(SS, LineToChange, ChangeTo)
         End If
 
         If SecPerk.SelectedItem = "Akimbo" Then
             Dim SS As String = Form1.saveunder.Text
-            Dim LineToChange As UInt32 = 444
-            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] akimbo"
+            Dim LineToChange As UInt32 = 450
+            Dim ChangeTo As String = "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] akimbo"
             Call ChangeLine(SS, LineToChange, ChangeTo)
         End If
 

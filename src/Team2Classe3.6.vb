@@ -354,25 +354,25 @@ Partial Public Class Team2Classe3
         End If
 
         If SecPerk.SelectedItem = "Red Dot Sight" Then
-            ChangeLine(Form1.saveunder.Text, 479, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] reflex")
+            ChangeLine(Form1.saveunder.Text, 485, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] reflex")
         End If
 
         If SecPerk.SelectedItem = "Silencer" Then
-            ChangeLine(Form1.saveunder.Text, 479, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] silencer")
+            ChangeLine(Form1.saveunder.Text, 485, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] silencer")
         End If
 
         If SecPerk.SelectedItem = "Holographic Sight" Then
-            ChangeLine(Form1.saveunder.Text, 479, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] eotech")
+            ChangeLine(Form1.saveunder.Text, 485, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] eotech")
         End If
 
         If SecPerk.SelectedItem = "Extended Mags" Then
-            ChangeLine(Form1.saveunder.Text, 479, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] xmags")
+            ChangeLine(Form1.saveunder.Text, 485, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] xmags")
         End If
 
         ' Akimbo appears only in SecPerk, so it is the one attachment value that PriPerk1 and
         ' PriPerk2 never write.
         If SecPerk.SelectedItem = "Akimbo" Then
-            ChangeLine(Form1.saveunder.Text, 479, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] akimbo")
+            ChangeLine(Form1.saveunder.Text, 485, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[1].attachment.[0] akimbo")
 
         End If
         ' Shown after every click, even when no list had a selection and nothing was written.

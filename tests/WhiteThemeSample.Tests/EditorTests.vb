@@ -71,6 +71,7 @@ Module EditorTests
             Pick(Window, "ListDeath", "Revenge")
             Pick(Window, "ListSecin", "Hand Guns")
             Pick(Window, "HandGun", "P99")
+            Pick(Window, "SecPerk", "Extended Mags")
             HasPictures(Window, "ImgPri", "ImgAuf", "ImgFert", "ImgPerk1", "ImgPerk2", "ImgPerk3", "ImgLet", "ImgTac", "ImgDeath", "ImgSec")
             Save(Window)
             Dim B As Integer = Editor.Block
@@ -79,7 +80,7 @@ Module EditorTests
                 {B + 8, "perks.[2] specialty_hardline"}, {B + 9, "perks.[3] specialty_detectexplosive"},
                 {B + 11, "perks.[6] specialty_scrambler"}, {B + 19, "weaponSetups.[0].attachment.[0] silencer"},
                 {B + 20, "weaponSetups.[0].attachment.[1] xmags"}, {B + 24, "weaponSetups.[0].weapon iw5_mp7"},
-                {B + 30, "weaponSetups.[1].weapon iw5_p99"}}, Editor.Kind.Name)
+                {B + 25, "weaponSetups.[1].attachment.[0] xmags"}, {B + 30, "weaponSetups.[1].weapon iw5_p99"}}, Editor.Kind.Name)
             Press(Window.Controls("MButton1"))
             Check(Window.IsDisposed, "X closes " & Editor.Kind.Name)
         Next
@@ -139,7 +140,7 @@ Module EditorTests
             HasPictures(Window, "ImgSecAuf")
             Save(Window)
             Holds(Recipe, Before, New Dictionary(Of Integer, String) From {
-                {Editor.Block + 19, "weaponSetups.[0].attachment.[0] eotech"}, {Editor.Block + 30, "weaponSetups.[1].weapon iw5_mp9"}}, Editor.Kind.Name)
+                {Editor.Block + 25, "weaponSetups.[1].attachment.[0] eotech"}, {Editor.Block + 30, "weaponSetups.[1].weapon iw5_mp9"}}, Editor.Kind.Name)
             Window.Close()
         Next
     End Sub
