@@ -242,8 +242,8 @@ Partial Public Class Team2Classe1
 
     ''' <summary>
     ''' "Finish" and "Tactical Knife" have no branch here, so selecting either one leaves ImgSecAuf
-    ''' empty. The sidearm handlers set "Finish" after every refill,
-    ''' and that selection lands here too.
+    ''' empty. The sidearm handlers set "Finish" after every refill, and that selection lands here
+    ''' too.
     ''' </summary>
     Private Sub SecPerk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecPerk.SelectedIndexChanged
         ImgSecAuf.Image = Nothing
