@@ -113,9 +113,9 @@ Module EditorTests
         Check(Not List(Window, "SecPerk").Visible AndAlso List(Window, "Launchers").Visible AndAlso Not List(Window, "HandGun").Visible, "launchers hide it")
     End Sub
 
-    ' Issues 6 and 10: the deathstreak of Team1Classe3 on its block's first line, MODELL1887 as iw5_1887,
-    ' and "Holographic Sight" offered and saved for machine pistols.
-    Public Sub MendedEditorsWriteTheRightLines()
+    ' The deathstreak of Team1Classe3 on its block's first line, MODELL1887 as iw5_1887, and
+    ' "Holographic Sight" offered and saved for machine pistols.
+    Public Sub DeathstreakShotgunIdAndPistolSightGoOnTheirLines()
         Dim Recipe As String = SampleCopy()
         Dim Before As String() = File.ReadAllLines(Recipe)
         Dim Window As Form = OpenEditor("MButton5", GetType(Team1Classe3), Recipe)
@@ -148,8 +148,8 @@ Module EditorTests
         Next
     End Sub
 
-    ' Issue 10: L86LSW, L118A and Rapid Fire are saved under the game's ids, and a light machine
-    ' gun or sniper rifle preselects the Stability proficiency.
+    ' L86LSW, L118A and Rapid Fire are saved under the game's ids, and a light machine gun or
+    ' sniper rifle preselects the Stability proficiency.
     Public Sub EachEditorSavesTheGameIdsOfItsWeapons()
         For Each Editor In Editors
             Dim Recipe As String = SampleCopy()
@@ -173,7 +173,7 @@ Module EditorTests
         Next
     End Sub
 
-    ' Issue 6: ChangeLine replaces the last line of a file too.
+    ' ChangeLine replaces the last line of a file too.
     Public Sub TheLastLineOfTheFileIsReplaced()
         For Each Editor In Editors
             Dim Recipe As String = SampleCopy()
