@@ -3,10 +3,10 @@ Partial Public Class Team1Classe1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Replaces one line of a text file. line__1 is 1-based and must be at least 1. A number past
-    ''' the last line changes nothing, but the file is still rewritten.
+    ''' Replaces one line of a text file. lineNumber is 1-based and must be at least 1. A number
+    ''' past the last line changes nothing, but the file is still rewritten.
     ''' </summary>
-    Private Sub ChangeLine(ByVal file As String, ByVal line__1 As UInt32, ByVal newvalue As String)
+    Private Sub ChangeLine(ByVal file As String, ByVal lineNumber As UInt32, ByVal newvalue As String)
         ' The whole file is read and the reader closed before the writer opens. StreamWriter(file)
         ' truncates the file, so reading after that would find nothing.
         Dim reader As New StreamReader(file)
@@ -17,8 +17,8 @@ Partial Public Class Team1Classe1
         Loop
         reader.Close()
 
-        If FileContents.Count >= line__1 Then
-            FileContents.Item(CInt(line__1) - 1) = newvalue
+        If FileContents.Count >= lineNumber Then
+            FileContents.Item(CInt(lineNumber) - 1) = newvalue
         End If
 
         Dim writer As StreamWriter

@@ -6,9 +6,9 @@ Partial Public Class Team1Classe2
     ''' Replaces the content of a specified line in a file
     ''' </summary>
     ''' <param name="file">The path to the file to edit</param>
-    ''' <param name="line__1">The number of the line to change</param>
+    ''' <param name="lineNumber">The number of the line to change</param>
     ''' <param name="newvalue">The new line to replace the old value with</param>
-    Private Sub ChangeLine(ByVal file As String, ByVal line__1 As UInteger, ByVal newvalue As String)
+    Private Sub ChangeLine(ByVal file As String, ByVal lineNumber As UInteger, ByVal newvalue As String)
         'create a file reader
         Dim sr As New StreamReader(file)
 
@@ -27,10 +27,10 @@ Partial Public Class Team1Classe2
         sr.Close()
 
         'now change your line, assuming the line is actually in the file (if the file isn't as long as the line you're searching for)
-        If contents.Count >= line__1 Then
-            ' Line numbers are 1-based, so line__1 = 3 replaces contents(2), the third line of the
-            ' file.
-            contents(CInt(line__1) - 1) = newvalue
+        If contents.Count >= lineNumber Then
+            ' Line numbers are 1-based, so lineNumber = 3 replaces contents(2), the third line of
+            ' the file.
+            contents(CInt(lineNumber) - 1) = newvalue
         End If
 
         'write the contents to the file, if you wanted to use another file just provide another parameter and use its path

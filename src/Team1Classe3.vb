@@ -6,7 +6,7 @@ Partial Public Class Team1Classe3
     ''' more; a number past the last line changes nothing, but the file is still rewritten.
     ''' </summary>
     Private Sub ChangeLine(ByVal file As String, _
-                           ByVal line__1 As UInteger, _
+                           ByVal lineNumber As UInteger, _
                            ByVal newvalue As String)
 
         ' The whole file is read and the reader closed before the writer opens, because opening a
@@ -18,8 +18,8 @@ Partial Public Class Team1Classe3
         Loop
         Reader.Close()
 
-        If AllLines.Count >= line__1 Then
-            AllLines(CInt(line__1) - 1) = newvalue
+        If AllLines.Count >= lineNumber Then
+            AllLines(CInt(lineNumber) - 1) = newvalue
         End If
 
         Dim Writer As New IO.StreamWriter(file)

@@ -4,7 +4,7 @@ Imports System.IO
 Partial Public Class Team1Classe4
     Inherits System.Windows.Forms.Form
 
-    Private Sub ChangeLine(ByVal file As String, ByVal line__1 As UInteger, ByVal newvalue As String)
+    Private Sub ChangeLine(ByVal file As String, ByVal lineNumber As UInteger, ByVal newvalue As String)
         Dim reader As New StreamReader(file)
         Dim lines As New List(Of String)()
         While reader.EndOfStream = False
@@ -15,8 +15,8 @@ Partial Public Class Team1Classe4
         reader.Close()
         ' UInteger rules out negatives, so this only has to reject 0 and numbers past the last
         ' line.
-        If line__1 > 0 AndAlso lines.Count >= line__1 Then
-            lines(CInt(line__1) - 1) = newvalue
+        If lineNumber > 0 AndAlso lines.Count >= lineNumber Then
+            lines(CInt(lineNumber) - 1) = newvalue
         End If
         ' Overwrites the file. Every line goes through WriteLine, so the file always ends with a
         ' newline and the original line endings become the platform newline.

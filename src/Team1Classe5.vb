@@ -3,7 +3,7 @@ Partial Public Class Team1Classe5
 
     Private Sub ChangeLine( _
 ByVal file As String, _
-ByVal line__1 As UInteger, _
+ByVal lineNumber As UInteger, _
 ByVal newvalue As String)
         ' All lines are read and the reader is closed before the writer opens the same path.
         ' StreamWriter truncates the file when it opens it.
@@ -16,8 +16,8 @@ ByVal newvalue As String)
 
         ' A line number of 0 or past the end leaves the content unchanged, but the file is still
         ' rewritten below.
-        If line__1 > 0 AndAlso lines.Count >= line__1 Then
-            lines(CInt(line__1) - 1) = newvalue
+        If lineNumber > 0 AndAlso lines.Count >= lineNumber Then
+            lines(CInt(lineNumber) - 1) = newvalue
         End If
 
         Dim writer As New System.IO.StreamWriter(file)

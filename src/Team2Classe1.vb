@@ -6,7 +6,7 @@ Partial Public Class Team2Classe1
     ''' <summary>
     ''' Replaces one numbered line of a text file and keeps every other line as read.
     ''' </summary>
-    Private Sub ChangeLine(ByVal file As String, ByVal line__1 As UInt32, ByVal newvalue As String)
+    Private Sub ChangeLine(ByVal file As String, ByVal lineNumber As UInt32, ByVal newvalue As String)
 
         ' The whole file is read into memory first. An empty file gives an empty list.
         Dim reader As New StreamReader(file)
@@ -20,8 +20,8 @@ Partial Public Class Team2Classe1
 
         ' Lines count from 1, so in a three-line file a value of 2 replaces content(1). Zero or a
         ' number past the last line changes nothing.
-        If (line__1 > 0 AndAlso content.Count >= line__1) Then
-            content(line__1 - 1) = newvalue
+        If (lineNumber > 0 AndAlso content.Count >= lineNumber) Then
+            content(lineNumber - 1) = newvalue
         End If
 
 

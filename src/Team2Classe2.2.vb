@@ -6,7 +6,7 @@ Partial Public Class Team2Classe2
     ''' <summary>
     ''' Replaces one whole line of a text file with newvalue and writes all lines back.
     ''' </summary>
-    Private Sub ChangeLine(ByVal file As String, ByVal line__1 As UInteger, ByVal newvalue As String)
+    Private Sub ChangeLine(ByVal file As String, ByVal lineNumber As UInteger, ByVal newvalue As String)
         Dim oldtext As List(Of String)
         Dim reader As StreamReader = New StreamReader(file)
         oldtext = New List(Of String) 'LISTE DYNAMIQUE
@@ -22,9 +22,9 @@ Partial Public Class Team2Classe2
 
         ' The line number is 1-based. Zero, or a number past the last line, leaves the text
         ' unchanged, but the file is still rewritten.
-        If (oldtext.Count >= line__1 AndAlso line__1 > 0) Then
+        If (oldtext.Count >= lineNumber AndAlso lineNumber > 0) Then
 
-            oldtext.Item(CInt(line__1) - 1) = newvalue
+            oldtext.Item(CInt(lineNumber) - 1) = newvalue
 
         End If
 

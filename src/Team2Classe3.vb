@@ -3,30 +3,30 @@ Imports System.IO
 Partial Public Class Team2Classe3
     Inherits System.Windows.Forms.Form
 
-    Private Sub ChangeLine(ByVal file As String, ByVal line__1 As UInteger, _
+    Private Sub ChangeLine(ByVal file As String, ByVal lineNumber As UInteger, _
         ByVal newvalue As String)
         Dim newlines As System.Collections.Generic.List(Of String)
         ' The whole file is read into memory first. The reader must be closed before the
         ' StreamWriter below opens the same path, because that writer truncates the file.
-        Dim f As New System.IO.StreamReader(file)
+        Dim reader As New System.IO.StreamReader(file)
         newlines = New System.Collections.Generic.List(Of String)
-        While Not f.EndOfStream
-            newlines.Add(f.ReadLine)
+        While Not reader.EndOfStream
+            newlines.Add(reader.ReadLine)
         End While
-        f.Close()
+        reader.Close()
         ' Checking for > 0 first keeps the UInteger subtraction below from wrapping around
         ' when the line number is 0.
-        If line__1 > 0 AndAlso newlines.Count >= line__1 Then
-            newlines(line__1 - 1) = newvalue
+        If lineNumber > 0 AndAlso newlines.Count >= lineNumber Then
+            newlines(lineNumber - 1) = newvalue
         End If
-        Dim g As New System.IO.StreamWriter(file)
+        Dim writer As New System.IO.StreamWriter(file)
         ' WriteLine ends every line with Environment.NewLine, so the rewritten file always has
         ' a trailing newline, even if the original did not.
         For Each Zeile As String In newlines
-            g.WriteLine(Zeile)
+            writer.WriteLine(Zeile)
         Next
-        g.Flush()
-        g.Close()
+        writer.Flush()
+        writer.Close()
     End Sub
 
     ''' <summary>

@@ -1,22 +1,22 @@
 Partial Public Class Team2Classe4
     Inherits System.Windows.Forms.Form
 
-    Private Sub ChangeLine(ByVal [file] As String, ByVal line__1 As UInteger, ByVal newvalue As String)
+    Private Sub ChangeLine(ByVal file As String, ByVal lineNumber As UInteger, ByVal newvalue As String)
 
         ' The file is read fully and the reader closed before the writer opens it, because opening
         ' the StreamWriter truncates the file.
-        Dim sr As New System.IO.StreamReader([file])
+        Dim sr As New System.IO.StreamReader(file)
         Dim text As New List(Of String)()
         While Not sr.EndOfStream
             text.Add(sr.ReadLine())
         End While
         sr.Close()
-        ' A line is replaced only when the file has at least line__1 lines; otherwise the file is
+        ' A line is replaced only when the file has at least lineNumber lines; otherwise the file is
         ' written back unchanged.
-        If text.Count >= line__1 Then
-            text(CInt(line__1) - 1) = newvalue
+        If text.Count >= lineNumber Then
+            text(CInt(lineNumber) - 1) = newvalue
         End If
-        Dim sw As New System.IO.StreamWriter([file])
+        Dim sw As New System.IO.StreamWriter(file)
         ' WriteLine adds a newline after every line, so the rewritten file always ends with one.
         For Each L As String In text
             sw.WriteLine(L)

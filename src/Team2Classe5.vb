@@ -7,7 +7,7 @@ Partial Public Class Team2Classe5
     ''' Rewrites the whole file with one 1-based line replaced. Any line number outside 1 to the
     ''' line count leaves the text unchanged, but the file is still rewritten.
     ''' </summary>
-    Private Sub ChangeLine(ByVal file As String, ByVal line__1 As UInt32, ByVal newvalue As String)
+    Private Sub ChangeLine(ByVal file As String, ByVal lineNumber As UInt32, ByVal newvalue As String)
         Dim lines As List(Of String)
         Dim reader As New StreamReader(file)
         lines = New List(Of String)
@@ -17,8 +17,8 @@ Partial Public Class Team2Classe5
         ' The reader must be closed before the StreamWriter opens the same path, or opening it
         ' fails because the file is still held open.
         reader.Close()
-        If lines.Count >= line__1 AndAlso line__1 > 0 Then
-            lines.Item(CInt(line__1) - 1) = newvalue
+        If lines.Count >= lineNumber AndAlso lineNumber > 0 Then
+            lines.Item(CInt(lineNumber) - 1) = newvalue
         End If
         ' WriteLine ends every line with Environment.NewLine, including the last, so the file
         ' always ends with a line break.
