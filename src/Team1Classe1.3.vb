@@ -181,7 +181,7 @@ Partial Public Class Team1Classe1
     ''' Every gun rebuilds all three lists in full. This also restores the entries in PriPerk2 that
     ''' earlier picks in PriPerk1 removed.
     ''' </summary>
-    Private Sub SuBMA_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs) Handles SuBMA.SelectedIndexChanged ' PRI Gewehr
+    Private Sub SuBMA_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles SuBMA.SelectedIndexChanged ' PRI Gewehr
         If SuBMA.SelectedItem = "MP5" Then
             ImgPri.Image = My.Resources.mp5
             ' Clearing before adding keeps a repeated gun pick from doubling the entries.

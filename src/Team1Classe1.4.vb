@@ -6,7 +6,7 @@ Partial Public Class Team1Classe1
     ''' are separate Ifs rather than ElseIf, but the rifle names all differ, so at most one block
     ''' runs. A name with no block leaves the picture and all three lists as they were.
     ''' </summary>
-    Private Sub Assault_SelectedIndexChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
+    Private Sub Assault_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
         ' The text must match the Assault entry character for character. A mismatch runs no block
         ' and raises no error.
         If Assault.SelectedItem = "M4A1" Then

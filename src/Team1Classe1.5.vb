@@ -2,7 +2,7 @@ Partial Public Class Team1Classe1
     Inherits System.Windows.Forms.Form
 
     'SECONDARY WEPON
-    Private Sub MachinePistols_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
+    Private Sub MachinePistols_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
 
 
         ' Each label must match the drop-down item text exactly, including spelling and spaces. If
@@ -77,7 +77,7 @@ Partial Public Class Team1Classe1
     ''' decides the picture. Handguns also rebuild SecPerk, but never offer Red Dot Sight or
     ''' Holographic Sight.
     ''' </summary>
-    Private Sub HandGun_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
+    Private Sub HandGun_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
 
         If HandGun.SelectedItem = "USP .45 Taktik" Then
             ImgSec.Image = My.Resources.usp

@@ -160,7 +160,7 @@ Partial Public Class Team1Classe2
     ''' All six guns fill the same three lists in the same order and differ only in the picture. A
     ''' list change has to be made in every branch to keep the guns alike.
     ''' </summary>
-    Private Sub SuBMA_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
+    Private Sub SuBMA_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
         If SuBMA.SelectedItem = "MP5" Then
             ImgPri.Image = My.Resources.mp5
             ' Clear before adding, or choosing a gun a second time would list every entry twice.

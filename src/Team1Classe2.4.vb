@@ -3,7 +3,7 @@ Partial Public Class Team1Classe2
 
 
     'PRIMÄRWAFFEN BOX
-    Private Sub Assault_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
+    Private Sub Assault_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
 
         ' SelectedItem is an Object, so each "=" against a string literal is a late-bound
         ' comparison. It needs Option Strict Off and matches the item's text exactly. The blocks

@@ -6,7 +6,7 @@ Partial Public Class Team1Classe2
     ''' All four machine pistols offer the same seven entries. ImgSec is shared with HandGun and
     ''' Launchers, so it shows whichever of the three lists changed last.
     ''' </summary>
-    Private Sub MachinePistols_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
+    Private Sub MachinePistols_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
         ' SelectedItem is an Object, so this is a late-bound comparison with the exact item text.
         ' If the text differs in spelling or case, no branch matches and nothing changes. The item
         ' texts are distinct, so at most one branch runs per call.
@@ -71,7 +71,7 @@ Partial Public Class Team1Classe2
     ''' Eagle offer only Finish, Akimbo and Tactical Knife. USP .45 Taktik, P99 and Five-Seven add
     ''' Silencer and Extended Mags. No handgun offers either sight.
     ''' </summary>
-    Private Sub HandGun_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
+    Private Sub HandGun_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
         If HandGun.SelectedItem = "USP .45 Taktik" Then
             ImgSec.Image = My.Resources.usp
             SecPerk.Items.Clear()

@@ -167,7 +167,7 @@ Partial Public Class Team1Classe3
     ''' undoes earlier removals from PriPerk2 and drops attachment picks made for the previous gun.
     ''' A gun with no branch leaves the picture and lists from the previous gun.
     ''' </summary>
-    Private Sub SuBMA_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
+    Private Sub SuBMA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
         If SuBMA.SelectedItem = "MP5" Then
             ImgPri.Image = My.Resources.mp5
             ' Clearing before adding keeps entries from piling up when guns are picked one after

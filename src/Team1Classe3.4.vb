@@ -8,7 +8,7 @@ Partial Public Class Team1Classe3
     ''' all (Nothing compares equal to an empty string here), changes nothing, so the previous
     ''' weapon's picture and lists stay on screen.
     ''' </summary>
-    Private Sub Assault_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
+    Private Sub Assault_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
         If Assault.SelectedItem = "M4A1" Then
             ImgPri.Image = My.Resources.m4a1
             ' Clearing before adding makes a weapon change replace the entries; without it,

@@ -10,7 +10,7 @@ Partial Public Class Team1Classe3
     ''' HandGun, MachinePistols and Launchers all write to the same ImgSec. The most recently
     ''' changed list decides the picture shown.
     ''' </summary>
-    Private Sub MachinePistols_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
+    Private Sub MachinePistols_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
         ' Each test compares the selected item with the exact text of a list entry. An entry whose
         ' text matches no branch leaves every control as it was. Only one branch can match,
         ' because a ComboBox has a single selected item.
@@ -77,7 +77,7 @@ Partial Public Class Team1Classe3
     ''' Handguns fall into two groups. USP, P99 and Five-Seven get five attachments. MP412, .44
     ''' Magnum and Desert Eagle get three, with no Silencer or Extended Mags.
     ''' </summary>
-    Private Sub HandGun_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
+    Private Sub HandGun_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
         If (HandGun.SelectedItem = "USP .45 Taktik") Then
             ImgSec.Image = My.Resources.usp
             SecPerk.Items.Clear()

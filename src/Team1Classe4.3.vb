@@ -9,7 +9,7 @@ Partial Public Class Team1Classe4
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
         ' SelectedItem is compared by value with the literal text. Each label here must match the
-        ' text added in SuBMA_SelectedIndexChanged_1 exactly, or its branch never runs. With
+        ' text added in SuBMA_SelectedIndexChanged exactly, or its branch never runs. With
         ' nothing selected, no branch matches and ImgAuf keeps its current icon.
         If PriPerk1.SelectedItem = "Red Dot Sight" Then
             ImgAuf.Image = My.Resources.reddot
@@ -164,7 +164,7 @@ Partial Public Class Team1Classe4
     ''' Each list is cleared before it is filled because Items.Add appends. Without the clear, a
     ''' second weapon choice would double every entry.
     ''' </summary>
-    Private Sub SuBMA_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
+    Private Sub SuBMA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
         If SuBMA.SelectedItem = "MP5" Then
             ImgPri.Image = My.Resources.mp5
 

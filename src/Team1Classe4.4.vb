@@ -6,7 +6,7 @@ Partial Public Class Team1Classe4
     ''' its picture. Each weapon is a separate If, not ElseIf. Because the weapon names differ, at
     ''' most one block runs per event. A new weapon needs its own block with its own resource image.
     ''' </summary>
-    Private Sub Assault_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles Assault.SelectedIndexChanged
+    Private Sub Assault_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Assault.SelectedIndexChanged
         If Assault.SelectedItem = "M4A1" Then
             ImgPri.Image = My.Resources.m4a1
             ' Clearing first stops the lists from piling up copies each time the weapon changes.

@@ -5,7 +5,7 @@ Partial Public Class Team1Classe4
     ''' Every machine pistol gets the same seven attachments, sights included. "Finish" is added
     ''' first and then selected, so a weapon switch always ends with the first entry chosen.
     ''' </summary>
-    Private Sub MachinePistols_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
+    Private Sub MachinePistols_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
         ' SelectedItem is an Object, so this is a late-bound comparison with a string. With
         ' nothing selected it compares as an empty string and matches no branch.
         If MachinePistols.SelectedItem = "FMG9" Then
@@ -71,7 +71,7 @@ Partial Public Class Team1Classe4
     ''' Handguns never offer sights. The MP412, .44 Magnum and Desert Eagle offer only Finish,
     ''' Akimbo and Tactical Knife, with no Silencer or Extended Mags.
     ''' </summary>
-    Private Sub HandGun_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
+    Private Sub HandGun_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
         If HandGun.SelectedItem = "USP .45 Taktik" Then
             ImgSec.Image = My.Resources.usp
 

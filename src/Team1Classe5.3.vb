@@ -246,7 +246,7 @@ Partial Public Class Team1Classe5
     ''' attachments removed by the PriPerk1 handler come back. The six branches load identical lists
     ''' and differ only in the picture placed in ImgPri.
     ''' </summary>
-    Private Sub SuBMA_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
+    Private Sub SuBMA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
         'MP5
         If (SuBMA.SelectedItem = "MP5") Then
             ' ImgFert follows the preselected proficiency, and the end of this handler clears ImgAuf,

@@ -1,7 +1,7 @@
 Partial Public Class Team1Classe5
     Inherits System.Windows.Forms.Form
 
-    Private Sub Assault_SelectedIndexChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
+    Private Sub Assault_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
         ' SelectedItem is an Object compared to a String with =. That only compiles with Option
         ' Strict Off, and the comparison is resolved at run time. When nothing is selected,
         ' Nothing compares equal only to an empty string, so no branch runs and the previous

@@ -6,7 +6,7 @@ Partial Public Class Team1Classe5
   ''' allows. All four pistols share the same seven entries. A name that matches no branch leaves
   ''' both ImgSec and SecPerk as they were.
   ''' </summary>
-  Private Sub MachinePistols_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
+  Private Sub MachinePistols_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
 
     If MachinePistols.SelectedItem = "FMG9" Then
       ImgSec.Image = My.Resources.Resources.fmg9
@@ -71,7 +71,7 @@ Partial Public Class Team1Classe5
   ''' Five-Seven get five entries. MP412, .44 Magnum and Desert Eagle get three, with no Silencer or
   ''' Extended Mags.
   ''' </summary>
-  Private Sub HandGun_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs) Handles HandGun.SelectedIndexChanged
+  Private Sub HandGun_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles HandGun.SelectedIndexChanged
 
     If HandGun.SelectedItem = "USP .45 Taktik" Then
       ImgSec.Image = My.Resources.Resources.usp

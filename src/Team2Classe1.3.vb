@@ -158,7 +158,7 @@ Partial Public Class Team2Classe1
     ''' All six guns get the same proficiency and attachment lists. To change one gun, edit only its
     ''' block. PriPerk2 must keep every text that the first-list handler removes by name.
     ''' </summary>
-    Private Sub SuBMA_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
+    Private Sub SuBMA_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
         If SuBMA.SelectedItem = "MP5" Then
             ' ImgFert follows the preselected proficiency, and the end of this handler clears ImgAuf,
             ' so no picture picked for the previous gun stays.

@@ -7,7 +7,7 @@ Partial Public Class Team2Classe1
     ''' nothing is selected or the name matches no block, the picture and all three lists are left
     ''' as they were.
     ''' </summary>
-    Private Sub Assault_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
+    Private Sub Assault_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
         If Assault.SelectedItem = "M4A1" Then
             ImgPri.Image = My.Resources.m4a1
             ' Each list is cleared before it is filled. Without this, every weapon change would

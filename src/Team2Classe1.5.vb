@@ -1,7 +1,7 @@
 Partial Public Class Team2Classe1
     Inherits System.Windows.Forms.Form
 
-    Private Sub MachinePistols_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
+    Private Sub MachinePistols_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
 
         ' Each test compares the selected object with a string literal, so the text must match the
         ' combo box item exactly. A selection with no matching branch leaves ImgSec and SecPerk
@@ -65,7 +65,7 @@ Partial Public Class Team2Classe1
     ''' This handler shares ImgSec and SecPerk with the machine pistol and launcher handlers.
     ''' Whichever combo box changed last decides the picture and the attachment list.
     ''' </summary>
-    Private Sub HandGun_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
+    Private Sub HandGun_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
 
         If HandGun.SelectedItem = "USP .45 Taktik" Then
             ImgSec.Image = My.Resources.usp

@@ -3,7 +3,7 @@ Partial Public Class Team2Classe2
 
     ''' <summary>
     ''' Filters PriPerk2 by the first attachment. Removals are never undone here. PriPerk2 gets its
-    ''' full list back only when SuBMA_SelectedIndexChanged_1 refills it, so each new first pick
+    ''' full list back only when SuBMA_SelectedIndexChanged refills it, so each new first pick
     ''' narrows PriPerk2 further.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
@@ -189,7 +189,7 @@ Partial Public Class Team2Classe2
     ''' branches fill identical lists and differ only in the name and picture, so a new gun needs a
     ''' copy of a branch with its own name and image.
     ''' </summary>
-    Private Sub SuBMA_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
+    Private Sub SuBMA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
 
 
         If SuBMA.SelectedItem = "MP5" Then

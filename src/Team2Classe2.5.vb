@@ -7,7 +7,7 @@ Partial Public Class Team2Classe2
     ''' that matches none of the names, including no selection, changes neither the picture nor the
     ''' three lists. They keep what the previous weapon filled in.
     ''' </summary>
-    Private Sub Assault_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs) Handles Assault.SelectedIndexChanged
+    Private Sub Assault_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles Assault.SelectedIndexChanged
         ' The selected text must match the literal exactly. If an entry in Assault is renamed, it
         ' no longer matches, and its block is skipped without any error.
         If Assault.SelectedItem = "M4A1" Then

@@ -6,7 +6,7 @@ Partial Public Class Team2Classe2
     ''' selection with no matching branch leaves ImgSec and SecPerk as they were. The texts must
     ''' equal the item texts of the combo box exactly.
     ''' </summary>
-    Private Sub MachinePistols_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
+    Private Sub MachinePistols_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
         'FMG9 Auswahl
         If MachinePistols.SelectedItem = "FMG9" Then 'FMG9
             ImgSec.Image = My.Resources.Resources.fmg9
@@ -73,7 +73,7 @@ Partial Public Class Team2Classe2
     ''' Handguns get no sights. MP412, .44 Magnum and Desert Eagle also get no Silencer or Extended
     ''' Mags, which leaves them three entries.
     ''' </summary>
-    Private Sub HandGun_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
+    Private Sub HandGun_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
         'USP
         If HandGun.SelectedItem = "USP .45 Taktik" Then
             ImgSec.Image = My.Resources.Resources.usp

@@ -14,7 +14,7 @@ Partial Public Class Team2Classe3
         If PriPerk1.SelectedItem = "Red Dot Sight" Then
             ImgAuf.Image = My.Resources.reddot
             ' Names are matched as exact strings. They must stay identical to the text added to
-            ' PriPerk2 in SuBMA_SelectedIndexChanged_1, or the clashing item silently stays in the
+            ' PriPerk2 in SuBMA_SelectedIndexChanged, or the clashing item silently stays in the
             ' list.
             PriPerk2.Items.Remove("Red Dot Sight")
             ' Items.Remove does nothing for a name that is no longer in the list, so removals
@@ -188,7 +188,7 @@ Partial Public Class Team2Classe3
     ''' All six guns shown here get the same proficiencies and the same nine attachments. Only the
     ''' picture differs between them.
     ''' </summary>
-    Private Sub SuBMA_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
+    Private Sub SuBMA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
         If SuBMA.SelectedItem = "MP5" Then
             ImgPri.Image = My.Resources.mp5
             ' Clearing the proficiency list also drops the earlier proficiency pick, so it has to

@@ -6,7 +6,7 @@ Partial Public Class Team2Classe3
     ''' use If, not ElseIf, but they cannot overlap because SelectedItem holds one value at a time.
     ''' At most one branch runs, so their order does not matter.
     ''' </summary>
-    Private Sub Assault_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
+    Private Sub Assault_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
         ' Each branch matches the exact item text in Assault's list. If an item there is renamed
         ' and this text is not changed to match, that weapon gets no picture, and the lists keep
         ' the options of the previous weapon. When nothing is selected, no branch matches.

@@ -5,7 +5,7 @@ Partial Public Class Team2Classe3
     ''' Each machine pistol replaces ImgSec and rebuilds SecPerk with the same seven attachments. An
     ''' item that matches no name leaves both unchanged.
     ''' </summary>
-    Private Sub MachinePistols_SelectedIndexChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
+    Private Sub MachinePistols_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
         ' SelectedItem is compared as an Object, so the text must equal the item added to the list
         ' exactly; with nothing selected it is Nothing and no branch matches.
         If MachinePistols.SelectedItem = "FMG9" Then
@@ -67,7 +67,7 @@ Partial Public Class Team2Classe3
     ''' Handguns share ImgSec and SecPerk with the machine pistols and launchers; whichever list
     ''' changed last decides the picture.
     ''' </summary>
-    Private Sub HandGun_SelectedIndexChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
+    Private Sub HandGun_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
         If HandGun.SelectedItem = "USP .45 Taktik" Then
             ImgSec.Image = My.Resources.usp
             SecPerk.Items.Clear()

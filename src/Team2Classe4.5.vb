@@ -172,7 +172,7 @@ Partial Public Class Team2Classe4
     ''' Picking a gun shows its picture and resets all three dependent lists. Stale proficiency or
     ''' attachment choices from the previous gun cannot carry over.
     ''' </summary>
-    Private Sub SuBMA_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
+    Private Sub SuBMA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
         If (SuBMA.SelectedItem = "MP5") Then
             ImgPri.Image = My.Resources.mp5
 

@@ -7,7 +7,7 @@ Partial Public Class Team2Classe4
     ''' holds a single value. When no rifle is selected, no branch matches, so the picture and all
     ''' three lists keep their previous contents.
     ''' </summary>
-    Private Sub Assault_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
+    Private Sub Assault_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
         ' The rifle names compared here must match the Assault item text exactly. A rifle missing
         ' from this chain can still be picked, but it leaves the previous rifle's picture and
         ' lists in place.
@@ -393,11 +393,11 @@ Partial Public Class Team2Classe4
 
     ''' <summary>
     ''' Maps the selected PriPerk2 text to an attachment picture. Each check must match the text
-    ''' added by Assault_SelectedIndexChanged_1 exactly. A selection with no matching branch leaves
+    ''' added by Assault_SelectedIndexChanged exactly. A selection with no matching branch leaves
     ''' ImgAuf2 unchanged.
     ''' </summary>
     Private Sub PriPerk2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk2.SelectedIndexChanged
-        ' Assault_SelectedIndexChanged_1 never adds "HAMR Scope" or "Grip", so these branches only
+        ' Assault_SelectedIndexChanged never adds "HAMR Scope" or "Grip", so these branches only
         ' run if those items reach PriPerk2 some other way.
         If PriPerk2.SelectedItem = "HAMR Scope" Then
             ImgAuf2.Image = My.Resources.hamr

@@ -6,7 +6,7 @@ Partial Public Class Team2Classe4
     ''' changed last decides the picture and the attachment list. Every machine pistol gets the same
     ''' seven attachments, sights included.
     ''' </summary>
-    Private Sub MachinePistols_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged 'Sekundärwaffen Bilder, Sekundärperks(für verschiedene Waffen)
+    Private Sub MachinePistols_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged 'Sekundärwaffen Bilder, Sekundärperks(für verschiedene Waffen)
         ' The If blocks are not chained with ElseIf, but the names all differ, so at most one
         ' block matches per change.
         If MachinePistols.SelectedItem = "FMG9" Then
@@ -67,7 +67,7 @@ Partial Public Class Team2Classe4
     ''' Handguns get no sights. USP .45 Taktik, P99 and Five-Seven get five entries; MP412, .44
     ''' Magnum and Desert Eagle get only Finish, Akimbo and Tactical Knife.
     ''' </summary>
-    Private Sub HandGun_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
+    Private Sub HandGun_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
         If HandGun.SelectedItem = "USP .45 Taktik" Then
             ImgSec.Image = My.Resources.usp
             SecPerk.Items.Clear()

@@ -168,7 +168,7 @@ Partial Public Class Team2Classe5
     ''' strings tested in the PriPerk1 and PriFertig handlers exactly, or picking them shows no
     ''' picture and removes nothing.
     ''' </summary>
-    Private Sub SuBMA_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
+    Private Sub SuBMA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
 
         If SuBMA.SelectedItem = "MP5" Then
             ImgPri.Image = My.Resources.mp5

@@ -7,7 +7,7 @@ Partial Public Class Team2Classe5
     ''' name with no branch, or no selection at all, leaves ImgPri and all three lists showing the
     ''' previous rifle's contents.
     ''' </summary>
-    Private Sub Assault_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
+    Private Sub Assault_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Assault.SelectedIndexChanged
         ' Comparing the Object from SelectedItem with a String is late bound and compiles only
         ' with Option Strict Off. A Nothing selection compares as an empty string, so it matches
         ' no branch instead of throwing.

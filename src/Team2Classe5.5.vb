@@ -6,7 +6,7 @@ Partial Public Class Team2Classe5
     ''' and shows the weapon in ImgSec. The picked name must match one branch's text exactly. A name
     ''' that matches none changes nothing, leaving the old image and list in place.
     ''' </summary>
-    Private Sub MachinePistols_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
+    Private Sub MachinePistols_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePistols.SelectedIndexChanged
         If MachinePistols.SelectedItem = "FMG9" Then
             ImgSec.Image = My.Resources.fmg9
             ' Clearing first means the list holds only this weapon's attachments. Without it,
@@ -66,7 +66,7 @@ Partial Public Class Team2Classe5
     ''' Handguns share ImgSec and SecPerk with the machine pistols and launchers, so whichever of
     ''' those lists changed last decides what is shown. Pistols get five attachments and no sights.
     ''' </summary>
-    Private Sub HandGun_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
+    Private Sub HandGun_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandGun.SelectedIndexChanged
         If HandGun.SelectedItem = "USP .45 Taktik" Then
             ImgSec.Image = My.Resources.usp
             SecPerk.Items.Clear()
