@@ -1,85 +1,137 @@
-Imports System.IO, System.Threading, System.Security.Cryptography, System.Text
-
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Imports System
+Imports System.IO
 Partial Public Class Team2Classe2
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Every control field below stays Nothing until InitializeComponent has run, so no code may
-    ''' reach them before that call.
+    ''' Replaces one whole line of a text file with newvalue and writes all lines back.
     ''' </summary>
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Public Sub New()
-        InitializeComponent()
-    End Sub
+    Private Sub ChangeLine(ByVal file As String, ByVal lineNumber As UInteger, ByVal newvalue As String)
+        Dim oldtext As List(Of String)
+        Dim reader As StreamReader = New StreamReader(file)
+        oldtext = New List(Of String) 'LISTE DYNAMIQUE
 
-    'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Try
-            ' disposing is False when called from the finalizer, where other managed objects must
-            ' not be touched, and components stays Nothing when no component was added to the
-            ' container.
-            If disposing AndAlso components IsNot Nothing Then
-                components.Dispose()
-            End If
-        Finally
-            ' Finally makes the base Form release its window handle and controls even if disposing
-            ' the components throws.
-            MyBase.Dispose(disposing)
-        End Try
-    End Sub
+        While Not reader.EndOfStream
 
-    'Wird vom Windows Form-Designer benötigt.
-    Private components As System.ComponentModel.IContainer
+            oldtext.Add(reader.ReadLine())
+
+        End While
+
+        ' The reader must be closed here, before the same path is reopened for writing below.
+        reader.Close()
+
+        ' The line number is 1-based. Zero, or a number past the last line, leaves the text
+        ' unchanged, but the file is still rewritten.
+        If (oldtext.Count >= lineNumber AndAlso lineNumber > 0) Then
+
+            oldtext.Item(CInt(lineNumber) - 1) = newvalue
+
+        End If
+
+        ' This constructor truncates the file, so every line read above is written back. Lines
+        ' that were not chosen are kept as they were.
+        Dim writer As StreamWriter = New StreamWriter(file)
+
+        For Each item As String In oldtext
+
+            ' WriteLine ends every line with a newline, including the last, even if the file had
+            ' none there.
+            writer.WriteLine(item)
+
+        Next
+
+        writer.Flush()
+
+        writer.Close()
+
+    End Sub
 
     ''' <summary>
-    ''' Because these fields are WithEvents, Handles clauses follow the field: assigning a new
-    ''' control to one moves its handlers off the old instance onto the new one.
+    ''' Shows only the weapon list for the chosen primary category. Matches are exact item text, so
+    ''' "Shoutguns" must stay spelled as in ListPrim's items.
     ''' </summary>
-    Friend WithEvents MTheme1 As MTheme
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents ListPrim As System.Windows.Forms.ComboBox
-    Friend WithEvents Shoutgun As System.Windows.Forms.ComboBox
-    Friend WithEvents Sniper As System.Windows.Forms.ComboBox
-    Friend WithEvents lightMa As System.Windows.Forms.ComboBox
-    Friend WithEvents SuBMA As System.Windows.Forms.ComboBox
-    Friend WithEvents Assault As System.Windows.Forms.ComboBox
-    Friend WithEvents PriFertig As System.Windows.Forms.ComboBox
-    Friend WithEvents PriPerk1 As System.Windows.Forms.ComboBox
-    Friend WithEvents PriPerk2 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents ListSecin As System.Windows.Forms.ComboBox
-    Friend WithEvents HandGun As System.Windows.Forms.ComboBox
-    Friend WithEvents MachinePistols As System.Windows.Forms.ComboBox
-    Friend WithEvents Launchers As System.Windows.Forms.ComboBox
-    Friend WithEvents SecPerk As System.Windows.Forms.ComboBox
-    Friend WithEvents ImgSec As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgPri As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgLet As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgPerk1 As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgPerk2 As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgPerk3 As System.Windows.Forms.PictureBox
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents ListPerk1 As System.Windows.Forms.ComboBox
-    Friend WithEvents ListPerk2 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents ListPerk3 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents ListLet As System.Windows.Forms.ComboBox
-    Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents ImgTac As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgFert As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgAuf As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgSecAuf As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgAuf2 As System.Windows.Forms.PictureBox
-    Friend WithEvents ListTac As System.Windows.Forms.ComboBox
-    Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents ListDeath As System.Windows.Forms.ComboBox
-    Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents ImgDeath As System.Windows.Forms.PictureBox
-    Friend WithEvents MButton1 As MButton
-    Friend WithEvents MButton2 As MButton
-    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Private Sub ListPrim_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ListPrim.SelectedIndexChanged
+        If ListPrim.SelectedItem = "Assault Rifles" Then
+            Shoutgun.Visible = False
+            SuBMA.Visible = False
+            lightMa.Visible = False
+            Sniper.Visible = False
+            Assault.Visible = True
+        End If
+
+        If ListPrim.SelectedItem = "Sub Machine Guns" Then
+            Shoutgun.Visible = False
+            SuBMA.Visible = True
+            lightMa.Visible = False
+            Sniper.Visible = False
+            Assault.Visible = False
+        End If
+
+        If ListPrim.SelectedItem = "Light Machine Guns" Then
+            Shoutgun.Visible = False
+            SuBMA.Visible = False
+            lightMa.Visible = True
+            Sniper.Visible = False
+            Assault.Visible = False
+        End If
+
+        If ListPrim.SelectedItem = "Sniper Rifles" Then
+            Shoutgun.Visible = False
+            SuBMA.Visible = False
+            lightMa.Visible = False
+            Sniper.Visible = True
+            Assault.Visible = False
+        End If
+
+        If ListPrim.SelectedItem = "Shoutguns" Then
+            Shoutgun.Visible = True
+            SuBMA.Visible = False
+            lightMa.Visible = False
+            Sniper.Visible = False
+            Assault.Visible = False
+        End If
+
+        ' Riot Shield hides all five lists, since it has no weapon list of its own.
+        If ListPrim.SelectedItem = "Riot Shield" Then
+            Shoutgun.Visible = False
+            SuBMA.Visible = False
+            lightMa.Visible = False
+            Sniper.Visible = False
+            Assault.Visible = False
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Any item other than these three leaves visibility as it was.
+    ''' </summary>
+    Private Sub ListSecin_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ListSecin.SelectedIndexChanged
+        If ListSecin.SelectedItem = "Machine Pistols" Then
+            SecPerk.Visible = True
+            MachinePistols.Visible = True
+            HandGun.Visible = False
+            Launchers.Visible = False
+
+        End If
+
+        If ListSecin.SelectedItem = "Hand Guns" Then
+            SecPerk.Visible = True
+            MachinePistols.Visible = False
+            HandGun.Visible = True
+            Launchers.Visible = False
+
+        End If
+
+        If ListSecin.SelectedItem = "Launchers" Then
+            ' Launchers hide the secondary perk list, while the other two categories show it.
+            SecPerk.Visible = False
+            MachinePistols.Visible = False
+            HandGun.Visible = False
+            Launchers.Visible = True
+
+        End If
+
+    End Sub
+
 
 End Class

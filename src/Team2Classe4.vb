@@ -1,81 +1,107 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Team2Classe4
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Every control field below is Nothing until InitializeComponent runs, so nothing may use them
-    ''' before this call.
-    ''' </summary>
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Public Sub New()
-        InitializeComponent()
+    Private Sub ChangeLine(ByVal file As String, ByVal lineNumber As UInteger, ByVal newvalue As String)
+
+        ' The file is read fully and the reader closed before the writer opens it, because opening
+        ' the StreamWriter truncates the file.
+        Dim sr As New System.IO.StreamReader(file)
+        Dim text As New List(Of String)()
+        While Not sr.EndOfStream
+            text.Add(sr.ReadLine())
+        End While
+        sr.Close()
+        ' A line is replaced only when the file has at least lineNumber lines; otherwise the file is
+        ' written back unchanged.
+        If text.Count >= lineNumber Then
+            text(CInt(lineNumber) - 1) = newvalue
+        End If
+        Dim sw As New System.IO.StreamWriter(file)
+        ' WriteLine adds a newline after every line, so the rewritten file always ends with one.
+        For Each L As String In text
+            sw.WriteLine(L)
+        Next
+        sw.Flush()
+        sw.Close()
+
     End Sub
 
-    'Form overrides dispose to clean up the component list.
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Try
-            ' disposing is False when called from the finalizer, where managed objects must not be
-            ' touched; components stays Nothing if no container was ever assigned.
-            If disposing AndAlso components IsNot Nothing Then
-                components.Dispose()
-            End If
-        Finally
-            ' Base disposal sits in Finally so the form still releases its window handle when
-            ' disposing the component container throws.
-            MyBase.Dispose(disposing)
-        End Try
+    ''' <summary>
+    ''' Shows only the weapon list for the chosen category. A selection matching none of these
+    ''' strings leaves visibility as it was.
+    ''' </summary>
+    Private Sub ListPrim_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ListPrim.SelectedIndexChanged
+
+        If ListPrim.SelectedItem = "Assault Rifles" Then
+            Shoutgun.Visible = False
+            SuBMA.Visible = False
+            lightMa.Visible = False
+            Sniper.Visible = False
+            Assault.Visible = True
+        End If
+        If ListPrim.SelectedItem = "Sub Machine Guns" Then
+            Shoutgun.Visible = False
+            SuBMA.Visible = True
+            lightMa.Visible = False
+            Sniper.Visible = False
+            Assault.Visible = False
+        End If
+        If ListPrim.SelectedItem = "Light Machine Guns" Then
+            Shoutgun.Visible = False
+            SuBMA.Visible = False
+            lightMa.Visible = True
+            Sniper.Visible = False
+            Assault.Visible = False
+        End If
+        If ListPrim.SelectedItem = "Sniper Rifles" Then
+            Shoutgun.Visible = False
+            SuBMA.Visible = False
+            lightMa.Visible = False
+            Sniper.Visible = True
+            Assault.Visible = False
+        End If
+        If ListPrim.SelectedItem = "Shoutguns" Then
+            Shoutgun.Visible = True
+            SuBMA.Visible = False
+            lightMa.Visible = False
+            Sniper.Visible = False
+            Assault.Visible = False
+        End If
+        ' Riot Shield has no weapon list, so all five lists are hidden.
+        If ListPrim.SelectedItem = "Riot Shield" Then
+            Shoutgun.Visible = False
+            SuBMA.Visible = False
+            lightMa.Visible = False
+            Sniper.Visible = False
+            Assault.Visible = False
+        End If
     End Sub
 
-    'Required by the Windows Form Designer
-    Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' WithEvents lets Handles clauses attach to these controls; assigning a new control to a field
-    ''' moves those handlers to it. Friend gives other code in this assembly direct access.
+    ''' Same pattern for secondary weapons. SecPerk is shown for both pistol kinds and hidden for
+    ''' launchers.
     ''' </summary>
-    Friend WithEvents MTheme1 As White_Theme_Sample.MTheme
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents ListPrim As System.Windows.Forms.ComboBox
-    Friend WithEvents Shoutgun As System.Windows.Forms.ComboBox
-    Friend WithEvents Sniper As System.Windows.Forms.ComboBox
-    Friend WithEvents lightMa As System.Windows.Forms.ComboBox
-    Friend WithEvents SuBMA As System.Windows.Forms.ComboBox
-    Friend WithEvents Assault As System.Windows.Forms.ComboBox
-    Friend WithEvents PriFertig As System.Windows.Forms.ComboBox
-    Friend WithEvents PriPerk1 As System.Windows.Forms.ComboBox
-    Friend WithEvents PriPerk2 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents ListSecin As System.Windows.Forms.ComboBox
-    Friend WithEvents HandGun As System.Windows.Forms.ComboBox
-    Friend WithEvents MachinePistols As System.Windows.Forms.ComboBox
-    Friend WithEvents Launchers As System.Windows.Forms.ComboBox
-    Friend WithEvents SecPerk As System.Windows.Forms.ComboBox
-    Friend WithEvents ImgSec As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgPri As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgLet As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgPerk1 As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgPerk2 As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgPerk3 As System.Windows.Forms.PictureBox
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents ListPerk1 As System.Windows.Forms.ComboBox
-    Friend WithEvents ListPerk2 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents ListPerk3 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents ListLet As System.Windows.Forms.ComboBox
-    Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents ImgTac As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgFert As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgAuf As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgSecAuf As System.Windows.Forms.PictureBox
-    Friend WithEvents ImgAuf2 As System.Windows.Forms.PictureBox
-    Friend WithEvents ListTac As System.Windows.Forms.ComboBox
-    Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents ListDeath As System.Windows.Forms.ComboBox
-    Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents ImgDeath As System.Windows.Forms.PictureBox
-    Friend WithEvents MButton1 As White_Theme_Sample.MButton
-    Friend WithEvents MButton2 As White_Theme_Sample.MButton
-    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Private Sub ListSecin_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ListSecin.SelectedIndexChanged
+
+        If ListSecin.SelectedItem = "Machine Pistols" Then
+            SecPerk.Visible = True
+            MachinePistols.Visible = True
+            HandGun.Visible = False
+            Launchers.Visible = False
+        End If
+        If ListSecin.SelectedItem = "Hand Guns" Then
+            SecPerk.Visible = True
+            MachinePistols.Visible = False
+            HandGun.Visible = True
+            Launchers.Visible = False
+        End If
+        If ListSecin.SelectedItem = "Launchers" Then
+            SecPerk.Visible = False
+            MachinePistols.Visible = False
+            HandGun.Visible = False
+            Launchers.Visible = True
+        End If
+    End Sub
+
 End Class

@@ -525,7 +525,7 @@ Partial Public Class Team2Classe4
             MachinePistols.Visible = False
             HandGun.Visible = False
             ' Only this branch touches SecPerk here, and it hides it. The ListSecin handler in
-            ' Team2Classe4.3.vb shows it again for Hand Guns and Machine Pistols.
+            ' Team2Classe4.vb shows it again for Hand Guns and Machine Pistols.
             SecPerk.Visible = False
         End If
         ' The category names compared here must match the ListSecin item text exactly. An
