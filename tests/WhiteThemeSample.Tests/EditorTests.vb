@@ -49,7 +49,7 @@ Module EditorTests
         Next
     End Sub
 
-    ' Jobs 7-16: every editor shows lists and pictures for the choices and saves each on its line.
+    ' Every editor shows lists and pictures for the choices and saves each on its line.
     Public Sub EachEditorSavesEveryChoiceOnItsLine()
         For Each Editor In Editors
             Dim Recipe As String = SampleCopy()
@@ -121,7 +121,7 @@ Module EditorTests
         Dim Window As Form = OpenEditor("MButton5", GetType(Team1Classe3), Recipe)
         Pick(Window, "ListDeath", "Juiced")
         Save(Window)
-        Holds(Recipe, Before, New Dictionary(Of Integer, String) From {{250, "deathstreak specialty_juiced"}}, "Team1Classe3")
+        Holds(Recipe, Before, New Dictionary(Of Integer, String) From {{Editors(2).Block, "deathstreak specialty_juiced"}}, "Team1Classe3")
         Window.Close()
 
         For Each Editor In {Editors(2), Editors(7)}

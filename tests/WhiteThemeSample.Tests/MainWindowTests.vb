@@ -1,6 +1,6 @@
 Module MainWindowTests
 
-    ' Jobs 1 and 5: the start makes Form1 the main form and shows it; its X fades it out and ends.
+    ' The start makes Form1 the main form and shows it; its X fades it out and ends.
     Public Sub StartShowsTheMainWindowAndXEndsTheProgram()
         Dim Started As Form = Nothing
         Dim Probe As New Timer With {.Interval = 200}
@@ -20,14 +20,14 @@ Module MainWindowTests
         Check(Started.IsDisposed AndAlso Application.OpenForms.Count = 0, "X closed the main window and the program ended")
     End Sub
 
-    ' Job 2: "..." opens the file dialog; the file chosen there shows in saveunder.
+    ' "..." opens the file dialog; the file chosen there shows in saveunder.
     Public Sub TheFileChosenInTheDialogShowsInTheBox()
         Dim Recipe As String = SampleCopy()
         ChooseFile(Recipe)
         Check(Forms.Form1.saveunder.Text = Recipe, "saveunder holds the chosen path, not '" & Forms.Form1.saveunder.Text & "'")
     End Sub
 
-    ' Job 3, error path: without ".dsr" in the path no editor opens and the message shows.
+    ' Without ".dsr" in the path no editor opens and the message shows.
     Public Sub AnEditorButtonWithoutADsrPathOnlyWarns()
         Forms.Form1.Show()
         Pump()
@@ -36,7 +36,7 @@ Module MainWindowTests
         Check(OpenForm(GetType(Team1Classe1)) Is Nothing, "no editor opens")
     End Sub
 
-    ' Job 3: each button opens the editor of its team whose title it names.
+    ' Each button opens the editor of its team whose title it names.
     Public Sub EachEditorButtonOpensTheEditorItNames()
         ChooseFile(SampleCopy())
         For Each Pair In {(Forms.Form1.MButton3, GetType(Team1Classe1)), (Forms.Form1.MButton4, GetType(Team1Classe2)),
@@ -53,7 +53,7 @@ Module MainWindowTests
         Next
     End Sub
 
-    ' Job 4: Info opens Form2; its X closes it.
+    ' Info opens Form2; its X closes it.
     Public Sub InfoOpensTheInfoWindowAndItsXClosesIt()
         Forms.Form1.Show()
         Pump()

@@ -1,6 +1,6 @@
 Module ThemeTests
 
-    ' Job 6: dragging the title bar with the real mouse moves the borderless window.
+    ' Dragging the title bar with the real mouse moves the borderless window.
     Public Sub DraggingTheTitleBarMovesTheWindow()
         Forms.Form1.Show()
         Pump()
