@@ -428,6 +428,7 @@ Partial Public Class Team1Classe1
         If PriPerk2.SelectedItem Is Nothing Then
             ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 
     ''' <summary>

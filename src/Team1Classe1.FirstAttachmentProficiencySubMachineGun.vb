@@ -1,12 +1,20 @@
 Partial Public Class Team1Classe1
     Inherits System.Windows.Forms.Form
 
+    ' PriPerk2's entries as the last gun pick loaded them.
+    Private priPerk2Items As Object() = {}
+
     ''' <summary>
-    ''' Removals are never put back here. PriPerk2 is refilled only when a gun is picked in SuBMA,
-    ''' so successive picks in PriPerk1 add up. Take the nine-item list: picking "Red Dot Sight"
-    ''' leaves 3 entries, and then picking "Silencer" leaves 2 ("Rapid Fire", "Extended Mags").
+    ''' Each pick starts again from the list the gun pick loaded into PriPerk2, so only the current
+    ''' pick's removals hold. Take the nine-item list: picking "Red Dot Sight" leaves 3 entries, and
+    ''' then picking "Silencer" leaves 8 (all but "Silencer").
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
+        ' Put back what the previous first attachment took out; the second slot keeps its pick.
+        Dim secondAttachment As Object = PriPerk2.SelectedItem
+        PriPerk2.Items.Clear()
+        PriPerk2.Items.AddRange(priPerk2Items)
+        PriPerk2.SelectedItem = secondAttachment
         ' Any optic picked here removes all six optics from PriPerk2, so both lists together hold
         ' at most one sight. Other attachments remove only their own entry, so the same one cannot
         ' be picked twice.
@@ -405,5 +413,6 @@ Partial Public Class Team1Classe1
             ImgAuf2.Image = Nothing
         End If
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 End Class

@@ -180,6 +180,7 @@ Partial Public Class Team1Classe1
         If PriPerk2.SelectedItem Is Nothing Then
             ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 
     ''' <summary>
@@ -356,6 +357,7 @@ Partial Public Class Team1Classe1
         If PriPerk2.SelectedItem Is Nothing Then
             ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 
     ''' <summary>
@@ -576,6 +578,7 @@ Partial Public Class Team1Classe1
         If PriPerk2.SelectedItem Is Nothing Then
             ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 
 End Class

@@ -514,6 +514,7 @@ Partial Public Class Team1Classe2
             ImgAuf2.Image = Nothing
         End If
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
     '----------------------------------------------------------------------------------------------
     'PRIMÄRWAFFEN BOX ENDE

@@ -1,12 +1,20 @@
 Partial Public Class Team1Classe2
     Inherits System.Windows.Forms.Form
 
+    ' PriPerk2's entries as the last gun pick loaded them.
+    Private priPerk2Items As Object() = {}
+
     ''' <summary>
-    ''' Removals only add up. Switching the first attachment never puts earlier removed entries back
-    ''' into PriPerk2, which is refilled only when a submachine gun is chosen again. Removing an
-    ''' entry that is already gone does nothing, so picking the same item twice is harmless.
+    ''' Switching the first attachment puts the entries the previous one removed back into PriPerk2,
+    ''' so removals do not add up. Removing an entry that is already gone does nothing, so picking
+    ''' the same item twice is harmless.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
+        ' Put back what the previous first attachment took out; the second slot keeps its pick.
+        Dim secondAttachment As Object = PriPerk2.SelectedItem
+        PriPerk2.Items.Clear()
+        PriPerk2.Items.AddRange(priPerk2Items)
+        PriPerk2.SelectedItem = secondAttachment
         ' Matching is on the entry text, so each string here must equal the text the gun handler
         ' adds. When no branch matches, ImgAuf keeps its previous picture.
         If PriPerk1.SelectedItem = "Red Dot Sight" Then
@@ -383,6 +391,7 @@ Partial Public Class Team1Classe2
         End If
 
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 #End Region
 End Class

@@ -172,6 +172,7 @@ Partial Public Class Team1Classe2
         If Me.PriPerk2.SelectedItem Is Nothing Then
             Me.ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
     ''' <summary>
     ''' Refills the shared picture and lists for the chosen sniper rifle, following the same pattern
@@ -342,6 +343,7 @@ Partial Public Class Team1Classe2
         If Me.PriPerk2.SelectedItem Is Nothing Then
             Me.ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
     ''' <summary>
     ''' Refills the shared picture and lists for the chosen light machine gun. All five blocks in
@@ -553,5 +555,6 @@ Partial Public Class Team1Classe2
         If Me.PriPerk2.SelectedItem Is Nothing Then
             Me.ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 End Class

@@ -374,6 +374,7 @@ Partial Public Class Team1Classe3
         If PriPerk2.SelectedItem Is Nothing Then
             ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 
     ''' <summary>

@@ -3,16 +3,24 @@ Option Explicit On
 Partial Public Class Team1Classe3
     Inherits System.Windows.Forms.Form
 
+    ' PriPerk2's entries as the last gun pick loaded them.
+    Private priPerk2Items As Object() = {}
+
     ''' <summary>
     ''' Keeps the second attachment list free of clashes with the first pick. An optic removes all
     ''' six optics, so the two picks never hold two optics. Any other attachment removes only
-    ''' itself, so the same attachment cannot be picked twice. Removed entries are not put back
-    ''' here. They return only when a gun pick refills PriPerk2.
+    ''' itself, so the same attachment cannot be picked twice. Entries removed for the previous
+    ''' pick are put back first, from the list the gun pick loaded.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
+        ' Put back what the previous first attachment took out; the second slot keeps its pick.
+        Dim secondAttachment As Object = PriPerk2.SelectedItem
+        PriPerk2.Items.Clear()
+        PriPerk2.Items.AddRange(priPerk2Items)
+        PriPerk2.SelectedItem = secondAttachment
         ' With Option Strict Off, SelectedItem is compared to the string by late binding. Each
         ' check is a separate If, not ElseIf, but one item can equal only one string, so at most
-        ' one branch runs. A pick that matches no branch leaves ImgAuf and PriPerk2 unchanged.
+        ' one branch runs. A pick that matches no branch leaves ImgAuf unchanged and PriPerk2 full.
         If PriPerk1.SelectedItem = "Red Dot Sight" Then
             ImgAuf.Image = My.Resources.reddot
             ' Removing an entry that is already gone has no effect. Switching between optics
@@ -374,5 +382,6 @@ Partial Public Class Team1Classe3
             ImgAuf2.Image = Nothing
         End If
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 End Class

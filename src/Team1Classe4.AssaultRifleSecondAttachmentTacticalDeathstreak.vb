@@ -384,6 +384,7 @@ Partial Public Class Team1Classe4
             ImgAuf2.Image = Nothing
         End If
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
     ''' <summary>
     ''' Shows the picture for the attachment chosen in the second slot. Every check runs, one after

@@ -1,13 +1,21 @@
 Partial Public Class Team1Classe4
     Inherits System.Windows.Forms.Form
 
+    ' PriPerk2's entries as the last gun pick loaded them.
+    Private priPerk2Items As Object() = {}
+
     ''' <summary>
     ''' Runs on every change of the first attachment. It shows that attachment's icon in ImgAuf and
-    ''' removes from PriPerk2 whatever may not be combined with it. This handler only removes.
-    ''' PriPerk2 gets its options back only when SuBMA rebuilds the list, so picking one first
-    ''' attachment after another keeps narrowing the second list.
+    ''' removes from PriPerk2 whatever may not be combined with it, after putting back what the
+    ''' previous first attachment removed. Picking one first attachment after another does not
+    ''' keep narrowing the second list.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
+        ' Put back what the previous first attachment took out; the second slot keeps its pick.
+        Dim secondAttachment As Object = PriPerk2.SelectedItem
+        PriPerk2.Items.Clear()
+        PriPerk2.Items.AddRange(priPerk2Items)
+        PriPerk2.SelectedItem = secondAttachment
         ' SelectedItem is compared by value with the literal text. Each label here must match the
         ' text added in SuBMA_SelectedIndexChanged exactly, or its branch never runs. With
         ' nothing selected, no branch matches and ImgAuf keeps its current icon.
@@ -410,5 +418,6 @@ Partial Public Class Team1Classe4
         End If
 
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 End Class

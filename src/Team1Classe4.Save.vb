@@ -336,9 +336,8 @@ Partial Public Class Team1Classe4
             ' takes the item out of PriPerk2.
             ChangeLine(Form1.saveunder.Text, 304, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] heartbeat")
             ' Heartbeat Sensor is removed from PriPerk2 before the PriPerk2 block runs. Nothing in
-            ' this handler adds it back, so the item stays gone even if PriPerk1 is later changed
-            ' and saved again. Removing an item that is already gone does nothing, so clicking
-            ' save twice does not fail.
+            ' this handler adds it back; the item returns when PriPerk1 is changed. Removing an
+            ' item that is already gone does nothing, so clicking save twice does not fail.
             PriPerk2.Items.Remove("Heartbeat Sensor")
         End If
         If PriPerk1.SelectedItem = "Holographic Sight" Then

@@ -175,6 +175,7 @@ Partial Public Class Team1Classe4
         If PriPerk2.SelectedItem Is Nothing Then
             ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 
     ''' <summary>
@@ -344,6 +345,7 @@ Partial Public Class Team1Classe4
             ImgAuf2.Image = Nothing
         End If
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 
     ''' <summary>
@@ -557,5 +559,6 @@ Partial Public Class Team1Classe4
         End If
 
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 End Class

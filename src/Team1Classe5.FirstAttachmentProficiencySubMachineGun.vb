@@ -1,13 +1,20 @@
 Partial Public Class Team1Classe5
     Inherits System.Windows.Forms.Form
 
+    ' PriPerk2's entries as the last gun pick loaded them.
+    Private priPerk2Items As Object() = {}
+
     ''' <summary>
-    ''' Every matching branch removes entries from PriPerk2, and nothing in this handler puts them
-    ''' back. Picking several attachments in turn keeps shrinking PriPerk2 until a weapon pick in
-    ''' SuBMA refills it. Items.Remove does nothing when the text is absent, so removing an entry
-    ''' twice is harmless.
+    ''' Every matching branch removes entries from PriPerk2 once the entries that the previous pick
+    ''' removed are back, so picking several attachments in turn does not keep shrinking PriPerk2.
+    ''' Items.Remove does nothing when the text is absent, so removing an entry twice is harmless.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
+        ' Put back what the previous first attachment took out; the second slot keeps its pick.
+        Dim secondAttachment As Object = PriPerk2.SelectedItem
+        PriPerk2.Items.Clear()
+        PriPerk2.Items.AddRange(priPerk2Items)
+        PriPerk2.SelectedItem = secondAttachment
         'Set Aufsatz picture
         If (PriPerk1.SelectedItem = "Red Dot Sight") Then
             ' A sight in the first slot removes every sight from PriPerk2, itself included, so
@@ -242,9 +249,9 @@ Partial Public Class Team1Classe5
     End Sub
 
     ''' <summary>
-    ''' Each weapon branch rebuilds all three lists from scratch. This is where the sights and
-    ''' attachments removed by the PriPerk1 handler come back. The six branches load identical lists
-    ''' and differ only in the picture placed in ImgPri.
+    ''' Each weapon branch rebuilds all three lists from scratch. The PriPerk2 list is kept at the
+    ''' end for the PriPerk1 handler, which starts from it on each pick. The six branches load
+    ''' identical lists and differ only in the picture placed in ImgPri.
     ''' </summary>
     Private Sub SuBMA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuBMA.SelectedIndexChanged
         'MP5
@@ -470,5 +477,6 @@ Partial Public Class Team1Classe5
         If PriPerk2.SelectedItem Is Nothing Then
             ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 End Class

@@ -337,7 +337,7 @@ Partial Public Class Team1Classe5
             ' attachment list so it cannot be picked for both slots. This runs before the PriPerk2
             ' checks below, so the list is already changed when the second slot is read during
             ' this same save. Nothing in this handler adds the item back, so it stays out of
-            ' PriPerk2 for later saves as well.
+            ' PriPerk2 for later saves until PriPerk1 is changed.
             PriPerk2.Items.Remove("Heartbeat Sensor")
         End If
         If PriPerk1.SelectedItem = "Holographic Sight" Then

@@ -179,6 +179,7 @@ Partial Public Class Team1Classe5
             ImgAuf2.Image = Nothing
         End If
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 
     ''' <summary>
@@ -356,6 +357,7 @@ Partial Public Class Team1Classe5
             ImgAuf2.Image = Nothing
         End If
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 
     ''' <summary>
@@ -570,5 +572,6 @@ Partial Public Class Team1Classe5
             ImgAuf2.Image = Nothing
         End If
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 End Class

@@ -1,12 +1,20 @@
 Partial Public Class Team2Classe1
     Inherits System.Windows.Forms.Form
 
+    ' PriPerk2's entries as the last gun pick loaded them.
+    Private priPerk2Items As Object() = {}
+
     ''' <summary>
-    ''' This handler only takes items out of the second list and never puts any back. Earlier
-    ''' exclusions stay when the first attachment changes, until picking a gun refills the lists. A
+    ''' This handler takes items out of the second list after putting back those that the previous
+    ''' first attachment took out, so earlier exclusions end when the first attachment changes. A
     ''' match needs the selected text to equal the string exactly as the gun lists add it.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
+        ' Put back what the previous first attachment took out; the second slot keeps its pick.
+        Dim secondAttachment As Object = PriPerk2.SelectedItem
+        PriPerk2.Items.Clear()
+        PriPerk2.Items.AddRange(priPerk2Items)
+        PriPerk2.SelectedItem = secondAttachment
         If PriPerk1.SelectedItem = "Red Dot Sight" Then
             ImgAuf.Image = My.Resources.reddot
             ' Choosing any of the six optics first removes all six optics from the second list, so
@@ -184,8 +192,8 @@ Partial Public Class Team2Classe1
             PriPerk1.Items.Add("Hybrid Sight")
             PriPerk1.Items.Add("Extended Mags")
             PriPerk1.Items.Add("Thermal")
-            ' The second list gets the full set again on every gun pick. This is the only place
-            ' where attachments removed by the first-list handler come back.
+            ' The second list gets the full set again on every gun pick. The end of this handler
+            ' keeps it, and the first-list handler starts from it on each pick.
             PriPerk2.Items.Clear()
             PriPerk2.Items.Add("Red Dot Sight")
             PriPerk2.Items.Add("Silencer")
@@ -363,6 +371,7 @@ Partial Public Class Team2Classe1
         If PriPerk2.SelectedItem Is Nothing Then
             ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 
 End Class

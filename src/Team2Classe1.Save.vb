@@ -380,7 +380,7 @@ Partial Public Class Team2Classe1
             ChangeLine(Form1.saveunder.Text, 409, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] heartbeat")
             ' Takes Heartbeat Sensor out of PriPerk2's items once it is chosen for the first slot.
             ' Nothing in this method adds the item back, so it stays gone for later saves on this
-            ' form.
+            ' form until the first attachment is changed.
             PriPerk2.Items.Remove("Heartbeat Sensor")
 
         End If

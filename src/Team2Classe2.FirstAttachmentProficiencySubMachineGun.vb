@@ -1,12 +1,19 @@
 Partial Public Class Team2Classe2
     Inherits System.Windows.Forms.Form
 
+    ' PriPerk2's entries as the last gun pick loaded them.
+    Private priPerk2Items As Object() = {}
+
     ''' <summary>
-    ''' Filters PriPerk2 by the first attachment. Removals are never undone here. PriPerk2 gets its
-    ''' full list back only when SuBMA_SelectedIndexChanged refills it, so each new first pick
-    ''' narrows PriPerk2 further.
+    ''' Filters PriPerk2 by the first attachment. PriPerk2 first gets back the full list of the
+    ''' last gun pick, so each new first pick narrows that list, not what the previous pick left.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
+        ' Put back what the previous first attachment took out; the second slot keeps its pick.
+        Dim secondAttachment As Object = PriPerk2.SelectedItem
+        PriPerk2.Items.Clear()
+        PriPerk2.Items.AddRange(priPerk2Items)
+        PriPerk2.SelectedItem = secondAttachment
 
 
         ' SelectedItem is an Object, so this comparison is late bound and needs Option Strict Off.
@@ -220,8 +227,8 @@ Partial Public Class Team2Classe2
             PriPerk1.Items.Add("Extended Mags")
             PriPerk1.Items.Add("Thermal")
 
-            ' This refill is the only place that brings back items removed by
-            ' PriPerk1_SelectedIndexChanged.
+            ' The end of this handler keeps this full list, and PriPerk1_SelectedIndexChanged
+            ' starts from it on each pick.
             PriPerk2.Items.Clear()
             ' PriPerk2 gets the same texts as PriPerk1, because the removals there go by exact
             ' text and need these entries to find their targets.
@@ -423,5 +430,6 @@ Partial Public Class Team2Classe2
             ImgAuf2.Image = Nothing
         End If
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 End Class

@@ -1,12 +1,19 @@
 Partial Public Class Team2Classe3
     Inherits System.Windows.Forms.Form
 
+    ' PriPerk2's entries as the last gun pick loaded them.
+    Private priPerk2Items As Object() = {}
+
     ''' <summary>
     ''' Shows the picture of the first attachment and removes from PriPerk2 whatever clashes with
-    ''' it. Items are only ever removed here, never put back. Picking a different first attachment
-    ''' leaves earlier removals in place until a gun is picked in SuBMA and both lists are refilled.
+    ''' it. Picking a different first attachment first puts back what the earlier one removed.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
+        ' Put back what the previous first attachment took out; the second slot keeps its pick.
+        Dim secondAttachment As Object = PriPerk2.SelectedItem
+        PriPerk2.Items.Clear()
+        PriPerk2.Items.AddRange(priPerk2Items)
+        PriPerk2.SelectedItem = secondAttachment
         ' Every optic removes all six optics from PriPerk2: Red Dot, HAMR, ACOG, Holographic,
         ' Hybrid and Thermal. This way the two slots can never hold two sights. The same six
         ' Remove calls repeat in each optic branch, so a new optic has to be added to every one of
@@ -396,5 +403,6 @@ Partial Public Class Team2Classe3
         If PriPerk2.SelectedItem Is Nothing Then
             ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 End Class

@@ -1,19 +1,27 @@
 Partial Public Class Team2Classe4
     Inherits System.Windows.Forms.Form
 
+    ' PriPerk2's entries as the last gun pick loaded them.
+    Private priPerk2Items As Object() = {}
+
     ''' <summary>
     ''' Shows the picture for the first attachment and prunes the second list so the same slot
-    ''' cannot be filled twice. Removals pile up across selections: only a new gun choice in SuBMA
-    ''' rebuilds PriPerk2 with its full list.
+    ''' cannot be filled twice. Each selection first gives PriPerk2 back the full list of the last
+    ''' gun choice, so removals do not pile up across selections.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
+        ' Put back what the previous first attachment took out; the second slot keeps its pick.
+        Dim secondAttachment As Object = PriPerk2.SelectedItem
+        PriPerk2.Items.Clear()
+        PriPerk2.Items.AddRange(priPerk2Items)
+        PriPerk2.SelectedItem = secondAttachment
         ' Every sight or scope branch removes all six optics, Thermal included, from the second
         ' list. At most one optic can end up in the loadout. Keep the six names in step across all
         ' optic branches.
         If (PriPerk1.SelectedItem = "Red Dot Sight") Then
             ImgAuf.Image = My.Resources.reddot
             ' Items.Remove on a value that is not in the list does nothing. It is therefore
-            ' harmless when an earlier selection already took the optics out.
+            ' harmless when the gun's list lacks one of the optics.
             PriPerk2.Items.Remove("Red Dot Sight")
             PriPerk2.Items.Remove("HAMR Scope")
             PriPerk2.Items.Remove("ACOG Scope")
@@ -405,5 +413,6 @@ Partial Public Class Team2Classe4
             ImgAuf2.Image = Nothing
         End If
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 End Class

@@ -299,7 +299,7 @@ Partial Public Class Team2Classe4
         If PriPerk1.SelectedItem = "Heartbeat Sensor" Then
             ChangeLine(Form1.saveunder.Text, 514, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] heartbeat")
             ' After this, PriPerk2 no longer lists Heartbeat Sensor. Nothing in this handler adds
-            ' it back, even if the first slot is changed and saved again later. This runs before
+            ' it back; it returns when the first slot is changed. This runs before
             ' PriPerk2 is checked below, so the second slot is read after the removal.
             PriPerk2.Items.Remove("Heartbeat Sensor")
         End If

@@ -1,14 +1,22 @@
 Partial Public Class Team2Classe5
     Inherits System.Windows.Forms.Form
 
+    ' PriPerk2's entries as the last gun pick loaded them.
+    Private priPerk2Items As Object() = {}
+
     ''' <summary>
-    ''' Each pick only takes entries out of PriPerk2 and nothing here puts them back, so picks add
-    ''' up. For example, choosing Red Dot Sight and then Silencer in PriPerk1 leaves PriPerk2 with
-    ''' only Rapid Fire and Extended Mags. The blocks are separate Ifs rather than ElseIf, so every
-    ''' test runs on each change. When nothing is selected, no test matches and neither the picture
-    ''' nor the list changes.
+    ''' Each pick first puts back the entries that the previous pick took out of PriPerk2, so picks
+    ''' do not add up. For example, choosing Red Dot Sight and then Silencer in PriPerk1 leaves
+    ''' PriPerk2 with every entry but Silencer. The blocks are separate Ifs rather than ElseIf, so
+    ''' every test runs on each change. When nothing is selected, no test matches, the picture stays
+    ''' and PriPerk2 holds its full list.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
+        ' Put back what the previous first attachment took out; the second slot keeps its pick.
+        Dim secondAttachment As Object = PriPerk2.SelectedItem
+        PriPerk2.Items.Clear()
+        PriPerk2.Items.AddRange(priPerk2Items)
+        PriPerk2.SelectedItem = secondAttachment
 
         ' The six optics (Red Dot, HAMR, ACOG, Holographic, Hybrid and Thermal) are handled as one
         ' group. Picking any of them removes all six from PriPerk2, so only one optic can end up
@@ -195,8 +203,8 @@ Partial Public Class Team2Classe5
             PriPerk1.Items.Add("Hybrid Sight")
             PriPerk1.Items.Add("Extended Mags")
             PriPerk1.Items.Add("Thermal")
-            ' PriPerk2 is refilled only here, when a gun is picked, so every removal made by the
-            ' PriPerk1 handler stays in place until the next gun choice. Refilling it after
+            ' PriPerk2 is loaded here, when a gun is picked, and kept at the end of this handler
+            ' as the list that each PriPerk1 pick starts from. Refilling it after
             ' PriPerk1 is cleared gives each new gun the full nine-entry second list again.
             PriPerk2.Items.Clear()
             PriPerk2.Items.Add("Red Dot Sight")
@@ -375,5 +383,6 @@ Partial Public Class Team2Classe5
         If PriPerk2.SelectedItem Is Nothing Then
             ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 End Class

@@ -328,8 +328,8 @@ Partial Public Class Team2Classe5
             ChangeLine(Form1.saveunder.Text, 549, "gameOpt defaultClasses.allies.[0].class.weaponSetups.[0].attachment.[0] heartbeat")
             ' Once Heartbeat Sensor is chosen for the first attachment, it is taken out of the
             ' second attachment list so it cannot be picked twice. Nothing in this handler puts it
-            ' back, so it stays gone for this form instance even if the first slot is changed
-            ' later. This runs before the second attachment block, so that block reads PriPerk2
+            ' back; it returns when the first slot is changed. This runs before the second
+            ' attachment block, so that block reads PriPerk2
             ' after the removal.
             PriPerk2.Items.Remove("Heartbeat Sensor")
 

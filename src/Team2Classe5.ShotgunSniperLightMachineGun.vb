@@ -176,6 +176,7 @@ Partial Public Class Team2Classe5
             ImgAuf2.Image = Nothing
         End If
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
     ''' <summary>
     ''' This follows the same pattern as the shotgun handler: one block per entry in the Sniper box,
@@ -353,6 +354,7 @@ Partial Public Class Team2Classe5
             ImgAuf2.Image = Nothing
         End If
 
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
     ''' <summary>
     ''' This is one block per entry in the lightMa box. It uses the same proficiency list as the
@@ -573,5 +575,6 @@ Partial Public Class Team2Classe5
         If PriPerk2.SelectedItem Is Nothing Then
             ImgAuf2.Image = Nothing
         End If
+        priPerk2Items = PriPerk2.Items.Cast(Of Object).ToArray()
     End Sub
 End Class
