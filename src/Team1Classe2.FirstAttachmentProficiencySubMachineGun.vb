@@ -5,9 +5,9 @@ Partial Public Class Team1Classe2
     Private priPerk2Items As Object() = {}
 
     ''' <summary>
-    ''' Switching the first attachment puts the entries the previous one removed back into PriPerk2,
-    ''' so removals do not add up. Removing an entry that is already gone does nothing, so picking
-    ''' the same item twice is harmless.
+    ''' Switching the first attachment puts the entries the previous one removed back into PriPerk2.
+    ''' Removing an entry that is already gone does nothing, so picking the same item twice is
+    ''' harmless.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
         ' Put back what the previous first attachment took out; the second slot keeps its pick.

@@ -7,8 +7,7 @@ Partial Public Class Team1Classe4
     ''' <summary>
     ''' Runs on every change of the first attachment. It shows that attachment's icon in ImgAuf and
     ''' removes from PriPerk2 whatever may not be combined with it, after putting back what the
-    ''' previous first attachment removed. Picking one first attachment after another does not
-    ''' keep narrowing the second list.
+    ''' previous first attachment removed.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
         ' Put back what the previous first attachment took out; the second slot keeps its pick.

@@ -6,8 +6,7 @@ Partial Public Class Team1Classe5
 
     ''' <summary>
     ''' Every matching branch removes entries from PriPerk2 once the entries that the previous pick
-    ''' removed are back, so picking several attachments in turn does not keep shrinking PriPerk2.
-    ''' Items.Remove does nothing when the text is absent, so removing an entry twice is harmless.
+    ''' removed are back. Items.Remove does nothing when the text is absent, so removing an entry twice is harmless.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
         ' Put back what the previous first attachment took out; the second slot keeps its pick.

@@ -6,7 +6,7 @@ Partial Public Class Team2Classe2
 
     ''' <summary>
     ''' Filters PriPerk2 by the first attachment. PriPerk2 first gets back the full list of the
-    ''' last gun pick, so each new first pick narrows that list, not what the previous pick left.
+    ''' last gun pick, and each new first pick narrows that list.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
         ' Put back what the previous first attachment took out; the second slot keeps its pick.

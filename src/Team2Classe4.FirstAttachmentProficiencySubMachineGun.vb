@@ -7,7 +7,7 @@ Partial Public Class Team2Classe4
     ''' <summary>
     ''' Shows the picture for the first attachment and prunes the second list so the same slot
     ''' cannot be filled twice. Each selection first gives PriPerk2 back the full list of the last
-    ''' gun choice, so removals do not pile up across selections.
+    ''' gun choice.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
         ' Put back what the previous first attachment took out; the second slot keeps its pick.

@@ -5,10 +5,10 @@ Partial Public Class Team2Classe5
     Private priPerk2Items As Object() = {}
 
     ''' <summary>
-    ''' Each pick first puts back the entries that the previous pick took out of PriPerk2, so picks
-    ''' do not add up. For example, choosing Red Dot Sight and then Silencer in PriPerk1 leaves
-    ''' PriPerk2 with every entry but Silencer. The blocks are separate Ifs rather than ElseIf, so
-    ''' every test runs on each change. When nothing is selected, no test matches, the picture stays
+    ''' Each pick first puts back the entries that the previous pick took out of PriPerk2. For
+    ''' example, choosing Red Dot Sight and then Silencer in PriPerk1 leaves PriPerk2 with every
+    ''' entry but Silencer. The blocks are separate Ifs rather than ElseIf, so every test runs on
+    ''' each change. When nothing is selected, no test matches, the picture stays
     ''' and PriPerk2 holds its full list.
     ''' </summary>
     Private Sub PriPerk1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriPerk1.SelectedIndexChanged
